@@ -1,0 +1,62 @@
+Public Class frmAddSavingsTransaction
+    Private intAct As Integer
+    Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
+
+        Me.Owner.Show() ' show the window that brough the window
+        Me.Dispose() ' close the window
+
+
+    End Sub
+
+    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        Dim objDB As New clsDB
+        Dim sinAmt As Decimal
+        Dim strSQL As String
+        Dim strCategory As String
+        Dim strDate As String
+        Dim strTime As String
+        Dim strDesc As String
+        Dim strTry As String
+        Dim strTran As String
+        Dim blnTest As Boolean
+        If IsNumeric(Me.txtTransactionAmount.Text) Then
+            If Me.txtTransactionAmount.Text > 0 Then
+                sinAmt = txtTransactionAmount.Text
+            Else
+                MsgBox("Please enter a positive number for the amount", MsgBoxStyle.Critical, "Error")
+                Exit Sub
+            End If
+        Else
+            MsgBox("Please enter a number for the amount.", MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End If
+        strTran = cboTransactionType.Text
+        strCategory = cboCategory.SelectedItem
+        strDate = pkrDate.Value.ToShortDateString
+        strTime = pkrTime.Value.ToLongTimeString
+        strDesc = txtDescription.Text.Replace("'", "''")
+        strTry = strDate & " " & strTime
+        strSQL = "INSERT INTO tblTransactions (AccountNumber, TransactionType, TransactionAmount, TransactionDate, Description, Category)"
+        strSQL &= " VALUES"
+        strSQL &= "(" & intAct & ", '" & strTran & "', " & sinAmt & ", #" & strTry & "#, '" & strDesc & "', '" & strCategory & "')"
+        blnTest = objDB.Execute(strSQL)
+
+        If blnTest = True Then
+            'if so, message telling them good job
+            MsgBox("Transaction Added!", MsgBoxStyle.Information, "Check Register")
+            Me.Owner.Show() ' show the window that brough the window
+            Me.Dispose() ' close the window
+        End If
+        objDB.close()
+        objDB = Nothing
+
+    End Sub
+    Property AccountNumber() As Integer
+        Get
+            Return intAct
+        End Get
+        Set(ByVal Value As Integer)
+            intAct = Value
+        End Set
+    End Property
+End Class

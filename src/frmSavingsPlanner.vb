@@ -1,0 +1,132 @@
+Public Class frmSavingsPlanner
+    Inherits System.Windows.Forms.Form
+
+    Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
+        'Declare variables
+        Dim mPayment As Decimal 'variable for Deposit amount
+        Dim mRate As Decimal   'variable for interest rate
+        Dim intYears As Integer   'variable for number of years
+        Dim intSavingsGoal As Integer   'variable for Savings Goal
+        Dim mTotal As Decimal 'variable for total
+        Dim dcPrinciple As Decimal  ' variable for Interest calculation (read as money)
+        Dim sngRate As Decimal    'variable for interest rate
+        Dim lngPeriods As Integer  ' variable for Years calculated by Interest function
+        Dim fltReturn As Double ' variable for the Interest calculation (read as double)
+        'validate savings amount
+        If Not (IsNumeric(txtSavingsGoal.Text)) Then
+            MsgBox("Please Enter a number for Savings Goal", _
+            MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "Savings Planner")
+            Exit Sub
+        Else
+            ' CInt rounds to the nearest whole number with ties to even, so 2.5 becomes 2, and
+            ' text beyond the Integer range throws OverflowException.
+            intSavingsGoal = CInt(txtSavingsGoal.Text)
+            If intSavingsGoal < 0 Then
+                MsgBox("Please enter a positive number for Savings Goal", _
+                MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "Savings Planner")
+                Exit Sub
+            End If
+        End If
+        'validate length of time
+        If Not (IsNumeric(txtLengthTime.Text)) Then
+            MsgBox("Please Enter a number for Length of time", _
+            MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "Savings Planner")
+            Exit Sub
+        Else
+            ' Years are rounded the same way, and 0 years gives no deposits and no compounding, so
+            ' the result is zero.
+            intYears = CInt(txtLengthTime.Text)
+            If intYears < 0 Then
+                MsgBox("Please enter a positive number for Length of time", _
+                MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "Savings Planner")
+                Exit Sub
+            End If
+        End If
+        'validate monthly contribution
+        If Not (IsNumeric(txtDepositAmount.Text)) Then
+            MsgBox("Please Enter a number for Deposit Amount", _
+            MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "Savings Planner")
+            Exit Sub
+        Else
+            mPayment = CDec(txtDepositAmount.Text)
+            ' Fields are checked in tab order, and only the first failing field is reported.
+            If mPayment < 0 Then
+                MsgBox("Please enter a positive number for Deposit Amount", _
+                MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "Savings Planner")
+                Exit Sub
+            End If
+        End If
+        'validate interest rate
+        If Not (IsNumeric(txtSavingsRate.Text)) Then
+            MsgBox("Please Enter a number for Interest Rate", _
+            MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "Savings Planner")
+            Exit Sub
+        Else
+            ' The rate is scaled by 0.0001 below, so entering 500 gives 0.05 per period.
+            mRate = CDec(txtSavingsRate.Text)
+            If mRate < 0 Then
+                MsgBox("Please enter a positive number for Interest Rate", _
+                MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "Savings Planner")
+                Exit Sub
+            End If
+        End If
+        'converting mRate to decimal using .0001
+        mRate = CType((Convert.ToDouble(mRate) * 0.0001), Decimal)
+        ' Compound interest calculation phase 
+        lngPeriods = intYears
+        dcPrinciple = mPayment
+        sngRate = mRate
+        'the formula calculation
+        mTotal = dcPrinciple * lngPeriods * 12
+        ' Deposits are summed first and then compounded once per year. For example, 100 a month
+        ' for 2 years at 500 gives 2400, then 2520, then 2646.
+        fltReturn = Convert.ToDouble(CompoundInterest(mTotal, Convert.ToSingle(sngRate), lngPeriods))
+        fltReturn = Convert.ToDouble(mTotal) + fltReturn
+        ' Zero lands in the else branch, since validation keeps every input non-negative.
+        If fltReturn > 0 Then
+            lblSavedAmount.ForeColor = Color.White
+            lblSavedAmount.Text = FormatCurrency(fltReturn, 2)
+        Else
+            lblSavedAmount.ForeColor = Color.White
+            lblSavedAmount.Text = "-" + FormatCurrency(fltReturn, 2, , TriState.False, )
+        End If
+    End Sub
+    'calculates the InterestEarned
+    Private Function CompoundInterest(ByVal cStartAmount As Decimal, ByVal fInterestPerPeriod As Single, ByVal lPeriods As Long) As Decimal
+        Dim ctr As Long
+        Dim cEndingAmount As Decimal
+        ' begin with the start amount 
+        cEndingAmount = cStartAmount
+        ' add the amount by the interest percentage for each period
+        For ctr = 1 To lPeriods
+            ' Each pass goes through Single, so the balance keeps only about seven significant
+            ' digits.
+            cEndingAmount = CType((Convert.ToSingle(cEndingAmount) + (Convert.ToSingle(cEndingAmount) * fInterestPerPeriod)), Decimal)
+        Next
+        ' calculate the amount earned (ending balance minus start) 
+        CompoundInterest = cEndingAmount - cStartAmount
+    End Function
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+        txtDepositAmount.Clear()
+        txtSavingsRate.Clear()
+        lblSavedAmount.Text = ""
+        txtSavingsGoal.Clear()
+        txtLengthTime.Clear()
+        ' Focus returns to the first field in tab order.
+        txtSavingsGoal.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Owner must be set when this form is shown, or Owner.Show throws NullReferenceException.
+    ''' </summary>
+    Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
+        'closes form
+        Me.Owner.Show()
+        Me.Dispose()
+    End Sub
+    Private Sub Savings_Planner_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Closed
+        'closes form
+        Me.Owner.Show()
+        Me.Dispose()
+    End Sub
+End Class
