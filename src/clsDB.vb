@@ -25,12 +25,16 @@ Public Class clsDB
     ''' Leaves the connection open in conn until close is called. Returns Nothing after showing the
     ''' error box.
     ''' </summary>
-    Public Function getDataSet(ByVal sql As String) As DataSet
+    Public Function getDataSet(ByVal sql As String, ByVal ParamArray values() As Object) As DataSet
 
         Try
             conn = New OleDbConnection(connectionString)
             conn.Open()
             cmd = New OleDbDataAdapter(sql, conn)
+            ' Each value fills the next "?" in sql.
+            For Each value As Object In values
+                cmd.SelectCommand.Parameters.AddWithValue("?", value)
+            Next
 
             Dim ds As DataSet = New DataSet
             cmd.Fill(ds)

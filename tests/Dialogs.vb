@@ -1,0 +1,48 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Answers the MsgBox and InputBox dialogs that the forms open, and gives each test a fresh database.
+''' </summary>
+Public Module Dialogs
+
+    ''' <summary>
+    ''' Presses the button and answers each dialog that opens, in turn, with the next answer: "Yes",
+    ''' "No" or "OK" for a message box (OK once they run out), the text to type for an InputBox.
+    ''' Returns the texts of the message boxes.
+    ''' </summary>
+    Public Function Press(ByVal button As Button, ByVal ParamArray answers() As String) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim pending As New Queue(Of String)(answers)
+        Dim timer As New Timer With {.Interval = 20}
+        AddHandler timer.Tick, Sub()
+                                   For Each dialog As Form In Application.OpenForms
+                                       If Not dialog.Modal OrElse dialog.DialogResult <> DialogResult.None Then Continue For
+                                       Dim answer As String = If(pending.Count > 0, pending.Dequeue(), "OK")
+                                       Dim text = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                       If text IsNot Nothing Then
+                                           texts.Add(CStr(text.GetValue(dialog)))
+                                           dialog.DialogResult = CType([Enum].Parse(GetType(DialogResult), answer), DialogResult)
+                                       Else
+                                           dialog.Controls.OfType(Of TextBox)().First().Text = answer
+                                           dialog.DialogResult = DialogResult.OK
+                                       End If
+                                       Exit For
+                                   Next
+                               End Sub
+        timer.Start()
+        button.PerformClick()
+        timer.Dispose()
+        Return texts
+    End Function
+
+    ''' <summary>
+    ''' Makes a new working folder holding only the schema, so the program creates DB\Capstone.mdb
+    ''' afresh there.
+    ''' </summary>
+    Public Sub FreshDatabase()
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(IO.Path.Combine(folder, "DB"))
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DB", "Capstone.sql"), IO.Path.Combine(folder, "DB", "Capstone.sql"))
+        Environment.CurrentDirectory = folder
+    End Sub
+End Module
