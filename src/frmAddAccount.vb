@@ -24,7 +24,6 @@ Public Class frmAddAccount
         'Z From
         If Owner.Name Is "frmAddUser" Then
             Owner.Owner.Show() 'Show frmUsers
-            Owner.Dispose() 'Dispose frmAddUser
             Me.Dispose() 'Dispose frmAddAccount
         Else
             Owner.Show() 'Show owner form

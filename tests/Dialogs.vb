@@ -6,11 +6,11 @@
 Public Module Dialogs
 
     ''' <summary>
-    ''' Presses the button and answers each dialog that opens, in turn, with the next answer: "Yes",
-    ''' "No" or "OK" for a message box (OK once they run out), the text to type for an InputBox.
-    ''' Returns the texts of the message boxes.
+    ''' Presses the button or menu item and answers each dialog that opens, in turn, with the next
+    ''' answer: "Yes", "No" or "OK" for a message box (OK once they run out), the text to type for
+    ''' an InputBox. Returns the texts of the message boxes.
     ''' </summary>
-    Public Function Press(ByVal button As Button, ByVal ParamArray answers() As String) As List(Of String)
+    Public Function Press(ByVal target As Object, ByVal ParamArray answers() As String) As List(Of String)
         Dim texts As New List(Of String)
         Dim pending As New Queue(Of String)(answers)
         Dim timer As New Timer With {.Interval = 20}
@@ -30,7 +30,7 @@ Public Module Dialogs
                                    Next
                                End Sub
         timer.Start()
-        button.PerformClick()
+        target.PerformClick()
         timer.Dispose()
         Return texts
     End Function
