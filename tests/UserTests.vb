@@ -129,4 +129,102 @@ Public Class UserTests
         Press(main.btnCheckRegister)
         Assert.Equal({"Checking bob"}, Shown(Of frmCheckRegister)().lstAccounts.Items.Cast(Of String)())
     End Sub
+
+    <Fact>
+    Public Sub UserManagementEditsAndDeletesUsers()
+        NewUser("ann", 11)
+        NewUser("bob", 22)
+        Dim db As New clsDB
+        db.Execute("INSERT INTO tblAccounts (AccountNumber, UID, AccountName, AccountType, Hidden) SELECT 12, UID, 'Secret', 'Savings', TRUE FROM tblUsers WHERE UserName='ann'")
+        Dim main As frmMain = SignIn("bob")
+        Press(main.btnUsers)
+        Dim members As frmMembers = Shown(Of frmMembers)()
+        Assert.Equal({"ann", "bob"}, members.lstMembers.Items.Cast(Of String)())
+        Assert.Equal("First ann", members.lblFirstName.Text)
+        Assert.Equal({"Checking ann"}, CType(members.dgAccountInfo.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("AccountName")))
+
+        Press(members.btnEdit)
+        Dim edit As frmEditUser = Shown(Of frmEditUser)()
+        edit.txtUserName.Text = "anna"
+        edit.txtPWD.Text = "new"
+        edit.txtPWDConf.Text = "new"
+        edit.txtOldPWD.Text = "wrong"
+        Assert.Equal({"Incorrect Password"}, Press(edit.btnEdit))
+        edit.txtOldPWD.Text = "pwann"
+        Assert.Equal({"User First ann Last was Succesfully Edited!"}, Press(edit.btnEdit))
+        Press(edit.btnReturn)
+        Assert.Equal({"anna", "bob"}, members.lstMembers.Items.Cast(Of String)())
+        Assert.Equal("new", db.getDataSet("SELECT Password FROM tblUsers WHERE UserName='anna'").Tables(0).Rows(0)(0))
+
+        members.lstMembers.SelectedIndex = 0
+        Assert.Equal({"Are you sure you want to delete anna and all associated data?", "Incorrect Password!"}, Press(members.btnDelete, "Yes", "pwann"))
+        Assert.Equal({"Are you sure you want to delete anna and all associated data?", "User anna Successfully Deleted!"}, Press(members.btnDelete, "Yes", "new"))
+        Assert.Equal({"bob"}, members.lstMembers.Items.Cast(Of String)())
+        For Each table As String In {"tblUsers", "tblAccounts", "tblTransactions"}
+            Assert.Equal(1, db.getDataSet("SELECT * FROM " & table).Tables(0).Rows.Count)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub AccountManagementAddsAndEditsAccounts()
+        NewUser("ann", 11)
+        NewUser("bob", 22)
+        Dim main As frmMain = SignIn("ann")
+        Press(main.btnAccounts)
+        Dim accounts As frmAccounts = Shown(Of frmAccounts)()
+        Assert.Equal({"Checking ann"}, accounts.lstAccounts.Items.Cast(Of String)())
+        Assert.Equal({"Please select an account to edit"}, Press(accounts.btnEdit))
+
+        Press(accounts.btnAdd)
+        Dim add As frmAddAccount = Shown(Of frmAddAccount)()
+        add.txtAccountNumber.Text = "12"
+        add.txtAccountName.Text = "Rainy Day"
+        add.cmbAccountType.SelectedItem = "Savings"
+        add.txtInterest.Text = "2.5"
+        add.txtBalance.Text = "250.75"
+        Assert.Equal({"New Account was Succesfully Created!"}, Press(add.btnCreate))
+        Press(add.btnReturn)
+        Assert.Equal({"Checking ann", "Rainy Day"}, accounts.lstAccounts.Items.Cast(Of String)())
+        Dim row As DataRow = New clsDB().getDataSet("SELECT * FROM tblAccounts INNER JOIN tblTransactions ON tblAccounts.AccountNumber = tblTransactions.AccountNumber WHERE tblAccounts.AccountNumber=12").Tables(0).Rows(0)
+        Assert.Equal(Today, row("CreationDate"))
+        Assert.Equal({"Savings", "2.5", "0", "False", "Credit(+)", "250.75", "Start Balance", "True"}, {row("AccountType"), row("IntrestRate"), row("WithdrawalFee"), row("Hidden"), row("TransactionType"), row("TransactionAmount"), row("Description"), row("IsCleared")}.Select(Function(v) CStr(v)))
+
+        accounts.lstAccounts.SelectedItem = "Rainy Day"
+        Press(accounts.btnEdit)
+        Dim edit As frmEditAccount = Shown(Of frmEditAccount)()
+        Assert.Equal({"12", "Rainy Day", "Savings", "2.5"}, {edit.txtAccountNumber.Text, edit.txtAccountName.Text, edit.cmbAccountType.Text, edit.txtInterest.Text})
+        edit.txtAccountNumber.Text = "13"
+        edit.txtAccountName.Text = "Holiday"
+        edit.txtWithFee.Text = "1.5"
+        Assert.Equal({"Account Holiday was Succesfully Edited!"}, Press(edit.btnEdit))
+        Press(edit.btnReturn)
+        Assert.Equal({"Checking ann", "Holiday"}, accounts.lstAccounts.Items.Cast(Of String)())
+        row = New clsDB().getDataSet("SELECT * FROM tblAccounts WHERE AccountNumber=13").Tables(0).Rows(0)
+        Assert.Equal(1.5D, row("WithdrawalFee"))
+        Press(accounts.btnReturn)
+        Assert.True(main.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub AddAccountChecksItsFields()
+        NewUser("ann", 11)
+        Press(SignIn("ann").btnAccounts)
+        Press(Shown(Of frmAccounts)().btnAdd)
+        Dim add As frmAddAccount = Shown(Of frmAddAccount)()
+        add.txtAccountNumber.Text = "x"
+        Assert.Equal({"Please Enter a Numeric Value for Account Number"}, Press(add.btnCreate))
+        add.txtAccountNumber.Text = "11"
+        Assert.Equal({"Please Enter an Account Name"}, Press(add.btnCreate))
+        add.txtAccountName.Text = "Rainy Day"
+        add.cmbAccountType.SelectedItem = "Savings"
+        Assert.Equal({"Please Enter an Interst Amount for your Savings Account"}, Press(add.btnCreate))
+        add.txtInterest.Text = "2"
+        add.txtWithFee.Text = "-1"
+        Assert.Equal({"Please Enter a Non-Negative Value for The Withdrawal Fee"}, Press(add.btnCreate))
+        add.txtWithFee.Text = "1"
+        add.txtBalance.Text = "lots"
+        Assert.Equal({"Please Enter a Numeric Value for Initial Balance"}, Press(add.btnCreate))
+        add.txtBalance.Text = "5"
+        Assert.Equal({"The Account Number ""11"" Already Exists. Please enter a New Account Number"}, Press(add.btnCreate))
+    End Sub
 End Class
