@@ -99,14 +99,14 @@ Public Class frmCheckRegister
 
                 'Credit this account
                 ' get account number of account to transfer to
-                sql = "SELECT AccountNumber FROM " & "tblAccounts" & " WHERE AccountName='" & Replace(strAccountName, "'", "''") & "'"
+                sql = "SELECT AccountNumber FROM " & "tblAccounts" & " WHERE AccountName='" & Replace(strAccountName, "'", "''") & "' AND UID=" & CStr(uid)
                 ' DisplayCheckRegister closes db and sets it to Nothing, so a new clsDB is needed
                 ' before the account lookup.
                 db = New clsDB
                 dsAccountName = db.getDataSet(sql)
 
-                ' The lookup matches on the name only, so the first row with that name supplies
-                ' the account number.
+                ' The lookup matches on this user's account name, so the first row with that name
+                ' supplies the account number.
                 intAccountNum2 = dsAccountName.Tables(0).Rows(0).Item("AccountNumber")
 
                 sql = "INSERT INTO " & "tblTransactions"
@@ -136,7 +136,7 @@ Public Class frmCheckRegister
 
                 'Debit other account
                 ' get account number of account to transfer to
-                sql = "SELECT * FROM " & "tblAccounts" & " WHERE AccountName='" & Replace(strAccountName, "'", "''") & "'"
+                sql = "SELECT * FROM " & "tblAccounts" & " WHERE AccountName='" & Replace(strAccountName, "'", "''") & "' AND UID=" & CStr(uid)
                 ' A new clsDB is needed here because DisplayCheckRegister has just closed db and
                 ' set it to Nothing.
                 db = New clsDB
@@ -216,7 +216,7 @@ Public Class frmCheckRegister
                 'sets negative numbers to be red
                 If report < 0 Then
                     lblCurrentTotal.ForeColor = Color.Red
-                    lblCurrentTotal.Text = "-" & FormatCurrency(report, 2, , False)
+                    lblCurrentTotal.Text = "-" & FormatCurrency(-report, 2)
                 Else
                     lblCurrentTotal.ForeColor = Color.White
                     lblCurrentTotal.Text = FormatCurrency(report, 2)
@@ -228,7 +228,7 @@ Public Class frmCheckRegister
                 lblLastTotalLabel.Text = MonthName(dt0.Month, False) & "'s total for " & strCat & ":" 'the total from last month
                 If report < 0 Then
                     lblLastTotal.ForeColor = Color.Red
-                    lblLastTotal.Text = "-" & FormatCurrency(report, 2, , False)
+                    lblLastTotal.Text = "-" & FormatCurrency(-report, 2)
                 Else
                     lblLastTotal.ForeColor = Color.White
                     lblLastTotal.Text = FormatCurrency(report, 2)
@@ -238,7 +238,7 @@ Public Class frmCheckRegister
                 lbl2LastTotalLabel.Text = MonthName(dt1.Month, False) & "'s total for " & strCat & ":"
                 If report < 0 Then
                     lbl2LastTotal.ForeColor = Color.Red
-                    lbl2LastTotal.Text = "-" & FormatCurrency(report, 2, , False)
+                    lbl2LastTotal.Text = "-" & FormatCurrency(-report, 2)
                 Else
                     lbl2LastTotal.ForeColor = Color.White
                     lbl2LastTotal.Text = FormatCurrency(report, 2)
@@ -248,7 +248,7 @@ Public Class frmCheckRegister
                 lbl3LastTotalLabel.Text = MonthName(dt2.Month, False) & "'s total for " & strCat & ":"
                 If report < 0 Then
                     lbl3LastTotal.ForeColor = Color.Red
-                    lbl3LastTotal.Text = "-" & FormatCurrency(report, 2, , False)
+                    lbl3LastTotal.Text = "-" & FormatCurrency(-report, 2)
                 Else
                     lbl3LastTotal.ForeColor = Color.White
                     lbl3LastTotal.Text = FormatCurrency(report, 2)
@@ -258,7 +258,7 @@ Public Class frmCheckRegister
                 lbl4LastTotalLabel.Text = MonthName(dt3.Month, False) & "'s total for " & strCat & ":"
                 If report < 0 Then
                     lbl4LastTotal.ForeColor = Color.Red
-                    lbl4LastTotal.Text = "-" & FormatCurrency(report, 2, , False)
+                    lbl4LastTotal.Text = "-" & FormatCurrency(-report, 2)
                 Else
                     lbl4LastTotal.ForeColor = Color.White
                     lbl4LastTotal.Text = FormatCurrency(report, 2)
@@ -268,7 +268,7 @@ Public Class frmCheckRegister
                 lbl5LastTotalLabel.Text = MonthName(dt4.Month, False) & "'s total for " & strCat & ":"
                 If report < 0 Then
                     lbl5Lasttotal.ForeColor = Color.Red
-                    lbl5Lasttotal.Text = "-" & FormatCurrency(report, 2, , False)
+                    lbl5Lasttotal.Text = "-" & FormatCurrency(-report, 2)
                 Else
                     lbl5Lasttotal.ForeColor = Color.White
                     lbl5Lasttotal.Text = FormatCurrency(report, 2)
@@ -278,7 +278,7 @@ Public Class frmCheckRegister
                 lbl6LastTotalLabel.Text = MonthName(dt5.Month, False) & "'s total for " & strCat & ":"
                 If report < 0 Then
                     lbl6LastTotal.ForeColor = Color.Red
-                    lbl6LastTotal.Text = "-" & FormatCurrency(report, 2, , False)
+                    lbl6LastTotal.Text = "-" & FormatCurrency(-report, 2)
                 Else
                     lbl6LastTotal.ForeColor = Color.White
                     lbl6LastTotal.Text = FormatCurrency(report, 2)
@@ -322,7 +322,7 @@ Public Class frmCheckRegister
                 'sets negative numbers to be red
                 If report < 0 Then
                     lblCurrentTotal.ForeColor = Color.Red
-                    lblCurrentTotal.Text = "-" & FormatCurrency(report, 2, , False)
+                    lblCurrentTotal.Text = "-" & FormatCurrency(-report, 2)
                 Else
                     lblCurrentTotal.ForeColor = Color.White
                     lblCurrentTotal.Text = FormatCurrency(report, 2)
@@ -332,7 +332,7 @@ Public Class frmCheckRegister
                 lblLastTotalLabel.Text = dt0.Year & "'s total for " & strCat & ":"
                 If report < 0 Then
                     lblLastTotal.ForeColor = Color.Red
-                    lblLastTotal.Text = "-" & FormatCurrency(report, 2, , False)
+                    lblLastTotal.Text = "-" & FormatCurrency(-report, 2)
                 Else
                     lblLastTotal.ForeColor = Color.White
                     lblLastTotal.Text = FormatCurrency(report, 2)
@@ -342,7 +342,7 @@ Public Class frmCheckRegister
                 lbl2LastTotalLabel.Text = dt1.Year & "'s total for " & strCat & ":"
                 If report < 0 Then
                     lbl2LastTotal.ForeColor = Color.Red
-                    lbl2LastTotal.Text = "-" & FormatCurrency(report, 2, , False)
+                    lbl2LastTotal.Text = "-" & FormatCurrency(-report, 2)
                 Else
                     lbl2LastTotal.ForeColor = Color.White
                     lbl2LastTotal.Text = FormatCurrency(report, 2)
@@ -352,7 +352,7 @@ Public Class frmCheckRegister
                 lbl3LastTotalLabel.Text = dt2.Year & "'s total for " & strCat & ":"
                 If report < 0 Then
                     lbl3LastTotal.ForeColor = Color.Red
-                    lbl3LastTotal.Text = "-" & FormatCurrency(report, 2, , False)
+                    lbl3LastTotal.Text = "-" & FormatCurrency(-report, 2)
                 Else
                     lbl3LastTotal.ForeColor = Color.White
                     lbl3LastTotal.Text = FormatCurrency(report, 2)
@@ -362,7 +362,7 @@ Public Class frmCheckRegister
                 lbl4LastTotalLabel.Text = dt3.Year & "'s total for " & strCat & ":"
                 If report < 0 Then
                     lbl4LastTotal.ForeColor = Color.Red
-                    lbl4LastTotal.Text = "-" & FormatCurrency(report, 2, , False)
+                    lbl4LastTotal.Text = "-" & FormatCurrency(-report, 2)
                 Else
                     lbl4LastTotal.ForeColor = Color.White
                     lbl4LastTotal.Text = FormatCurrency(report, 2)
@@ -372,7 +372,7 @@ Public Class frmCheckRegister
                 lbl5LastTotalLabel.Text = dt4.Year & "'s total for " & strCat & ":"
                 If report < 0 Then
                     lbl5Lasttotal.ForeColor = Color.Red
-                    lbl5Lasttotal.Text = "-" & FormatCurrency(report, 2, , False)
+                    lbl5Lasttotal.Text = "-" & FormatCurrency(-report, 2)
                 Else
                     lbl5Lasttotal.ForeColor = Color.White
                     lbl5Lasttotal.Text = FormatCurrency(report, 2)
@@ -382,7 +382,7 @@ Public Class frmCheckRegister
                 lbl6LastTotalLabel.Text = dt5.Year & "'s total for " & strCat & ":"
                 If report < 0 Then
                     lbl6LastTotal.ForeColor = Color.Red
-                    lbl6LastTotal.Text = "-" & FormatCurrency(report, 2, , False)
+                    lbl6LastTotal.Text = "-" & FormatCurrency(-report, 2)
                 Else
                     lbl6LastTotal.ForeColor = Color.White
                     lbl6LastTotal.Text = FormatCurrency(report, 2)
@@ -624,7 +624,7 @@ Public Class frmCheckRegister
         db = New clsDB
 
         ' Display the check register for the selected account
-        sql = "SELECT * FROM " & "tblTransactions WHERE AccountNumber=" & "(SELECT AccountNumber FROM " & "tblAccounts WHERE AccountName='" & Replace(CStr(lstAccounts.SelectedItem), "'", "''") & "' )" & "ORDER BY TransactionDate ASC"
+        sql = "SELECT * FROM " & "tblTransactions WHERE AccountNumber=" & "(SELECT AccountNumber FROM " & "tblAccounts WHERE AccountName='" & Replace(CStr(lstAccounts.SelectedItem), "'", "''") & "' AND UID=" & CStr(uid) & ")" & "ORDER BY TransactionDate ASC"
         ' ORDER BY puts the earliest transaction in row 0. Every row carries the same
         ' AccountNumber, so row 0 serves for the lookup below.
         dsCheckRegister = db.getDataSet(sql)
@@ -683,7 +683,7 @@ Public Class frmCheckRegister
         End If
 
         'Display the monthly transactions for the selected account
-        sql = "SELECT * FROM " & "tblMonthlyTransactions WHERE AccountNumber=" & "(SELECT AccountNumber FROM " & "tblAccounts WHERE AccountName='" & Replace(CStr(lstAccounts.SelectedItem), "'", "''") & "')"
+        sql = "SELECT * FROM " & "tblMonthlyTransactions WHERE AccountNumber=" & "(SELECT AccountNumber FROM " & "tblAccounts WHERE AccountName='" & Replace(CStr(lstAccounts.SelectedItem), "'", "''") & "' AND UID=" & CStr(uid) & ")"
         Dim dsMonthlyTransactions As DataSet = db.getDataSet(sql)
         dgMonthlyTransactions.DataSource = dsMonthlyTransactions.Tables(0)
 
@@ -750,7 +750,7 @@ Public Class frmCheckRegister
         Dim balance As Decimal = strTotalCredits - strTotalDebits
         If balance < 0 Then
             lblTotalBalance.ForeColor = Color.Red
-            lblTotalBalance.Text = "-" & FormatCurrency(balance, 2, , False)
+            lblTotalBalance.Text = "-" & FormatCurrency(-balance, 2)
         Else
             lblTotalBalance.ForeColor = Color.White
             lblTotalBalance.Text = FormatCurrency(balance, 2)

@@ -69,7 +69,7 @@ Public Class frmNetWorthCalc
     Private Sub ShowAmount(ByVal target As Label, ByVal amount As Decimal)
         If amount < 0 Then
             target.ForeColor = Color.Red
-            target.Text = "-" & FormatCurrency(amount, 2, , False)
+            target.Text = "-" & FormatCurrency(-amount, 2)
         Else
             target.ForeColor = Color.White
             target.Text = FormatCurrency(amount, 2)

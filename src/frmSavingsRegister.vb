@@ -84,13 +84,13 @@ Partial Public Class frmSavingsRegister
             displaySavingsRegister()
 
             'Getting account number for 'TO' account
-            sql = "SELECT AccountNumber FROM tblAccounts WHERE AccountName='" & Replace(strAccountName, "'", "''") & "'"
+            sql = "SELECT AccountNumber FROM tblAccounts WHERE AccountName='" & Replace(strAccountName, "'", "''") & "' AND UID=" & uid
             db = New clsDB
             dsAccountName = db.getDataSet(sql)
 
             Dim InvestAccountNumber As Integer
-            ' The name lookup is not limited to this user's accounts, and the first matching row
-            ' is used.
+            ' The name lookup is limited to this user's accounts, and the first matching row is
+            ' used.
             InvestAccountNumber = dsAccountName.Tables(0).Rows(0)("AccountNumber")
 
             sql = "INSERT INTO tblTransactions"
@@ -110,7 +110,7 @@ Partial Public Class frmSavingsRegister
             displaySavingsRegister()
 
             'Getting account number for 'TO' account
-            sql = "SELECT * FROM tblAccounts WHERE AccountName='" & Replace(strAccountName, "'", "''") & "'"
+            sql = "SELECT * FROM tblAccounts WHERE AccountName='" & Replace(strAccountName, "'", "''") & "' AND UID=" & uid
             db = New clsDB
             dsAccountName = db.getDataSet(sql)
 
@@ -134,7 +134,7 @@ Partial Public Class frmSavingsRegister
 
         db = New clsDB()
 
-        sql = "SELECT * FROM tblTransactions WHERE AccountNumber=(SELECT AccountNumber FROM tblAccounts WHERE AccountName='" & Replace(CStr(lstAccounts.SelectedItem), "'", "''") & "')ORDER BY TransactionDate ASC"
+        sql = "SELECT * FROM tblTransactions WHERE AccountNumber=(SELECT AccountNumber FROM tblAccounts WHERE AccountName='" & Replace(CStr(lstAccounts.SelectedItem), "'", "''") & "' AND UID=" & uid & ")ORDER BY TransactionDate ASC"
 
         dsSavingsRegister = db.getDataSet(sql)
         dgSavingsRegister.DataSource = dsSavingsRegister.Tables(0)
