@@ -47,7 +47,7 @@ Public Class frmCheckRegister
 
         Dim intAccountNum1 As Integer
         Dim intAccountNum2 As Integer
-        Dim intAmount As Integer
+        Dim intAmount As Decimal
 
         ' Error checking
         If lstOtherAccounts.SelectedIndex = -1 Then
@@ -63,9 +63,8 @@ Public Class frmCheckRegister
             MsgBox("Please enter a positive amount to transfer.", MsgBoxStyle.Exclamation, "Error")
 
         Else
-            ' CInt rounds to a whole amount using banker's rounding, so 10.75 becomes 11 and 12.5
-            ' becomes 12.
-            intAmount = CInt(txtAmountToTransfer.Text)
+            ' The amount is moved as typed, cents included.
+            intAmount = CDec(txtAmountToTransfer.Text)
 
             'GetAccount number of selected item
             intLastRow = dsCheckRegister.Tables(0).Rows.Count 'The number corresponding to the amount of rows in the table is 1 more than the last row number

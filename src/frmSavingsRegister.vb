@@ -56,10 +56,9 @@ Partial Public Class frmSavingsRegister
             Exit Sub
         End If
 
-        Dim AmountTransferred As Integer
-        ' CInt rounds to a whole number with halves going to even, so 12.5 is stored as 12 and
-        ' 13.5 as 14.
-        AmountTransferred = CInt(txtAmountToTransfer.Text)
+        Dim AmountTransferred As Decimal
+        ' The amount is moved as typed, cents included.
+        AmountTransferred = CDec(txtAmountToTransfer.Text)
 
         intLastRow = dsSavingsRegister.Tables(0).Rows.Count
         intTransactionNumber = dsSavingsRegister.Tables(0).Rows(intLastRow - 1)("TransactionNumber")

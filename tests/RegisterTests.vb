@@ -69,4 +69,88 @@ Public Class RegisterTests
         Assert.Equal("-" & FormatCurrency(30, 2), check.lblTotalBalance.Text)
         Assert.Equal(Color.Red, check.lblTotalBalance.ForeColor)
     End Sub
+
+    <Fact>
+    Public Sub CheckRegisterAddsEditsAndDeletesTransactions()
+        Dim check As frmCheckRegister = CheckRegister()
+        Press(check.btnAdd)
+        Dim add As frmAddTransaction = Shown(Of frmAddTransaction)()
+        add.cboTransactionType.SelectedItem = "Debit(-)"
+        add.txtCheckNumber.Text = "101"
+        add.txtTransactionAmount.Text = "0"
+        Assert.Equal({"Please enter a positive number for the amount"}, Press(add.btnAdd))
+        add.txtTransactionAmount.Text = "19.99"
+        add.pkrDate.Value = Today.AddDays(-1)
+        add.pkrTime.Value = Today.AddHours(14.5)
+        add.txtDescription.Text = "book's"
+        add.chkCleared.Checked = True
+        add.cboCategory.SelectedItem = "Entertainment"
+        Assert.Equal({"Transaction Added!"}, Press(add.btnAdd))
+        Assert.True(check.Visible)
+        Assert.Equal({100D, 30.25D, 500D, 19.99D}, Amounts(check.dgCheckRegister))
+        Assert.Equal(FormatCurrency(49.76, 2), check.lblTotalBalance.Text)
+        Dim row As DataRow = CType(check.dgCheckRegister.DataSource, DataTable).Rows(3)
+        Assert.Equal({"Debit(-)", "101", CStr(Today.AddDays(-1).AddHours(14.5)), "book's", "True", "Entertainment"}, {row("TransactionType"), row("CheckNumber"), row("TransactionDate"), row("Description"), row("IsCleared"), row("Category")}.Select(Function(v) CStr(v)))
+
+        check.dgCheckRegister.CurrentRowIndex = 3
+        Press(check.btnEdit)
+        Dim edit As frmEditTransaction = Shown(Of frmEditTransaction)()
+        Assert.Equal({"Debit(-)", "101", "book's", "Entertainment", CStr(Today.AddDays(-1)), "14:30", "True"}, {edit.cboTransactionType.Text, edit.txtCheckNumber.Text, edit.txtDescription.Text, edit.cboCategory.Text, CStr(edit.pkrDate.Value.Date), edit.pkrTime.Value.ToString("HH:mm"), CStr(edit.chkCleared.Checked)})
+        edit.txtTransactionAmount.Text = "25"
+        edit.chkCleared.Checked = False
+        Assert.Equal({"Are you sure you want to edit this Transaction?", "Transaction Edited!"}, Press(edit.btnEdit, "Yes"))
+        Assert.Equal({100D, 30.25D, 500D, 25D}, Amounts(check.dgCheckRegister))
+        Assert.Equal(FormatCurrency(69.75, 2), check.lblTotalBalance.Text)
+
+        check.dgCheckRegister.CurrentRowIndex = 1
+        Press(check.btnDelete, "Yes")
+        Assert.Equal({100D, 500D, 25D}, Amounts(check.dgCheckRegister))
+        Assert.Equal(FormatCurrency(100, 2), check.lblTotalBalance.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CheckRegisterKeepsMonthlyTransactions()
+        Dim check As frmCheckRegister = CheckRegister()
+        Press(check.btnAddMonthly)
+        Dim add As frmAddMonthlyTransaction = Shown(Of frmAddMonthlyTransaction)()
+        add.txtTransactionName.Text = "Rent"
+        add.txtTransactionAmount.Text = "x"
+        Assert.Equal({"Please enter a number for the amount."}, Press(add.btnAdd))
+        add.txtTransactionAmount.Text = "750"
+        add.cboTransactionType.SelectedItem = "Debit(-)"
+        Assert.Equal({"Transaction Added!"}, Press(add.btnAdd))
+        Assert.Equal({750D}, Amounts(check.dgMonthlyTransactions))
+
+        check.dgMonthlyTransactions.CurrentRowIndex = 0
+        Press(check.btnEditMonthly)
+        Dim edit As frmEditMonthlyTransaction = Shown(Of frmEditMonthlyTransaction)()
+        Assert.Equal({"Rent", "Debit(-)"}, {edit.txtTransactionName.Text, edit.cboTransactionType.Text})
+        edit.txtTransactionAmount.Text = "800"
+        Assert.Equal({"Are you sure you want to edit this Monthly Transaction?", "Monthly Transaction Edited!"}, Press(edit.btnEdit, "Yes"))
+        Assert.Equal({800D}, Amounts(check.dgMonthlyTransactions))
+
+        check.dgMonthlyTransactions.CurrentRowIndex = 0
+        Press(check.btnDeleteMonthly, "Yes")
+        Assert.Empty(Amounts(check.dgMonthlyTransactions))
+    End Sub
+
+    <Fact>
+    Public Sub CheckRegisterTransfersBetweenAccounts()
+        Dim check As frmCheckRegister = CheckRegister()
+        Assert.Equal({"Please Select an account to transfer"}, Press(check.btnTransfer))
+        check.lstOtherAccounts.SelectedItem = "Rainy Day"
+        check.txtAmountToTransfer.Text = "-5"
+        Assert.Equal({"Please enter a positive amount to transfer."}, Press(check.btnTransfer))
+        check.txtAmountToTransfer.Text = "10.75"
+        check.txtTransferReason.Text = "saving"
+        check.cboType.SelectedItem = "To"
+        Assert.Empty(Press(check.btnTransfer))
+        Assert.Equal(FormatCurrency(59, 2), check.lblTotalBalance.Text)
+        check.cboType.SelectedItem = "From"
+        check.txtAmountToTransfer.Text = "100"
+        Press(check.btnTransfer)
+        Assert.Equal(FormatCurrency(159, 2), check.lblTotalBalance.Text)
+        Dim saved = db.getDataSet("SELECT TransactionType, TransactionAmount, IsCleared, Category FROM tblTransactions WHERE AccountNumber=13 AND Description='saving'").Tables(0).Rows
+        Assert.Equal({"Credit(+) 10.75 True Transfer", "Debit(-) 100 True Transfer"}, saved.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r.ItemArray)))
+    End Sub
 End Class
