@@ -223,7 +223,7 @@ Public Class frmCheckRegister
 
 
                 'The following block of code prints the label for and the totals for the past 6 months
-                report = getReportTotal(strCat, dt0.AddDays(1 - Now.Day), dt0.AddDays(DateTime.DaysInMonth(dt0.Year, dt0.Month) - dt0.Day))
+                report = getReportTotal(strCat, dt0.AddDays(-dt0.Day), dt0.AddDays(DateTime.DaysInMonth(dt0.Year, dt0.Month) - dt0.Day))
                 lblLastTotalLabel.Text = MonthName(dt0.Month, False) & "'s total for " & strCat & ":" 'the total from last month
                 If report < 0 Then
                     lblLastTotal.ForeColor = Color.Red
@@ -233,7 +233,7 @@ Public Class frmCheckRegister
                     lblLastTotal.Text = FormatCurrency(report, 2)
                 End If
 
-                report = getReportTotal(strCat, dt1.AddDays(1 - Now.Day), dt1.AddDays(DateTime.DaysInMonth(dt1.Year, dt1.Month) - dt1.Day))
+                report = getReportTotal(strCat, dt1.AddDays(-dt1.Day), dt1.AddDays(DateTime.DaysInMonth(dt1.Year, dt1.Month) - dt1.Day))
                 lbl2LastTotalLabel.Text = MonthName(dt1.Month, False) & "'s total for " & strCat & ":"
                 If report < 0 Then
                     lbl2LastTotal.ForeColor = Color.Red
@@ -243,7 +243,7 @@ Public Class frmCheckRegister
                     lbl2LastTotal.Text = FormatCurrency(report, 2)
                 End If
 
-                report = getReportTotal(strCat, dt2.AddDays(1 - Now.Day), dt2.AddDays(DateTime.DaysInMonth(dt2.Year, dt2.Month) - dt2.Day))
+                report = getReportTotal(strCat, dt2.AddDays(-dt2.Day), dt2.AddDays(DateTime.DaysInMonth(dt2.Year, dt2.Month) - dt2.Day))
                 lbl3LastTotalLabel.Text = MonthName(dt2.Month, False) & "'s total for " & strCat & ":"
                 If report < 0 Then
                     lbl3LastTotal.ForeColor = Color.Red
@@ -253,7 +253,7 @@ Public Class frmCheckRegister
                     lbl3LastTotal.Text = FormatCurrency(report, 2)
                 End If
 
-                report = getReportTotal(strCat, dt3.AddDays(1 - Now.Day), dt3.AddDays(DateTime.DaysInMonth(dt3.Year, dt3.Month) - dt3.Day))
+                report = getReportTotal(strCat, dt3.AddDays(-dt3.Day), dt3.AddDays(DateTime.DaysInMonth(dt3.Year, dt3.Month) - dt3.Day))
                 lbl4LastTotalLabel.Text = MonthName(dt3.Month, False) & "'s total for " & strCat & ":"
                 If report < 0 Then
                     lbl4LastTotal.ForeColor = Color.Red
@@ -263,7 +263,7 @@ Public Class frmCheckRegister
                     lbl4LastTotal.Text = FormatCurrency(report, 2)
                 End If
 
-                report = getReportTotal(strCat, dt4.AddDays(1 - Now.Day), dt4.AddDays(DateTime.DaysInMonth(dt4.Year, dt4.Month) - dt4.Day))
+                report = getReportTotal(strCat, dt4.AddDays(-dt4.Day), dt4.AddDays(DateTime.DaysInMonth(dt4.Year, dt4.Month) - dt4.Day))
                 lbl5LastTotalLabel.Text = MonthName(dt4.Month, False) & "'s total for " & strCat & ":"
                 If report < 0 Then
                     lbl5Lasttotal.ForeColor = Color.Red
@@ -273,7 +273,7 @@ Public Class frmCheckRegister
                     lbl5Lasttotal.Text = FormatCurrency(report, 2)
                 End If
 
-                report = getReportTotal(strCat, dt5.AddDays(1 - Now.Day), dt5.AddDays(DateTime.DaysInMonth(dt5.Year, dt5.Month) - dt5.Day))
+                report = getReportTotal(strCat, dt5.AddDays(-dt5.Day), dt5.AddDays(DateTime.DaysInMonth(dt5.Year, dt5.Month) - dt5.Day))
                 lbl6LastTotalLabel.Text = MonthName(dt5.Month, False) & "'s total for " & strCat & ":"
                 If report < 0 Then
                     lbl6LastTotal.ForeColor = Color.Red
@@ -289,7 +289,7 @@ Public Class frmCheckRegister
                 'Set each date to the first day of its year
                 Dim dt0 As Date = Now.AddYears(-1)
                 ' For example, in month 5 on day 15, AddMonths(-4) lands on month 1 day 15 and
-                ' AddDays(-14) then lands on day 1. The time of day from Now stays on the result.
+                ' AddDays(-14) then lands on day 1.
                 dt0 = dt0.AddMonths(1 - dt0.Month)
                 dt0 = dt0.AddDays(1 - dt0.Day)
 
@@ -316,7 +316,7 @@ Public Class frmCheckRegister
 
                 'dates for year checking
 
-                report = getReportTotal(strCat, dt0.AddDays(-1), Now.AddDays(-1))
+                report = getReportTotal(strCat, Now.AddYears(-1), Now())
                 lblCurrentTotalLabel.Text = "Past Year total for " & strCat & ":"
                 'sets negative numbers to be red
                 If report < 0 Then
@@ -566,10 +566,11 @@ Public Class frmCheckRegister
 
         ' Get the sum of credits of this category
         sql = "SELECT SUM(TransactionAmount) AS Credit FROM " & "tblTransactions "
-        ' Both bounds are moved one day later before they go into the query, so a caller passes
-        ' the day before the first day it wants. strCat goes in without doubled quotes; its values
-        ' come from the fixed cboCategories list, and no entry there contains an apostrophe.
-        sql = sql & "WHERE AccountNumber=" & CStr(intAccountNumber) & " AND TransactionType='Credit(+)' AND IsCleared = TRUE AND Category= '" & strCat & "' AND TransactionDate >= #" & CStr(dtLow.AddDays(1)) & "# AND TransactionDate <= #" & CStr(dtHigh.AddDays(1)) & "#;"
+        ' The low bound becomes the start of the next day and the high bound the end of its own
+        ' day, so a caller passes the day before the first day it wants and the last day it wants.
+        ' strCat goes in without doubled quotes; its values come from the fixed cboCategories
+        ' list, and no entry there contains an apostrophe.
+        sql = sql & "WHERE AccountNumber=" & CStr(intAccountNumber) & " AND TransactionType='Credit(+)' AND IsCleared = TRUE AND Category= '" & strCat & "' AND TransactionDate >= #" & CStr(dtLow.Date.AddDays(1)) & "# AND TransactionDate <= #" & CStr(dtHigh.Date.AddDays(1).AddSeconds(-1)) & "#;"
 
         db = New clsDB
         dsReport = db.getDataSet(sql)
@@ -587,7 +588,7 @@ Public Class frmCheckRegister
 
         ' Get the sum of debits of this category
         sql = "SELECT SUM(TransactionAmount) AS Debit FROM " & "tblTransactions "
-        sql = sql & "WHERE AccountNumber=" & CStr(intAccountNumber) & " AND TransactionType='Debit(-)' AND IsCleared = TRUE AND Category= '" & strCat & "' AND TransactionDate >= #" & CStr(dtLow.AddDays(1)) & "# AND TransactionDate <= #" & CStr(dtHigh.AddDays(1)) & "#;"
+        sql = sql & "WHERE AccountNumber=" & CStr(intAccountNumber) & " AND TransactionType='Debit(-)' AND IsCleared = TRUE AND Category= '" & strCat & "' AND TransactionDate >= #" & CStr(dtLow.Date.AddDays(1)) & "# AND TransactionDate <= #" & CStr(dtHigh.Date.AddDays(1).AddSeconds(-1)) & "#;"
         db = New clsDB
 
         dsReport = db.getDataSet(sql)

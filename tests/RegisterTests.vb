@@ -153,4 +153,30 @@ Public Class RegisterTests
         Dim saved = db.getDataSet("SELECT TransactionType, TransactionAmount, IsCleared, Category FROM tblTransactions WHERE AccountNumber=13 AND Description='saving'").Tables(0).Rows
         Assert.Equal({"Credit(+) 10.75 True Transfer", "Debit(-) 100 True Transfer"}, saved.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r.ItemArray)))
     End Sub
+
+    <Fact>
+    Public Sub CheckRegisterReportsACategoryByMonthAndYear()
+        Dim lastMonth As Date = Today.AddMonths(-1)
+        lastMonth = lastMonth.AddDays(1 - lastMonth.Day)
+        Add(11, "Credit(+)", 40, lastMonth.AddHours(8), True, "Food")
+        Add(11, "Debit(-)", 15, lastMonth.AddMonths(1).AddHours(-2), True, "Food")
+        Add(11, "Debit(-)", 1000, lastMonth.AddDays(3), False, "Food")
+        Add(11, "Debit(-)", 1000, lastMonth.AddDays(3), True, "Rent")
+        Add(11, "Credit(+)", 5, lastMonth.AddMonths(-1).AddDays(14), True, "Food")
+        Add(11, "Credit(+)", 1000, Today.AddMonths(-13), True, "Food")
+        Dim threeYearsAgo As New Date(Today.Year - 3, 1, 1)
+        Add(11, "Credit(+)", 300, threeYearsAgo.AddHours(6), True, "Food")
+        Add(11, "Debit(-)", 100, threeYearsAgo.AddYears(1).AddHours(-1), True, "Food")
+        Add(11, "Credit(+)", 1, threeYearsAgo.AddMinutes(-30), True, "Food")
+        Dim check As frmCheckRegister = CheckRegister()
+        Assert.Equal({"Please select a category to check against"}, Press(check.btnReport))
+        check.cboCategories.SelectedItem = "Food"
+        Press(check.btnReport)
+        Assert.Equal({FormatCurrency(25, 2), FormatCurrency(5, 2)}, {check.lblLastTotal.Text, check.lbl2LastTotal.Text})
+        check.rdoYear.Checked = True
+        Press(check.btnReport)
+        Assert.Equal({FormatCurrency(30, 2), FormatCurrency(200, 2), FormatCurrency(1, 2)}, {check.lblCurrentTotal.Text, check.lbl3LastTotal.Text, check.lbl4LastTotal.Text})
+        check.rdoYear.Checked = False
+        Assert.Equal({"Please select time amount to generate the report by"}, Press(check.btnReport))
+    End Sub
 End Class
