@@ -179,4 +179,66 @@ Public Class RegisterTests
         check.rdoYear.Checked = False
         Assert.Equal({"Please select time amount to generate the report by"}, Press(check.btnReport))
     End Sub
+
+    <Fact>
+    Public Sub SavingsRegisterAddsEditsDeletesAndTransfers()
+        Press(main.btnSavingRegister)
+        Dim sav As frmSavingsRegister = Shown(Of frmSavingsRegister)()
+        Assert.Equal({"Rainy Day"}, sav.lstAccounts.Items.Cast(Of String)())
+        Assert.Equal({1000D}, Amounts(sav.dgSavingsRegister))
+        Assert.Equal(FormatCurrency(1000, 2), sav.lblTotalBalance.Text)
+
+        Press(sav.btnAdd)
+        Dim add As frmAddSavingsTransaction = Shown(Of frmAddSavingsTransaction)()
+        add.cboTransactionType.SelectedItem = "Debit(-)"
+        add.txtTransactionAmount.Text = "-3"
+        Assert.Equal({"Please enter a positive number for the amount"}, Press(add.btnAdd))
+        add.txtTransactionAmount.Text = "250.5"
+        add.cboCategory.SelectedItem = "Withdrawal"
+        add.pkrDate.Value = Today
+        Assert.Equal({"Transaction Added!"}, Press(add.btnAdd))
+        Assert.Equal({1000D, 250.5D}, Amounts(sav.dgSavingsRegister))
+        Assert.Equal(FormatCurrency(749.5, 2), sav.lblTotalBalance.Text)
+
+        sav.dgSavingsRegister.CurrentRowIndex = 1
+        Press(sav.btnEdit)
+        Dim edit As frmEditSavingsTransaction = Shown(Of frmEditSavingsTransaction)()
+        Assert.Equal({"Debit(-)", "Withdrawal"}, {edit.cboTransactionType.Text, edit.cboCategory.Text})
+        edit.txtTransactionAmount.Text = "1200"
+        Assert.Equal({"Are you sure you want to edit this Transaction?", "Transaction Edited!"}, Press(edit.btnEdit, "Yes"))
+        Assert.Equal("-" & FormatCurrency(200, 2), sav.lblTotalBalance.Text)
+        Assert.Equal(Color.Red, sav.lblTotalBalance.ForeColor)
+
+        sav.dgSavingsRegister.CurrentRowIndex = 1
+        Press(sav.btnDelete, "Yes")
+        Assert.Equal({1000D}, Amounts(sav.dgSavingsRegister))
+
+        sav.lstOtherAccounts.SelectedItem = "Bills"
+        sav.txtAmountToTransfer.Text = "none"
+        Assert.Equal({"Please enter a numeric monetary amount to transfer."}, Press(sav.btnTransfer))
+        sav.txtAmountToTransfer.Text = "99.99"
+        sav.cboType.SelectedItem = "To"
+        Press(sav.btnTransfer)
+        Assert.Equal(FormatCurrency(900.01, 2), sav.lblTotalBalance.Text)
+        Press(sav.btnReturn)
+        Press(main.btnCheckRegister)
+        Dim check As frmCheckRegister = Shown(Of frmCheckRegister)()
+        check.lstAccounts.SelectedItem = "Bills"
+        Assert.Equal(FormatCurrency(149.99, 2), check.lblTotalBalance.Text)
+    End Sub
+
+    <Fact>
+    Public Sub NetWorthAddsTheClearedBalancesOfAllAccounts()
+        Press(main.btnNetWorth)
+        Dim calc As frmNetWorthCalc = Shown(Of frmNetWorthCalc)()
+        Assert.Equal(FormatCurrency(1119.75, 2), calc.lblAccountBalances.Text)
+        calc.txtOtherAssets.Text = "5000"
+        Assert.Equal({"Please Enter a number for Liabilities"}, Press(calc.btnCalculate))
+        calc.txtLiabilities.Text = "20000"
+        Press(calc.btnCalculate)
+        Assert.Equal("-" & FormatCurrency(13880.25, 2), calc.lblNetWorth.Text)
+        Assert.Equal(Color.Red, calc.lblNetWorth.ForeColor)
+        Press(calc.btnReturn)
+        Assert.True(main.Visible)
+    End Sub
 End Class
