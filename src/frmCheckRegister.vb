@@ -680,6 +680,9 @@ Public Class frmCheckRegister
         ' Get the current account number so that it can be used in matching cleared checks
         If dsCheckRegister.Tables(0).Rows.Count > 0 Then
             intAccountNumber = dsCheckRegister.Tables(0).Rows(0).Item("AccountNumber")
+        Else
+            ' No account has this number, so an empty register shows a zero balance.
+            intAccountNumber = -1
         End If
 
         'Display the monthly transactions for the selected account

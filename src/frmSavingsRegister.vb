@@ -180,8 +180,10 @@ Partial Public Class frmSavingsRegister
         dgSavingsRegister.Refresh()
         intLastRow = dsSavingsRegister.Tables(0).Rows.Count
 
-        ' With no rows, the balance step is skipped and lblTotalBalance keeps its previous text.
+        ' With no rows, the balance is zero and the sums are skipped.
         If dsSavingsRegister.Tables(0).Rows.Count = 0 Then
+            lblTotalBalance.ForeColor = Color.White
+            lblTotalBalance.Text = FormatCurrency(0, 2)
             Exit Function
         End If
 

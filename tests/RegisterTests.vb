@@ -68,6 +68,10 @@ Public Class RegisterTests
         Assert.Equal({50D, 80D}, Amounts(check.dgCheckRegister))
         Assert.Equal("-" & FormatCurrency(30, 2), check.lblTotalBalance.Text)
         Assert.Equal(Color.Red, check.lblTotalBalance.ForeColor)
+        db.Execute("DELETE * FROM tblTransactions WHERE AccountNumber=12")
+        check.lstAccounts.SelectedItem = "Checking"
+        check.lstAccounts.SelectedItem = "Bills"
+        Assert.Equal(FormatCurrency(0, 2), check.lblTotalBalance.Text)
     End Sub
 
     <Fact>
@@ -220,6 +224,11 @@ Public Class RegisterTests
         sav.cboType.SelectedItem = "To"
         Press(sav.btnTransfer)
         Assert.Equal(FormatCurrency(900.01, 2), sav.lblTotalBalance.Text)
+        For Each row As Integer In {1, 0}
+            sav.dgSavingsRegister.CurrentRowIndex = row
+            Press(sav.btnDelete, "Yes")
+        Next
+        Assert.Equal(FormatCurrency(0, 2), sav.lblTotalBalance.Text)
         Press(sav.btnReturn)
         Press(main.btnCheckRegister)
         Dim check As frmCheckRegister = Shown(Of frmCheckRegister)()
