@@ -25,10 +25,12 @@ Public Class UserTests
     End Function
 
     ''' <summary>
-    ''' Creates a user through New User, with an account through Add Account, and returns to the login.
+    ''' Creates a user through New User (or the given button), with an account through Add Account,
+    ''' and returns to the screen that opened New User.
     ''' </summary>
-    Private Sub NewUser(ByVal name As String, ByVal account As Integer)
-        Press(login.btnNew)
+    Private Sub NewUser(ByVal name As String, ByVal account As Integer, Optional ByVal opener As Button = Nothing)
+        opener = If(opener, login.btnNew)
+        Press(opener)
         Dim add As frmAddUser = Shown(Of frmAddUser)()
         add.txtUserName.Text = name
         add.txtFname.Text = "First " & name
@@ -42,7 +44,7 @@ Public Class UserTests
         form.txtBalance.Text = "100"
         Assert.Equal({"New Account was Succesfully Created!"}, Press(form.btnCreate))
         Press(form.btnReturn)
-        Assert.True(login.Visible)
+        Assert.True(opener.FindForm().Visible)
     End Sub
 
     Private Function SignIn(ByVal name As String) As frmMain
@@ -163,6 +165,10 @@ Public Class UserTests
         For Each table As String In {"tblUsers", "tblAccounts", "tblTransactions"}
             Assert.Equal(1, db.getDataSet("SELECT * FROM " & table).Tables(0).Rows.Count)
         Next
+
+        NewUser("cy", 31, members.btnAdd)
+        NewUser("di", 41, members.btnAdd)
+        Assert.Equal({"bob", "cy", "di"}, members.lstMembers.Items.Cast(Of String)())
     End Sub
 
     <Fact>
@@ -199,8 +205,8 @@ Public Class UserTests
         Assert.Equal({"Account Holiday was Succesfully Edited!"}, Press(edit.btnEdit))
         Press(edit.btnReturn)
         Assert.Equal({"Checking ann", "Holiday"}, accounts.lstAccounts.Items.Cast(Of String)())
-        row = New clsDB().getDataSet("SELECT * FROM tblAccounts WHERE AccountNumber=13").Tables(0).Rows(0)
-        Assert.Equal(1.5D, row("WithdrawalFee"))
+        row = New clsDB().getDataSet("SELECT * FROM tblAccounts INNER JOIN tblTransactions ON tblAccounts.AccountNumber = tblTransactions.AccountNumber WHERE tblAccounts.AccountNumber=13").Tables(0).Rows(0)
+        Assert.Equal({1.5D, 250.75D}, {row("WithdrawalFee"), row("TransactionAmount")})
         Press(accounts.btnReturn)
         Assert.True(main.Visible)
     End Sub
