@@ -1,7 +1,8 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Answers the MsgBox and InputBox dialogs that the forms open, and gives each test a fresh database.
+''' Answers the MsgBox and InputBox dialogs that the forms open, finds and disposes forms, and gives
+''' each test a fresh database.
 ''' </summary>
 Public Module Dialogs
 
@@ -44,5 +45,21 @@ Public Module Dialogs
         IO.Directory.CreateDirectory(IO.Path.Combine(folder, "DB"))
         IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DB", "Capstone.sql"), IO.Path.Combine(folder, "DB", "Capstone.sql"))
         Environment.CurrentDirectory = folder
+    End Sub
+
+    ''' <summary>
+    ''' The one visible form of type T.
+    ''' </summary>
+    Public Function Shown(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().Single(Function(f) f.Visible)
+    End Function
+
+    ''' <summary>
+    ''' Disposes every open form, so that the next test starts with none.
+    ''' </summary>
+    Public Sub DisposeForms()
+        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            form.Dispose()
+        Next
     End Sub
 End Module

@@ -33,18 +33,12 @@ Public Class RegisterTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            form.Dispose()
-        Next
+        DisposeForms()
     End Sub
 
     Private Sub Add(ByVal account As Integer, ByVal type As String, ByVal amount As Decimal, ByVal day As Date, Optional ByVal cleared As Boolean = True, Optional ByVal category As String = "Deposit")
         db.Execute("INSERT INTO tblTransactions (AccountNumber, TransactionType, TransactionAmount, TransactionDate, IsCleared, Category) VALUES (" & account & ", '" & type & "', " & amount & ", #" & day & "#, " & cleared & ", '" & category & "')")
     End Sub
-
-    Private Shared Function Shown(Of T As Form)() As T
-        Return Application.OpenForms.OfType(Of T)().Single(Function(f) f.Visible)
-    End Function
 
     Private Shared Function Amounts(ByVal grid As DataGrid) As Decimal()
         Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("TransactionAmount"))).ToArray()

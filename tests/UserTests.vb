@@ -15,14 +15,8 @@ Public Class UserTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            form.Dispose()
-        Next
+        DisposeForms()
     End Sub
-
-    Private Shared Function Shown(Of T As Form)() As T
-        Return Application.OpenForms.OfType(Of T)().Single(Function(f) f.Visible)
-    End Function
 
     ''' <summary>
     ''' Creates a user through New User (or the given button), with an account through Add Account,
