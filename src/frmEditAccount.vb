@@ -1,7 +1,7 @@
 Public Class frmEditAccount
     ''' <summary>
     ''' Account number of the row being edited, set through OldAccount before the form loads; later
-    ''' edits to the number box do not change it.
+    ''' edits to the number box do not change it until they are saved.
     ''' </summary>
     Private oldacnt As Integer
     Dim sql As String
@@ -100,6 +100,7 @@ Public Class frmEditAccount
                         sql = sql & " WHERE AccountNumber=" & oldacnt
                         If dba.Execute(sql) = True Then
                             MsgBox("Account " & acname & " was Succesfully Edited!", MsgBoxStyle.Information + MsgBoxStyle.OKOnly, "Account Edited!")
+                            oldacnt = acnum
                         End If
                         If Not table Is Nothing Then
                             table.Dispose()
@@ -118,6 +119,7 @@ Public Class frmEditAccount
                     sql = sql & " WHERE AccountNumber=" & oldacnt
                     If dba.Execute(sql) = True Then
                         MsgBox("Account " & acname & " was Succesfully Edited!", MsgBoxStyle.Information + MsgBoxStyle.OKOnly, "Account Edited!")
+                        oldacnt = acnum
                     End If
                     If Not table Is Nothing Then
                         table.Dispose()

@@ -197,8 +197,10 @@ Public Class UserTests
         edit.txtAccountName.Text = "Holiday"
         edit.txtWithFee.Text = "1.5"
         Assert.Equal({"Account Holiday was Succesfully Edited!"}, Press(edit.btnEdit))
+        edit.txtAccountName.Text = "Holiday Fund"
+        Press(edit.btnEdit)
         Press(edit.btnReturn)
-        Assert.Equal({"Checking ann", "Holiday"}, accounts.lstAccounts.Items.Cast(Of String)())
+        Assert.Equal({"Checking ann", "Holiday Fund"}, accounts.lstAccounts.Items.Cast(Of String)())
         row = New clsDB().getDataSet("SELECT * FROM tblAccounts INNER JOIN tblTransactions ON tblAccounts.AccountNumber = tblTransactions.AccountNumber WHERE tblAccounts.AccountNumber=13").Tables(0).Rows(0)
         Assert.Equal({1.5D, 250.75D}, {row("WithdrawalFee"), row("TransactionAmount")})
         Press(accounts.btnReturn)
