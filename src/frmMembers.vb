@@ -11,15 +11,25 @@ Public Class frmMembers
     End Sub
 
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
-        Dim query As String
-        Dim db As New clsDB
-
         AddOwnedForm(au)
         AddOwnedForm(eu)
+    End Sub
+
+    ''' <summary>
+    ''' This form is reused, so the list is filled again each time it is shown, with the users
+    ''' created since.
+    ''' </summary>
+    Private Sub frmMembers_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+        If Not Visible Then
+            Exit Sub
+        End If
+        Dim query As String
+        Dim db As New clsDB
 
         query = "SELECT UserName FROM tblUsers"
         ds = db.getDataSet(query)
 
+        lstMembers.Items.Clear()
         Dim i As Integer
         For i = 0 To ds.Tables(0).Rows.Count - 1
             lstMembers.Items.Add(ds.Tables(0).Rows(i).Item("UserName"))

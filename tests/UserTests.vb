@@ -166,6 +166,17 @@ Public Class UserTests
     End Sub
 
     <Fact>
+    Public Sub UserManagementListsUsersCreatedAfterTheMainWindowLoaded()
+        NewUser("ann", 11)
+        Dim main As frmMain = SignIn("ann")
+        Press(main.btnLogOff)
+        NewUser("fay", 61)
+        SignIn("ann")
+        Press(main.btnUsers)
+        Assert.Equal({"ann", "fay"}, Shown(Of frmMembers)().lstMembers.Items.Cast(Of String)())
+    End Sub
+
+    <Fact>
     Public Sub AccountManagementAddsAndEditsAccounts()
         NewUser("ann", 11)
         NewUser("bob", 22)
