@@ -256,7 +256,7 @@ Partial Class frmCheckRegister
         Me.dgMonthlyTransactions.AllowSorting = False
         Me.dgMonthlyTransactions.BackgroundColor = System.Drawing.Color.Gray
         Me.dgMonthlyTransactions.DataMember = ""
-        Me.dgMonthlyTransactions.ForeColor = System.Drawing.Color.White
+        Me.dgMonthlyTransactions.ForeColor = System.Drawing.SystemColors.WindowText
         Me.dgMonthlyTransactions.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.dgMonthlyTransactions.Location = New System.Drawing.Point(8, 16)
         Me.dgMonthlyTransactions.Name = "dgMonthlyTransactions"
