@@ -479,8 +479,8 @@ Public Class frmCheckRegister
 
         Dim edit As frmEditTransaction
 
-        ' If none of the accounts are selected, there are no checks to edit
-        If dgCheckRegister.CurrentRowIndex = -1 Then
+        ' If none of the accounts are selected, or its register is empty, there are no checks to edit
+        If dgCheckRegister.CurrentRowIndex = -1 OrElse CType(dgCheckRegister.DataSource, DataTable).Rows.Count = 0 Then
             MsgBox("Please select an account with transactions to edit", MsgBoxStyle.Critical, "Error")
             Exit Sub
         End If
@@ -534,8 +534,8 @@ Public Class frmCheckRegister
 
         Dim edit As frmEditMonthlyTransaction
 
-        ' If none of the accounts are selected, there are no checks to edit
-        If dgMonthlyTransactions.CurrentRowIndex = -1 Then
+        ' If none of the accounts are selected, or its register is empty, there are no checks to edit
+        If dgMonthlyTransactions.CurrentRowIndex = -1 OrElse CType(dgMonthlyTransactions.DataSource, DataTable).Rows.Count = 0 Then
             MsgBox("Please Select an account with transactions to Edit", MsgBoxStyle.Critical, "Error")
             Exit Sub
         End If

@@ -133,6 +133,17 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
+    Public Sub CheckRegisterEditOnAnEmptyRegisterShowsItsMessage()
+        db.Execute("DELETE * FROM tblTransactions WHERE AccountNumber=11")
+        Dim check As frmCheckRegister = CheckRegister()
+        Assert.Equal({"Please select an account with transactions to edit"}, Press(check.btnEdit))
+        Assert.Equal({"Please Select an account with transactions to Edit"}, Press(check.btnEditMonthly))
+        Assert.True(check.Visible)
+        Assert.Empty(Application.OpenForms.OfType(Of frmEditTransaction)())
+        Assert.Empty(Application.OpenForms.OfType(Of frmEditMonthlyTransaction)())
+    End Sub
+
+    <Fact>
     Public Sub CheckRegisterTransfersBetweenAccounts()
         Dim check As frmCheckRegister = CheckRegister()
         Assert.Equal({"Please Select an account to transfer"}, Press(check.btnTransfer))
