@@ -137,8 +137,9 @@ Partial Public Class frmAddUser
                 'Set the UserID
                 frm.UserID = CInt(myDS.Tables(0).Rows(0).Item("UID"))
 
-                ' Show it and hide this form
+                ' Show it, empty this form for the next user and hide it
                 frm.Show()
+                btnClear_Click(sender, e)
                 Me.Hide()
             End If
         End If

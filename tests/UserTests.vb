@@ -19,13 +19,14 @@ Public Class UserTests
     End Sub
 
     ''' <summary>
-    ''' Creates a user through New User (or the given button), with an account through Add Account,
-    ''' and returns to the screen that opened New User.
+    ''' Creates a user through New User (or the given button), which opens empty, with an account
+    ''' through Add Account, and returns to the screen that opened New User.
     ''' </summary>
     Private Sub NewUser(ByVal name As String, ByVal account As Integer, Optional ByVal opener As Button = Nothing)
         opener = If(opener, login.btnNew)
         Press(opener)
         Dim add As frmAddUser = Shown(Of frmAddUser)()
+        Assert.Equal("", add.txtUserName.Text & add.txtFname.Text & add.txtLName.Text & add.txtPWD.Text & add.txtPWDConf.Text)
         add.txtUserName.Text = name
         add.txtFname.Text = "First " & name
         add.txtLName.Text = "Last"
