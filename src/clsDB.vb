@@ -51,7 +51,7 @@ Public Class clsDB
     End Function
 
 
-    Public Function Execute(ByVal sql As String) As Boolean
+    Public Function Execute(ByVal sql As String, ByVal ParamArray values() As Object) As Boolean
 
         Try
 
@@ -59,6 +59,10 @@ Public Class clsDB
             conn.Open()
 
             Dim objCmd As OleDbCommand = New OleDbCommand(sql, conn)
+            ' Each value fills the next "?" in sql.
+            For Each value As Object In values
+                objCmd.Parameters.AddWithValue("?", value)
+            Next
             objCmd.ExecuteNonQuery()
             objCmd.Dispose()
             conn.Close()
@@ -71,6 +75,7 @@ Public Class clsDB
                     vbCrLf & "Stack Trace: " & ex.StackTrace, _
                     MsgBoxStyle.Critical, _
                     "Database Error Execute")
+            close()
             Return False
 
         End Try
@@ -79,7 +84,8 @@ Public Class clsDB
 
     ''' <summary>
     ''' Call only after getDataSet, and only the first table is saved. The command builder derives
-    ''' INSERT, UPDATE and DELETE from the adapter's SELECT, which needs a primary key.
+    ''' INSERT, UPDATE and DELETE from the adapter's SELECT, which needs a primary key. Returns
+    ''' False after showing the error box.
     ''' </summary>
     Public Function UpdateDataSet(ByRef ds As DataSet)
 
@@ -87,12 +93,14 @@ Public Class clsDB
 
             Dim cb As OleDbCommandBuilder = New OleDbCommandBuilder(cmd)
             cmd.Update(ds.Tables(0))
+            Return True
 
         Catch ex As Exception
             MsgBox("Error Message: " & ex.Message & _
                    vbCrLf & "Stack Trace: " & ex.StackTrace, _
                    MsgBoxStyle.Critical, _
                    "Database Error UpdateDataSet")
+            Return False
         End Try
 
     End Function
@@ -123,6 +131,7 @@ Public Class clsDB
                    vbCrLf & "Source: " & ex.Source.ToString, _
                    MsgBoxStyle.Critical, _
                    "Database Error getDataReader")
+            close()
         End Try
 
     End Function

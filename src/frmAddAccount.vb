@@ -190,21 +190,22 @@ Public Class frmAddAccount
             SQL = SQL & "(AccountNumber, UID, AccountName, AccountType, Location, CreationDate, IntrestRate, WithdrawalFee, Hidden)"
             SQL = SQL & "VALUES"
             ' Quotes in the name and location are doubled so an apostrophe cannot end the SQL
-            ' string. The Hidden value is written as the text True or False.
-            SQL = SQL & "(" & AccountNumber & ", " & uid & ",'" & Replace(AccountName, "'", "''") & "','" & cmbAccountType.SelectedItem & "', '" & Replace(txtLocation.Text, "'", "''") & "', #" & Now.ToShortDateString & "#, " & Intrest & ", " & WithdrawalFee & ", " & chkHidden.Checked & ")"
+            ' string. The date, interest and fee go in as values, whatever the regional date and
+            ' number formats. The Hidden value is written as the text True or False.
+            SQL = SQL & "(" & AccountNumber & ", " & uid & ",'" & Replace(AccountName, "'", "''") & "','" & cmbAccountType.SelectedItem & "', '" & Replace(txtLocation.Text, "'", "''") & "', ?, ?, ?, " & chkHidden.Checked & ")"
 
             'Modules
-            If DBase.Execute(SQL) = True Then 'Insert into tblAccounts
+            If DBase.Execute(SQL, Now.Date, Intrest, WithdrawalFee) = True Then 'Insert into tblAccounts
                 'Declaration
                 SQL = "INSERT INTO tblTransactions"
                 SQL = SQL & "(AccountNumber, TransactionType, TransactionAmount, TransactionDate, Description, IsCleared)"
                 SQL = SQL & "VALUES"
                 ' The transaction keeps the full date and time from Now. The account's
-                ' CreationDate keeps only the short date.
-                SQL = SQL & "(" & AccountNumber & ", 'Credit(+)', " & Balance & ", #" & Now & "#, 'Start Balance', TRUE)"
+                ' CreationDate keeps only the date.
+                SQL = SQL & "(" & AccountNumber & ", 'Credit(+)', ?, ?, 'Start Balance', TRUE)"
 
                 'Modules
-                If DBase.Execute(SQL) = True Then 'If Insert into tblTransaction is Succesful;
+                If DBase.Execute(SQL, Balance, Now) = True Then 'If Insert into tblTransaction is Succesful;
                     MsgBox("New Account was Succesfully Created!", MsgBoxStyle.Information, "Account Created!")
 
                     ' The owner's list is updated only when the owner is frmAccounts. Other owners
@@ -244,9 +245,12 @@ Public Class frmAddAccount
         txtWithFee.Clear()
         txtBalance.Clear()
         chkHidden.Checked = False
-        ' Closing through the window also clears the fields and shows the owner again, like
-        ' Cancel.
-        Owner.Show() 'Show frmAccounts
+        ' Closing through the window also clears the fields and shows the same form as Cancel.
+        If Owner.Name Is "frmAddUser" Then
+            Owner.Owner.Show() 'Show frmUsers
+        Else
+            Owner.Show() 'Show frmAccounts
+        End If
         Me.Dispose() 'Dispose frmAddAccount
     End Sub
 

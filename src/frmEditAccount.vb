@@ -92,13 +92,13 @@ Public Class frmEditAccount
                             End If
                         End If
                         sql = "UPDATE tblAccounts "
-                        ' Quotes in the name and location are doubled; rate and fee go in unquoted
-                        ' as typed, and the Hidden flag is written as True or False.
-                        sql = sql & "SET AccountNumber=" & acnum & ", AccountName='" & Replace(acname, "'", "''") & "', AccountType='" & cmbAccountType.SelectedItem & "', Location='" & Replace(txtLocation.Text, "'", "''") & "', IntrestRate=" & rate & ", WithdrawalFee=" & wf & ", Hidden=" & chkHidden.Checked
+                        ' Quotes in the name and location are doubled; rate and fee go in as the
+                        ' numbers typed, and the Hidden flag is written as True or False.
+                        sql = sql & "SET AccountNumber=" & acnum & ", AccountName='" & Replace(acname, "'", "''") & "', AccountType='" & cmbAccountType.SelectedItem & "', Location='" & Replace(txtLocation.Text, "'", "''") & "', IntrestRate=?, WithdrawalFee=?, Hidden=" & chkHidden.Checked
                         ' The WHERE clause uses the number the form was loaded with, not the one
                         ' typed, so the account can be renumbered and the old row is still found.
                         sql = sql & " WHERE AccountNumber=" & oldacnt
-                        If dba.Execute(sql) = True Then
+                        If dba.Execute(sql, CDbl(rate), CDbl(wf)) = True Then
                             MsgBox("Account " & acname & " was Succesfully Edited!", MsgBoxStyle.Information + MsgBoxStyle.OKOnly, "Account Edited!")
                             oldacnt = acnum
                         End If
@@ -211,6 +211,7 @@ Public Class frmEditAccount
     ''' is shown again, so Owner must be set.
     ''' </summary>
     Protected Overrides Sub OnClosed(ByVal e As System.EventArgs)
+        MyBase.OnClosed(e)
         Owner.Show()
         Me.Dispose()
     End Sub

@@ -82,6 +82,15 @@ Public Class frmEditUser
                 sql = sql & " WHERE [UserName]='" & Replace(oldu, "'", "''") & "'"
                 If DB.Execute(sql) Then
                     MsgBox("User " & fn & " " & ln & " was Succesfully Edited!", MsgBoxStyle.Information, "User Edited!")
+                    ' Only a saved edit renames the user in the list and in the next edit
+                    Dim j As Integer
+                    Dim m As frmMembers = CType(Me.Owner, frmMembers)
+                    For j = 0 To m.lstMembers.Items.Count - 1
+                        If m.lstMembers.Items(j) = oldu Then
+                            m.lstMembers.Items(j) = user
+                        End If
+                    Next
+                    oldu = user
                 End If
                 If Not ds Is Nothing Then
                     ds.Dispose()
@@ -91,13 +100,6 @@ Public Class frmEditUser
                     DB.close()
                     DB = Nothing
                 End If
-                Dim j As Integer
-                Dim m As frmMembers = CType(Me.Owner, frmMembers)
-                For j = 0 To m.lstMembers.Items.Count - 1
-                    If m.lstMembers.Items(j) = oldu Then
-                        m.lstMembers.Items(j) = user
-                    End If
-                Next
 
             End If
 

@@ -131,12 +131,12 @@ Public Class frmMembers
                 query = "DELETE * FROM tblUsers WHERE UserName='" + safeName + "'"
                 If db.Execute(query) Then
                     MsgBox("User " + uName + " Successfully Deleted!", MsgBoxStyle.Information, "User Deleted!")
-                End If
 
 
-                lstMembers.Items.RemoveAt(lstMembers.SelectedIndex)
-                If lstMembers.Items.Count > 0 Then
-                    lstMembers.SelectedIndex = 0
+                    lstMembers.Items.RemoveAt(lstMembers.SelectedIndex)
+                    If lstMembers.Items.Count > 0 Then
+                        lstMembers.SelectedIndex = 0
+                    End If
                 End If
             Else
                 MsgBox("Incorrect Password!", MsgBoxStyle.Critical, "Delete User")

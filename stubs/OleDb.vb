@@ -55,8 +55,9 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         ''' <summary>
-        ''' A #date# literal, read in the current culture, becomes 'yyyy-MM-dd HH:mm:ss' text, and
-        ''' "DELETE * FROM" becomes "DELETE FROM". Text inside '...' string literals stays as it is.
+        ''' A #date# literal, read month-first as Jet reads it whatever the culture, becomes
+        ''' 'yyyy-MM-dd HH:mm:ss' text, and "DELETE * FROM" becomes "DELETE FROM". Text inside '...'
+        ''' string literals stays as it is.
         ''' </summary>
         Private Shared Function JetToSqlite(ByVal sql As String) As String
             Return Text.RegularExpressions.Regex.Replace(sql, "'(?:[^']|'')*'|#[^#']*#|DELETE \* FROM", AddressOf Translate, Text.RegularExpressions.RegexOptions.IgnoreCase)
@@ -66,7 +67,7 @@ Namespace Global.System.Data.OleDb
             If found.Value.StartsWith("'") Then
                 Return found.Value
             ElseIf found.Value.StartsWith("#") Then
-                Dim value As Date = Date.Parse(found.Value.Trim("#"c), Globalization.CultureInfo.CurrentCulture)
+                Dim value As Date = Date.Parse(found.Value.Trim("#"c), Globalization.CultureInfo.InvariantCulture)
                 Return "'" & value.ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "'"
             End If
             Return "DELETE FROM"

@@ -16,7 +16,7 @@ Public Class DataLayerTests
     <Fact>
     Public Sub ExecuteStoresWhatGetDataSetReadsBack()
         Dim db As New clsDB
-        Assert.True(db.Execute("INSERT INTO tblTransactions (AccountNumber, TransactionAmount, TransactionDate, Description) VALUES (7, 12.5, #" & New Date(2026, 3, 4, 15, 30, 0) & "#, 'rent')"))
+        Assert.True(db.Execute("INSERT INTO tblTransactions (AccountNumber, TransactionAmount, TransactionDate, Description) VALUES (7, 12.5, #03/04/2026 15:30:00#, 'rent')"))
         Dim row As DataRow = Rows("SELECT * FROM tblTransactions").Item(0)
         Assert.Equal(New Date(2026, 3, 4, 15, 30, 0), row("TransactionDate"))
         Assert.Equal(12.5D, row("TransactionAmount"))
@@ -59,9 +59,9 @@ Public Class DataLayerTests
     Public Sub DateRangeSelectsTheRowsBetween()
         Dim db As New clsDB
         For Each day As Integer In {1, 15, 28}
-            db.Execute("INSERT INTO tblTransactions (TransactionAmount, TransactionDate) VALUES (" & day & ", #" & New Date(2026, 2, day).ToShortDateString & " 10:00:00#)")
+            db.Execute("INSERT INTO tblTransactions (TransactionAmount, TransactionDate) VALUES (" & day & ", #2/" & day & "/2026 10:00:00#)")
         Next
-        Dim found = Rows("SELECT TransactionAmount FROM tblTransactions WHERE TransactionDate >= #" & CStr(New Date(2026, 2, 2)) & "# AND TransactionDate <= #" & CStr(New Date(2026, 2, 28)) & "#")
+        Dim found = Rows("SELECT TransactionAmount FROM tblTransactions WHERE TransactionDate >= #2/2/2026# AND TransactionDate <= #2/28/2026#")
         Assert.Equal(1, found.Count)
         Assert.Equal(15D, found(0)(0))
     End Sub

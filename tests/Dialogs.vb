@@ -48,6 +48,20 @@ Public Module Dialogs
     End Sub
 
     ''' <summary>
+    ''' Runs the steps in the given culture, as on a machine with those regional settings, then
+    ''' goes back to the culture before.
+    ''' </summary>
+    Public Sub InCulture(ByVal name As String, ByVal steps As Action)
+        Dim before As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(name)
+        Try
+            steps()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = before
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' The one visible form of type T.
     ''' </summary>
     Public Function Shown(Of T As Form)() As T

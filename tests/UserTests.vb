@@ -220,6 +220,37 @@ Public Class UserTests
     End Sub
 
     <Fact>
+    Public Sub AccountManagementTakesCommaDecimalsAndDayFirstDates()
+        NewUser("ann", 11)
+        InCulture("de-DE", Sub()
+                               Press(SignIn("ann").btnAccounts)
+                               Dim accounts As frmAccounts = Shown(Of frmAccounts)()
+                               Press(accounts.btnAdd)
+                               Dim add As frmAddAccount = Shown(Of frmAddAccount)()
+                               add.txtAccountNumber.Text = "12"
+                               add.txtAccountName.Text = "Rainy Day"
+                               add.cmbAccountType.SelectedItem = "Savings"
+                               add.txtInterest.Text = "2,5"
+                               add.txtWithFee.Text = "1,25"
+                               add.txtBalance.Text = "250,75"
+                               Assert.Equal({"New Account was Succesfully Created!"}, Press(add.btnCreate))
+                               Press(add.btnReturn)
+                               Dim sql As String = "SELECT CreationDate, IntrestRate, WithdrawalFee, TransactionAmount, TransactionDate FROM tblAccounts INNER JOIN tblTransactions ON tblAccounts.AccountNumber = tblTransactions.AccountNumber WHERE tblAccounts.AccountNumber=12"
+                               Dim row As DataRow = New clsDB().getDataSet(sql).Tables(0).Rows(0)
+                               Assert.Equal({Today, 2.5, 1.25D, 250.75D, Today}, {row(0), row(1), row(2), row(3), CDate(row(4)).Date})
+
+                               accounts.lstAccounts.SelectedItem = "Rainy Day"
+                               Press(accounts.btnEdit)
+                               Dim edit As frmEditAccount = Shown(Of frmEditAccount)()
+                               edit.txtInterest.Text = "3,75"
+                               edit.txtWithFee.Text = "1.000"
+                               Assert.Equal({"Account Rainy Day was Succesfully Edited!"}, Press(edit.btnEdit))
+                               row = New clsDB().getDataSet(sql).Tables(0).Rows(0)
+                               Assert.Equal({3.75, 1000D}, {row(1), row(2)})
+                           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AddAccountChecksItsFields()
         NewUser("ann", 11)
         Press(SignIn("ann").btnAccounts)
