@@ -50,6 +50,12 @@ Public Class frmAddMonthlyTransaction
             Return
         End If
 
+        ' The type tells a credit from a debit, so one must be chosen
+        If cboTransactionType.SelectedIndex = -1 Then
+            MsgBox("Please select a transaction type", MsgBoxStyle.Critical, "Error")
+            Return
+        End If
+
         'if we get past the error checking, assign the variables collected from text controls to variables 
         strTransType = cboTransactionType.Text
         strTransName = txtTransactionName.Text
@@ -58,10 +64,10 @@ Public Class frmAddMonthlyTransaction
         strTrans = "INSERT INTO tblMonthlyTransactions (AccountNumber, TransactionName, TransactionAmount, TransactionType)"
         strTrans = strTrans & " VALUES"
         ' Single quotes are doubled so they stay inside the SQL string literals, for example
-        ' O'Neil becomes O''Neil.
-        strTrans = strTrans & "(" & intAct & ", '" & Replace(strTransName, "'", "''") & "', " & decAmount & ", '" & Replace(strTransType, "'", "''") & "')"
+        ' O'Neil becomes O''Neil. The amount goes in as a value, whatever the decimal separator.
+        strTrans = strTrans & "(" & intAct & ", '" & Replace(strTransName, "'", "''") & "', ?, '" & Replace(strTransType, "'", "''") & "')"
         ' When Execute fails, the form stays open for another try.
-        If DB.Execute(strTrans) Then
+        If DB.Execute(strTrans, decAmount) Then
             MsgBox("Transaction Added!", MsgBoxStyle.Information, "Check Register")
             Owner.Show()
             Dispose()

@@ -30,6 +30,11 @@ Public Class frmAddSavingsTransaction
             MsgBox("Please enter a number for the amount.", MsgBoxStyle.Critical, "Error")
             Exit Sub
         End If
+        ' The type tells a credit from a debit, so one must be chosen
+        If cboTransactionType.SelectedIndex = -1 Then
+            MsgBox("Please select a transaction type", MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End If
         strTran = cboTransactionType.Text
         strCategory = cboCategory.SelectedItem
         strDate = pkrDate.Value.ToShortDateString
@@ -38,8 +43,9 @@ Public Class frmAddSavingsTransaction
         strTry = strDate & " " & strTime
         strSQL = "INSERT INTO tblTransactions (AccountNumber, TransactionType, TransactionAmount, TransactionDate, Description, Category)"
         strSQL &= " VALUES"
-        strSQL &= "(" & intAct & ", '" & strTran & "', " & sinAmt & ", #" & strTry & "#, '" & strDesc & "', '" & strCategory & "')"
-        blnTest = objDB.Execute(strSQL)
+        ' The amount and date go in as values, whatever the regional number and date formats.
+        strSQL &= "(" & intAct & ", '" & strTran & "', ?, ?, '" & strDesc & "', '" & strCategory & "')"
+        blnTest = objDB.Execute(strSQL, sinAmt, CDate(strTry))
 
         If blnTest = True Then
             'if so, message telling them good job

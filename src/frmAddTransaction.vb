@@ -52,6 +52,12 @@ Public Class frmAddTransaction
             End If
         End If
 
+        ' The type tells a credit from a debit, so one must be chosen
+        If cboTransactionType.SelectedIndex = -1 Then
+            MsgBox("Please select a transaction type", MsgBoxStyle.Critical, "Error")
+            Return
+        End If
+
         transactionType = cboTransactionType.Text
         category = CType(cboCategory.SelectedItem, String)
 
@@ -66,12 +72,13 @@ Public Class frmAddTransaction
         transactionDate = date1 + " " + time1
         isCleared = chkCleared.Checked
 
-        ' Build a query
+        ' Build a query; the type, amount and date go in as values, so neither quotes nor the
+        ' regional number and date formats can change the statement
         strQuery = "INSERT INTO tblTransactions (AccountNumber, TransactionType, CheckNumber, TransactionAmount, TransactionDate, Description, IsCleared, Category)"
         strQuery += " VALUES"
-        strQuery += "(" & intAct & ", '" & transactionType & "', '" & checkNumber & "', " & amount & ", #" & transactionDate & "#, '" & description & "', " & isCleared.ToString() & " , '" & category & "')"
+        strQuery += "(" & intAct & ", ?, '" & checkNumber & "', ?, ?, '" & description & "', " & isCleared.ToString() & " , '" & category & "')"
 
-        If conn.Execute(strQuery) Then
+        If conn.Execute(strQuery, transactionType, amount, CDate(transactionDate)) Then
             MsgBox("Transaction Added!", MsgBoxStyle.Information, "Check Register")
             Owner.Show()
             Dispose()

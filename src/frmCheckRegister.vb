@@ -27,8 +27,8 @@ Public Class frmCheckRegister
     Dim intLastRow As Integer
     Dim intTransactionNumber As Integer
     ''' <summary>
-    ''' Account number of the register shown, taken from its first row. getReportTotal and the
-    ''' balance queries filter on it.
+    ''' Account number of the register shown, taken from its first row, or from the account when
+    ''' the register is empty. getReportTotal, the balance queries, Add and Transfer use it.
     ''' </summary>
     Dim intAccountNumber As Integer
 
@@ -50,7 +50,7 @@ Public Class frmCheckRegister
         Dim intAmount As Decimal
 
         ' Error checking
-        If lstOtherAccounts.SelectedIndex = -1 Then
+        If lstOtherAccounts.SelectedIndex = -1 OrElse lstAccounts.SelectedIndex = -1 Then
             MsgBox("Please Select an account to transfer", MsgBoxStyle.Critical, "Check Register")
 
         ElseIf lstOtherAccounts.SelectedItem = lstAccounts.SelectedItem Then
@@ -69,10 +69,9 @@ Public Class frmCheckRegister
             'GetAccount number of selected item
             intLastRow = dsCheckRegister.Tables(0).Rows.Count 'The number corresponding to the amount of rows in the table is 1 more than the last row number
 
-            intTransactionNumber = dsCheckRegister.Tables(0).Rows(intLastRow - 1).Item("TransactionNumber")
-            ' DataGrid.Item takes (row, column). This reads column 1 of the first row as the
-            ' account number, so the register must hold at least one row.
-            intAccountNum1 = CInt(dgCheckRegister.Item(0, 1))
+            If intLastRow > 0 Then intTransactionNumber = dsCheckRegister.Tables(0).Rows(intLastRow - 1).Item("TransactionNumber")
+            ' The account shown, also when its register is still empty.
+            intAccountNum1 = intAccountNumber
             ' With "From", this account gets the Credit(+) row and the other account gets the
             ' Debit(-) row. With "To", or any other text, it is the reverse. Both rows are marked
             ' cleared and filed under 'Transfer', so they count in the balance and in the Transfer
@@ -86,12 +85,12 @@ Public Class frmCheckRegister
                 sql = sql & "VALUES"
 
                 ' Replace doubles apostrophes so the reason stays inside the SQL string literal:
-                ' rent's becomes rent''s. The # marks delimit a Jet date literal built from
-                ' CStr(Now()).
-                sql = sql & "(" & CStr(intAccountNum1) & ",'Credit(+)'," & CStr(intAmount) & ",#" & CStr(Now()) & "#, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+                ' rent's becomes rent''s. The amount and Now() go in as values, whatever the
+                ' regional number and date formats.
+                sql = sql & "(" & CStr(intAccountNum1) & ",'Credit(+)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
 
                 db = New clsDB
-                db.Execute(sql)
+                db.Execute(sql, intAmount, Now())
 
                 ' display check register
                 DisplayCheckRegister()
@@ -113,8 +112,8 @@ Public Class frmCheckRegister
                 sql = sql & "VALUES"
                 ' No refresh follows this insert. The row belongs to the other account, and the
                 ' earlier check keeps that account different from the one shown.
-                sql = sql & "(" & CStr(intAccountNum2) & " ,'Debit(-)'," & CStr(intAmount) & ",#" & CStr(Now()) & "#, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
-                db.Execute(sql)
+                sql = sql & "(" & CStr(intAccountNum2) & " ,'Debit(-)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+                db.Execute(sql, intAmount, Now())
 
             Else
                 ' Credit this account and debit the other account
@@ -124,11 +123,11 @@ Public Class frmCheckRegister
                 sql = sql & "( AccountNumber, TransactionType, TransactionAmount, TransactionDate,  Description, IsCleared, Category)"
                 sql = sql & "VALUES"
 
-                sql = sql & "(" & CStr(intAccountNum1) & ",'Debit(-)'," & CStr(intAmount) & ",#" & CStr(Now()) & "#, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+                sql = sql & "(" & CStr(intAccountNum1) & ",'Debit(-)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
 
 
                 db = New clsDB
-                db.Execute(sql)
+                db.Execute(sql, intAmount, Now())
 
                 ' display check register
                 DisplayCheckRegister()
@@ -147,8 +146,8 @@ Public Class frmCheckRegister
                 sql = "INSERT INTO " & "tblTransactions"
                 sql = sql & "(AccountNumber, TransactionType, TransactionAmount, TransactionDate, Description, IsCleared, Category)"
                 sql = sql & "VALUES"
-                sql = sql & "(" & CStr(intAccountNum2) & " ,'Credit(+)'," & CStr(intAmount) & ",#" & CStr(Now()) & "#, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
-                db.Execute(sql)
+                sql = sql & "(" & CStr(intAccountNum2) & " ,'Credit(+)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+                db.Execute(sql, intAmount, Now())
             End If
         End If
 
@@ -400,6 +399,12 @@ Public Class frmCheckRegister
         Dim intTransactionNum As Integer
         Dim intResponse As MsgBoxResult
 
+        ' With an empty register there is no transaction to delete
+        If dgCheckRegister.CurrentRowIndex = -1 OrElse CType(dgCheckRegister.DataSource, DataTable).Rows.Count = 0 Then
+            MsgBox("Please select a transaction to delete", MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End If
+
         ' Get transaction number from selected row
         db = New clsDB
         intRow = dgCheckRegister.CurrentRowIndex
@@ -423,6 +428,12 @@ Public Class frmCheckRegister
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
 
+        ' With no account selected there is no account to add to
+        If lstAccounts.SelectedIndex = -1 Then
+            MsgBox("Please select an account to add a transaction to", MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End If
+
         Dim add As New frmAddTransaction
 
         ' AddOwnedForm makes this form the Owner of the new form. Hide rather than Close keeps
@@ -430,7 +441,7 @@ Public Class frmCheckRegister
         AddOwnedForm(add)
 
         ' Load the selected account number into the add check window
-        add.AccountNumber = dgCheckRegister.Item(0, 1)
+        add.AccountNumber = intAccountNumber
         add.Show()
 
         Hide()
@@ -440,6 +451,12 @@ Public Class frmCheckRegister
         Dim intRow As Integer
         Dim intTID As Integer
         Dim intResponse As MsgBoxResult
+
+        ' With no monthly transactions there is none to delete
+        If dgMonthlyTransactions.CurrentRowIndex = -1 OrElse CType(dgMonthlyTransactions.DataSource, DataTable).Rows.Count = 0 Then
+            MsgBox("Please select a transaction to delete", MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End If
 
         ' Get transaction number of selected row
         db = New clsDB
@@ -464,12 +481,18 @@ Public Class frmCheckRegister
 
     Private Sub btnAddMonthly_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddMonthly.Click
 
+        ' With no account selected there is no account to add to
+        If lstAccounts.SelectedIndex = -1 Then
+            MsgBox("Please select an account to add a transaction to", MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End If
+
         Dim add As New frmAddMonthlyTransaction
 
         AddOwnedForm(add)
 
         ' Load the selected account number into the add check window
-        add.AccountNumber = dgCheckRegister.Item(0, 1)
+        add.AccountNumber = intAccountNumber
         add.Show()
 
         Hide()
@@ -568,12 +591,12 @@ Public Class frmCheckRegister
         sql = "SELECT SUM(TransactionAmount) AS Credit FROM " & "tblTransactions "
         ' The low bound becomes the start of the next day and the high bound the end of its own
         ' day, so a caller passes the day before the first day it wants and the last day it wants.
-        ' strCat goes in without doubled quotes; its values come from the fixed cboCategories
+        ' Both go in as values, whatever the regional date format. strCat goes in without doubled quotes; its values come from the fixed cboCategories
         ' list, and no entry there contains an apostrophe.
-        sql = sql & "WHERE AccountNumber=" & CStr(intAccountNumber) & " AND TransactionType='Credit(+)' AND IsCleared = TRUE AND Category= '" & strCat & "' AND TransactionDate >= #" & CStr(dtLow.Date.AddDays(1)) & "# AND TransactionDate <= #" & CStr(dtHigh.Date.AddDays(1).AddSeconds(-1)) & "#;"
+        sql = sql & "WHERE AccountNumber=" & CStr(intAccountNumber) & " AND TransactionType='Credit(+)' AND IsCleared = TRUE AND Category= '" & strCat & "' AND TransactionDate >= ? AND TransactionDate <= ?;"
 
         db = New clsDB
-        dsReport = db.getDataSet(sql)
+        dsReport = db.getDataSet(sql, dtLow.Date.AddDays(1), dtHigh.Date.AddDays(1).AddSeconds(-1))
         If dsReport.Tables(0).Rows(0).Item(0) IsNot DBNull.Value Then
 
             currencyOne = CDec(dsReport.Tables(0).Rows(0).Item(0))
@@ -588,10 +611,10 @@ Public Class frmCheckRegister
 
         ' Get the sum of debits of this category
         sql = "SELECT SUM(TransactionAmount) AS Debit FROM " & "tblTransactions "
-        sql = sql & "WHERE AccountNumber=" & CStr(intAccountNumber) & " AND TransactionType='Debit(-)' AND IsCleared = TRUE AND Category= '" & strCat & "' AND TransactionDate >= #" & CStr(dtLow.Date.AddDays(1)) & "# AND TransactionDate <= #" & CStr(dtHigh.Date.AddDays(1).AddSeconds(-1)) & "#;"
+        sql = sql & "WHERE AccountNumber=" & CStr(intAccountNumber) & " AND TransactionType='Debit(-)' AND IsCleared = TRUE AND Category= '" & strCat & "' AND TransactionDate >= ? AND TransactionDate <= ?;"
         db = New clsDB
 
-        dsReport = db.getDataSet(sql)
+        dsReport = db.getDataSet(sql, dtLow.Date.AddDays(1), dtHigh.Date.AddDays(1).AddSeconds(-1))
         If dsReport.Tables(0).Rows(0).Item("Debit") IsNot DBNull.Value Then
             currencyTwo = CDec(dsReport.Tables(0).Rows(0).Item("Debit"))
         Else
@@ -681,8 +704,12 @@ Public Class frmCheckRegister
         If dsCheckRegister.Tables(0).Rows.Count > 0 Then
             intAccountNumber = dsCheckRegister.Tables(0).Rows(0).Item("AccountNumber")
         Else
-            ' No account has this number, so an empty register shows a zero balance.
+            ' An empty register takes the number of the account itself, so that a first
+            ' transaction or transfer can be booked to it. With no account selected it is -1, which
+            ' no account has. Either way the balance is zero.
             intAccountNumber = -1
+            Dim dsAccount As DataSet = db.getDataSet("SELECT AccountNumber FROM tblAccounts WHERE AccountName=? AND UID=?", CStr(lstAccounts.SelectedItem), uid)
+            If dsAccount.Tables(0).Rows.Count > 0 Then intAccountNumber = dsAccount.Tables(0).Rows(0).Item("AccountNumber")
         End If
 
         'Display the monthly transactions for the selected account

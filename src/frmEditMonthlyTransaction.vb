@@ -66,12 +66,13 @@ Public Class frmEditMonthlyTransaction
             'update the monthly transaction in the database
             sql = "UPDATE tblMonthlyTransactions"
             sql &= " SET TransactionType='" & cboTransactionType.SelectedItem & "',"
-            sql &= " TransactionAmount=" & transactionamount & ","
+            ' The amount goes in as a value, whatever the decimal separator.
+            sql &= " TransactionAmount=?,"
             ' Doubled quotes keep apostrophes inside the SQL literal.
             sql &= " TransactionName='" & txtTransactionName.Text.Replace("'", "''") & "'"
             sql &= " WHERE tid=" & tid
 
-            If db.Execute(sql) Then
+            If db.Execute(sql, transactionamount) Then
                 MsgBox("Monthly Transaction Edited!", MsgBoxStyle.Information, "Check Register")
                 ' The opener must set Owner; a failed update leaves this form open.
                 Me.Owner.Show()

@@ -39,6 +39,7 @@ Public Class frmEditSavingsTransaction
         TransactionDate = rsTransaction.Tables(0).Rows(0)("TransactionDate")
         pkrDate.Text = TransactionDate.ToLongDateString
         pkrTime.Text = TransactionDate.ToLongTimeString
+        db.close()
 
     End Sub
 
@@ -66,17 +67,16 @@ Public Class frmEditSavingsTransaction
 
             strCommand = "UPDATE tblTransactions"
             strCommand += " SET TransactionType='" & cboTransactionType.SelectedItem & "',"
-            strCommand += " TransactionAmount=" & intTransactionAmount & ","
-            ' The date comes from pkrDate and the time from pkrTime; the # marks delimit the
-            ' combined date literal.
-            strCommand += " TransactionDate=#" & pkrDate.Value.ToShortDateString & _
-            " " & pkrTime.Value.ToLongTimeString & "#,"
+            strCommand += " TransactionAmount=?,"
+            ' The date comes from pkrDate and the time from pkrTime; it and the amount go in as
+            ' values, whatever the regional date and number formats.
+            strCommand += " TransactionDate=?,"
             ' Doubling apostrophes keeps them inside the quoted value.
             strCommand += " Description='" & Replace(Me.txtDescription.Text, "'", "''") & "',"
             strCommand += " Category='" & cboCategory.SelectedItem & "'"
             strCommand += " WHERE TransactionNumber=" & intTransactionNumber
 
-            If db.Execute(strCommand) Then
+            If db.Execute(strCommand, intTransactionAmount, CDate(pkrDate.Value.ToShortDateString & " " & pkrTime.Value.ToLongTimeString)) Then
                 MsgBox("Transaction Edited!", MsgBoxStyle.Information, "Check Register")
                 ' Owner must be set by the caller. On a failed update the form stays open.
                 Me.Owner.Show()

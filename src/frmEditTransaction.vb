@@ -58,6 +58,7 @@ Public Class frmEditTransaction
         pkrDate.Text = dateTransactionDate.ToLongDateString
         pkrTime.Text = dateTransactionDate.ToLongTimeString
         chkCleared.Checked = ds.Tables(0).Rows(0)("IsCleared")
+        db.close()
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEdit.Click
@@ -99,11 +100,11 @@ Public Class frmEditTransaction
 
             strSQL = "UPDATE tblTransactions"
             strSQL = strSQL & " SET TransactionType='" & cboTransactionType.SelectedItem & "',"
-            strSQL = strSQL & " TransactionAmount=" & decAmount & ","
+            strSQL = strSQL & " TransactionAmount=?,"
             strSQL = strSQL & " CheckNumber='" & intCheckNumber & "',"
-            ' The date comes from pkrDate and the time from pkrTime, joined into one value between
-            ' # delimiters.
-            strSQL = strSQL & " TransactionDate=#" & pkrDate.Value.ToShortDateString & " " & pkrTime.Value.ToLongTimeString & "#,"
+            ' The date comes from pkrDate and the time from pkrTime, joined into one value. It and
+            ' the amount go in as values, whatever the regional date and number formats.
+            strSQL = strSQL & " TransactionDate=?,"
             strSQL = strSQL & " Description='" & txtDescription.Text.Replace("'", "''") & "',"
             strSQL = strSQL & " IsCleared=" & chkCleared.Checked.ToString & ","
             strSQL = strSQL & " Category='" & cboCategory.SelectedItem & "'"
@@ -111,7 +112,7 @@ Public Class frmEditTransaction
 
             ' The form closes only when Execute returns True. Otherwise it stays open with the
             ' entries intact.
-            If db.Execute(strSQL) Then
+            If db.Execute(strSQL, decAmount, CDate(pkrDate.Value.ToShortDateString & " " & pkrTime.Value.ToLongTimeString)) Then
                 MsgBox("Transaction Edited!", MsgBoxStyle.Information, "Check Register")
                 ' The caller must set Owner. It is shown again before this form is disposed.
                 Owner.Show()

@@ -31,11 +31,11 @@ Partial Public Class frmSavingsRegister
     ''' <summary>
     ''' Records both sides of a transfer. "From" credits the selected account and debits the other
     ''' one. "To" debits the selected account and credits the other. Both rows carry the same
-    ''' amount, reason and time, are marked cleared, and use the category 'Transfer'.
+    ''' amount and reason and the current time, are marked cleared, and use the category 'Transfer'.
     ''' </summary>
     Private Sub btnTransfer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTransfer.Click
 
-        If lstOtherAccounts.SelectedIndex = -1 Then
+        If lstOtherAccounts.SelectedIndex = -1 OrElse lstAccounts.SelectedIndex = -1 Then
             MsgBox("Please Select an account to transfer", MsgBoxStyle.Critical, "Savings Register")
             Exit Sub
         End If
@@ -61,22 +61,21 @@ Partial Public Class frmSavingsRegister
         AmountTransferred = CDec(txtAmountToTransfer.Text)
 
         intLastRow = dsSavingsRegister.Tables(0).Rows.Count
-        intTransactionNumber = dsSavingsRegister.Tables(0).Rows(intLastRow - 1)("TransactionNumber")
+        If intLastRow > 0 Then intTransactionNumber = dsSavingsRegister.Tables(0).Rows(intLastRow - 1)("TransactionNumber")
 
         Dim AccountNumber1 As Integer
-        ' The DataGrid indexer is (row, column). This reads column 1 of the first row as the
-        ' account number, so the register needs at least one transaction.
-        AccountNumber1 = CInt(dgSavingsRegister(0, 1))
+        ' The account shown, also when its register is still empty.
+        AccountNumber1 = intAccountNumber
 
         If cboType.SelectedItem = "From" Then ' If transfer is coming IN into current stock
             sql = "INSERT INTO tblTransactions"
             sql &= "( AccountNumber, TransactionType, TransactionAmount, TransactionDate,  Description, IsCleared, Category)"
             sql &= "VALUES"
-            ' Doubling single quotes keeps the reason inside the SQL string literal. The # signs
-            ' delimit an Access date literal.
-            sql &= "(" & AccountNumber1 & ",'Credit(+)'," & AmountTransferred & ",#" & Now & "#, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+            ' Doubling single quotes keeps the reason inside the SQL string literal. The amount and
+            ' Now go in as values, whatever the regional number and date formats.
+            sql &= "(" & AccountNumber1 & ",'Credit(+)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
             db = New clsDB
-            db.Execute(sql)
+            db.Execute(sql, AmountTransferred, Now)
 
             ' displaySavingsRegister closes the shared db and sets it to Nothing, so a new clsDB
             ' must be created before the second insert.
@@ -95,16 +94,16 @@ Partial Public Class frmSavingsRegister
             sql = "INSERT INTO tblTransactions"
             sql &= "(AccountNumber, TransactionType, TransactionAmount, TransactionDate, Description, IsCleared, Category)"
             sql &= "VALUES"
-            sql &= "(" & InvestAccountNumber & " ,'Debit(-)'," & AmountTransferred & ",#" & Now & "#, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
-            db.Execute(sql)
+            sql &= "(" & InvestAccountNumber & " ,'Debit(-)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+            db.Execute(sql, AmountTransferred, Now)
 
         Else
             sql = "INSERT INTO tblTransactions"
             sql &= "( AccountNumber, TransactionType, TransactionAmount, TransactionDate,  Description, IsCleared, Category)"
             sql &= "VALUES"
-            sql &= "(" & AccountNumber1 & ",'Debit(-)'," & AmountTransferred & ",#" & Now & "#, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+            sql &= "(" & AccountNumber1 & ",'Debit(-)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
             db = New clsDB
-            db.Execute(sql)
+            db.Execute(sql, AmountTransferred, Now)
 
             displaySavingsRegister()
 
@@ -119,8 +118,8 @@ Partial Public Class frmSavingsRegister
             sql = "INSERT INTO tblTransactions"
             sql &= "(AccountNumber, TransactionType, TransactionAmount, TransactionDate, Description, IsCleared, Category)"
             sql &= "VALUES"
-            sql &= "(" & InvestAccountNumber & " ,'Credit(+)'," & AmountTransferred & ",#" & Now & "#, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
-            db.Execute(sql)
+            sql &= "(" & InvestAccountNumber & " ,'Credit(+)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+            db.Execute(sql, AmountTransferred, Now)
         End If
 
     End Sub
@@ -180,10 +179,16 @@ Partial Public Class frmSavingsRegister
         dgSavingsRegister.Refresh()
         intLastRow = dsSavingsRegister.Tables(0).Rows.Count
 
-        ' With no rows, the balance is zero and the sums are skipped.
+        ' With no rows, the balance is zero and the sums are skipped. The account number comes from
+        ' the account itself, so that a first transaction or transfer can be booked to it; with no
+        ' account selected it is -1, which no account has.
         If dsSavingsRegister.Tables(0).Rows.Count = 0 Then
             lblTotalBalance.ForeColor = Color.White
             lblTotalBalance.Text = FormatCurrency(0, 2)
+            intAccountNumber = -1
+            Dim dsAccount As DataSet = db.getDataSet("SELECT AccountNumber FROM tblAccounts WHERE AccountName=? AND UID=?", CStr(lstAccounts.SelectedItem), uid)
+            If dsAccount.Tables(0).Rows.Count > 0 Then intAccountNumber = dsAccount.Tables(0).Rows(0)("AccountNumber")
+            db.close()
             Exit Function
         End If
 
@@ -243,6 +248,11 @@ Partial Public Class frmSavingsRegister
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        ' With an empty register there is no transaction to delete
+        If dgSavingsRegister.CurrentRowIndex = -1 OrElse dsSavingsRegister.Tables(0).Rows.Count = 0 Then
+            MsgBox("Please select a transaction to delete", MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End If
         db = New clsDB()
         Dim intRow As Integer
         Dim TransactionNumber As Integer
@@ -261,14 +271,24 @@ Partial Public Class frmSavingsRegister
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        ' With no account selected there is no account to add to
+        If lstAccounts.SelectedIndex = -1 Then
+            MsgBox("Please select an account to add a transaction to", MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End If
         Dim frmAddSavingsTransaction As New frmAddSavingsTransaction
         Me.AddOwnedForm(frmAddSavingsTransaction)
-        frmAddSavingsTransaction.AccountNumber = dgSavingsRegister(0, 1)
+        frmAddSavingsTransaction.AccountNumber = intAccountNumber
         frmAddSavingsTransaction.Show()
         Me.Hide()
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
+        ' With an empty register there is no transaction to edit
+        If dgSavingsRegister.CurrentRowIndex = -1 OrElse dsSavingsRegister.Tables(0).Rows.Count = 0 Then
+            MsgBox("Please select an account with transactions to edit", MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End If
         Dim frmEditSavingsTransaction As New frmEditSavingsTransaction
         Me.AddOwnedForm(frmEditSavingsTransaction)
         frmEditSavingsTransaction.TransactionNumber = dgSavingsRegister(dgSavingsRegister.CurrentRowIndex, 0)

@@ -37,11 +37,18 @@ Public Class RegisterTests
     End Sub
 
     Private Sub Add(ByVal account As Integer, ByVal type As String, ByVal amount As Decimal, ByVal day As Date, Optional ByVal cleared As Boolean = True, Optional ByVal category As String = "Deposit")
-        db.Execute("INSERT INTO tblTransactions (AccountNumber, TransactionType, TransactionAmount, TransactionDate, IsCleared, Category) VALUES (" & account & ", '" & type & "', " & amount & ", #" & day & "#, " & cleared & ", '" & category & "')")
+        db.Execute("INSERT INTO tblTransactions (AccountNumber, TransactionType, TransactionAmount, TransactionDate, IsCleared, Category) VALUES (?, ?, ?, ?, ?, ?)", account, type, amount, day, cleared, category)
     End Sub
 
     Private Shared Function Amounts(ByVal grid As DataGrid) As Decimal()
         Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("TransactionAmount"))).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' The values of the first row that sql finds, as stored.
+    ''' </summary>
+    Private Function Stored(ByVal sql As String) As Object()
+        Return db.getDataSet(sql).Tables(0).Rows(0).ItemArray
     End Function
 
     Private Function CheckRegister() As frmCheckRegister
@@ -115,6 +122,7 @@ Public Class RegisterTests
         add.txtTransactionAmount.Text = "x"
         Assert.Equal({"Please enter a number for the amount."}, Press(add.btnAdd))
         add.txtTransactionAmount.Text = "750"
+        Assert.Equal({"Please select a transaction type"}, Press(add.btnAdd))
         add.cboTransactionType.SelectedItem = "Debit(-)"
         Assert.Equal({"Transaction Added!"}, Press(add.btnAdd))
         Assert.Equal({750D}, Amounts(check.dgMonthlyTransactions))
@@ -130,6 +138,88 @@ Public Class RegisterTests
         check.dgMonthlyTransactions.CurrentRowIndex = 0
         Press(check.btnDeleteMonthly, "Yes")
         Assert.Empty(Amounts(check.dgMonthlyTransactions))
+    End Sub
+
+    <Fact>
+    Public Sub CheckRegisterTakesCommaDecimalsAndDayFirstDates()
+        Dim lastMonth As Date = Today.AddMonths(-1)
+        lastMonth = lastMonth.AddDays(3 - lastMonth.Day)
+        InCulture("de-DE", Sub()
+                               Dim check As frmCheckRegister = CheckRegister()
+                               Press(check.btnAdd)
+                               Dim add As frmAddTransaction = Shown(Of frmAddTransaction)()
+                               add.cboTransactionType.SelectedItem = "Debit(-)"
+                               add.txtTransactionAmount.Text = "19,99"
+                               add.pkrDate.Value = lastMonth
+                               add.pkrTime.Value = Today.AddHours(14.5)
+                               add.chkCleared.Checked = True
+                               add.cboCategory.SelectedItem = "Food"
+                               Assert.Equal({"Transaction Added!"}, Press(add.btnAdd))
+                               Assert.Equal({19.99D, lastMonth.AddHours(14.5)}, Stored("SELECT TransactionAmount, TransactionDate FROM tblTransactions WHERE Category='Food'"))
+                               check.cboCategories.SelectedItem = "Food"
+                               Press(check.btnReport)
+                               Assert.Equal("-" & FormatCurrency(19.99, 2), check.lblLastTotal.Text)
+
+                               check.dgCheckRegister.CurrentRowIndex = Amounts(check.dgCheckRegister).ToList().IndexOf(19.99D)
+                               Press(check.btnEdit)
+                               Dim edit As frmEditTransaction = Shown(Of frmEditTransaction)()
+                               edit.txtTransactionAmount.Text = "25,5"
+                               edit.pkrDate.Value = New Date(2026, 2, 3)
+                               Assert.Equal({"Are you sure you want to edit this Transaction?", "Transaction Edited!"}, Press(edit.btnEdit, "Yes"))
+                               Assert.Equal({25.5D, New Date(2026, 2, 3, 14, 30, 0)}, Stored("SELECT TransactionAmount, TransactionDate FROM tblTransactions WHERE Category='Food'"))
+
+                               Press(check.btnAddMonthly)
+                               Dim monthly As frmAddMonthlyTransaction = Shown(Of frmAddMonthlyTransaction)()
+                               monthly.txtTransactionName.Text = "Gym"
+                               monthly.txtTransactionAmount.Text = "39,99"
+                               monthly.cboTransactionType.SelectedItem = "Debit(-)"
+                               Assert.Equal({"Transaction Added!"}, Press(monthly.btnAdd))
+                               Press(check.btnEditMonthly)
+                               Dim editMonthly As frmEditMonthlyTransaction = Shown(Of frmEditMonthlyTransaction)()
+                               editMonthly.txtTransactionAmount.Text = "45,5"
+                               Press(editMonthly.btnEdit, "Yes")
+                               Assert.Equal({45.5D}, Amounts(check.dgMonthlyTransactions))
+
+                               check.lstOtherAccounts.SelectedItem = "Rainy Day"
+                               check.txtAmountToTransfer.Text = "10,75"
+                               check.cboType.SelectedItem = "To"
+                               Assert.Empty(Press(check.btnTransfer))
+                               Assert.Equal(FormatCurrency(69.75 - 25.5 - 10.75, 2), check.lblTotalBalance.Text)
+                               Assert.Equal({10.75D}, Stored("SELECT TransactionAmount FROM tblTransactions WHERE AccountNumber=13 AND Category='Transfer'"))
+                           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CheckRegisterBooksTheFirstTransactionsOfAnEmptyAccount()
+        db.Execute("DELETE * FROM tblTransactions WHERE AccountNumber=12")
+        Dim check As frmCheckRegister = CheckRegister()
+        check.lstAccounts.SelectedItem = "Bills"
+        Assert.Equal({"Please select a transaction to delete"}, Press(check.btnDelete))
+        Assert.Equal({"Please select a transaction to delete"}, Press(check.btnDeleteMonthly))
+        Press(check.btnAddMonthly)
+        Dim monthly As frmAddMonthlyTransaction = Shown(Of frmAddMonthlyTransaction)()
+        monthly.txtTransactionName.Text = "Gym"
+        monthly.txtTransactionAmount.Text = "40"
+        monthly.cboTransactionType.SelectedItem = "Debit(-)"
+        Assert.Equal({"Transaction Added!"}, Press(monthly.btnAdd))
+        Assert.Equal({40D}, Amounts(check.dgMonthlyTransactions))
+        Press(check.btnAdd)
+        Dim add As frmAddTransaction = Shown(Of frmAddTransaction)()
+        add.cboTransactionType.SelectedItem = "Credit(+)"
+        add.txtTransactionAmount.Text = "60"
+        add.chkCleared.Checked = True
+        Assert.Equal({"Transaction Added!"}, Press(add.btnAdd))
+        Assert.Equal(FormatCurrency(60, 2), check.lblTotalBalance.Text)
+
+        check.dgCheckRegister.CurrentRowIndex = 0
+        Press(check.btnDelete, "Yes")
+        check.lstOtherAccounts.SelectedItem = "Checking"
+        check.txtAmountToTransfer.Text = "25"
+        check.cboType.SelectedItem = "From"
+        Assert.Empty(Press(check.btnTransfer))
+        Assert.Equal(FormatCurrency(25, 2), check.lblTotalBalance.Text)
+        Assert.Equal({"Debit(-)", 25D}, Stored("SELECT TransactionType, TransactionAmount FROM tblTransactions WHERE AccountNumber=11 AND Category='Transfer'"))
+        Assert.Equal(1, db.getDataSet("SELECT * FROM tblTransactions WHERE AccountNumber=10").Tables(0).Rows.Count)
     End Sub
 
     <Fact>
@@ -239,6 +329,60 @@ Public Class RegisterTests
         Dim check As frmCheckRegister = Shown(Of frmCheckRegister)()
         check.lstAccounts.SelectedItem = "Bills"
         Assert.Equal(FormatCurrency(149.99, 2), check.lblTotalBalance.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SavingsRegisterTakesCommaDecimalsAndDayFirstDates()
+        InCulture("de-DE", Sub()
+                               Press(main.btnSavingRegister)
+                               Dim sav As frmSavingsRegister = Shown(Of frmSavingsRegister)()
+                               Press(sav.btnAdd)
+                               Dim add As frmAddSavingsTransaction = Shown(Of frmAddSavingsTransaction)()
+                               add.cboTransactionType.SelectedItem = "Debit(-)"
+                               add.txtTransactionAmount.Text = "250,5"
+                               add.cboCategory.SelectedItem = "Withdrawal"
+                               add.pkrDate.Value = New Date(2026, 2, 3)
+                               add.pkrTime.Value = Today.AddHours(9)
+                               Assert.Equal({"Transaction Added!"}, Press(add.btnAdd))
+                               Assert.Equal({250.5D, New Date(2026, 2, 3, 9, 0, 0)}, Stored("SELECT TransactionAmount, TransactionDate FROM tblTransactions WHERE Category='Withdrawal'"))
+
+                               sav.dgSavingsRegister.CurrentRowIndex = 0
+                               Press(sav.btnEdit)
+                               Dim edit As frmEditSavingsTransaction = Shown(Of frmEditSavingsTransaction)()
+                               edit.txtTransactionAmount.Text = "300,25"
+                               edit.pkrDate.Value = New Date(2026, 2, 4)
+                               Press(edit.btnEdit, "Yes")
+                               Assert.Equal({300.25D, New Date(2026, 2, 4, 9, 0, 0)}, Stored("SELECT TransactionAmount, TransactionDate FROM tblTransactions WHERE Category='Withdrawal'"))
+
+                               sav.lstOtherAccounts.SelectedItem = "Bills"
+                               sav.txtAmountToTransfer.Text = "99,99"
+                               sav.cboType.SelectedItem = "To"
+                               Assert.Empty(Press(sav.btnTransfer))
+                               Assert.Equal(FormatCurrency(1000 - 300.25 - 99.99, 2), sav.lblTotalBalance.Text)
+                           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SavingsRegisterBooksTheFirstTransactionsOfAnEmptyAccount()
+        db.Execute("DELETE * FROM tblTransactions WHERE AccountNumber=13")
+        Press(main.btnSavingRegister)
+        Dim sav As frmSavingsRegister = Shown(Of frmSavingsRegister)()
+        sav.lstOtherAccounts.SelectedItem = "Checking"
+        sav.txtAmountToTransfer.Text = "30"
+        sav.cboType.SelectedItem = "From"
+        Assert.Empty(Press(sav.btnTransfer))
+        Assert.Equal(FormatCurrency(30, 2), sav.lblTotalBalance.Text)
+        Assert.Equal({"Debit(-)", 30D}, Stored("SELECT TransactionType, TransactionAmount FROM tblTransactions WHERE AccountNumber=11 AND Category='Transfer'"))
+        Assert.Equal(1, db.getDataSet("SELECT * FROM tblTransactions WHERE AccountNumber=10").Tables(0).Rows.Count)
+
+        sav.dgSavingsRegister.CurrentRowIndex = 0
+        Press(sav.btnDelete, "Yes")
+        Press(sav.btnAdd)
+        Dim add As frmAddSavingsTransaction = Shown(Of frmAddSavingsTransaction)()
+        add.cboTransactionType.SelectedItem = "Credit(+)"
+        add.txtTransactionAmount.Text = "10"
+        Assert.Equal({"Transaction Added!"}, Press(add.btnAdd))
+        Assert.Equal(FormatCurrency(10, 2), sav.lblTotalBalance.Text)
     End Sub
 
     <Fact>
