@@ -29,20 +29,18 @@ Public Class frmFinancialStatistics
             Exit Sub
         Else
             ni = CType(txtnetincome.Text, Double)
-            If ni < 0 Then
+            If ni <= 0 Then
                 MsgBox("Please enter a positive number for The Net Income")
                 Exit Sub
             End If
         End If
 
-        ' Zero net income passes validation, so this division gives Infinity, or NaN when both
-        ' values are zero, instead of raising an error. Example: 500 / 2000 = 0.25, shown as
-        ' 25.00%.
+        ' Net income is above zero, so the division always gives a number. Example: 500 / 2000 =
+        ' 0.25, shown as 25.00%.
         ratio = lp / ni
 
-        ' A zero payment gives a ratio of zero, which fails this test along with NaN and takes the
-        ' other branch.
-        If ratio > 0 Then
+        ' A zero payment gives a ratio of zero, shown as 0.00%.
+        If ratio >= 0 Then
             lbltotalfin.Text = FormatPercent(ratio) & " is Your Debt to Income Ratio"
         Else
             lbltotalfin.ForeColor = Color.Red

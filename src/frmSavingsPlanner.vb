@@ -6,7 +6,7 @@ Public Class frmSavingsPlanner
         Dim mPayment As Decimal 'variable for Deposit amount
         Dim mRate As Decimal   'variable for interest rate
         Dim intYears As Integer   'variable for number of years
-        Dim intSavingsGoal As Integer   'variable for Savings Goal
+        Dim intSavingsGoal As Double   'variable for Savings Goal
         Dim mTotal As Decimal 'variable for total
         Dim dcPrinciple As Decimal  ' variable for Interest calculation (read as money)
         Dim sngRate As Decimal    'variable for interest rate
@@ -18,9 +18,9 @@ Public Class frmSavingsPlanner
             MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "Savings Planner")
             Exit Sub
         Else
-            ' CInt rounds to the nearest whole number with ties to even, so 2.5 becomes 2, and
-            ' text beyond the Integer range throws OverflowException.
-            intSavingsGoal = CInt(txtSavingsGoal.Text)
+            ' The goal is only checked for its sign, and a Double holds any number that passes
+            ' IsNumeric.
+            intSavingsGoal = CDbl(txtSavingsGoal.Text)
             If intSavingsGoal < 0 Then
                 MsgBox("Please enter a positive number for Savings Goal", _
                 MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "Savings Planner")
@@ -33,8 +33,8 @@ Public Class frmSavingsPlanner
             MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "Savings Planner")
             Exit Sub
         Else
-            ' Years are rounded the same way, and 0 years gives no deposits and no compounding, so
-            ' the result is zero.
+            ' CInt rounds to the nearest whole number with ties to even, so 2.5 becomes 2, and 0
+            ' years gives no deposits and no compounding, so the result is zero.
             intYears = CInt(txtLengthTime.Text)
             If intYears < 0 Then
                 MsgBox("Please enter a positive number for Length of time", _
@@ -82,8 +82,8 @@ Public Class frmSavingsPlanner
         ' for 2 years at 500 gives 2400, then 2520, then 2646.
         fltReturn = Convert.ToDouble(CompoundInterest(mTotal, Convert.ToSingle(sngRate), lngPeriods))
         fltReturn = Convert.ToDouble(mTotal) + fltReturn
-        ' Zero lands in the else branch, since validation keeps every input non-negative.
-        If fltReturn > 0 Then
+        ' Validation keeps every input non-negative, so zero is the smallest result.
+        If fltReturn >= 0 Then
             lblSavedAmount.ForeColor = Color.White
             lblSavedAmount.Text = FormatCurrency(fltReturn, 2)
         Else
@@ -99,9 +99,8 @@ Public Class frmSavingsPlanner
         cEndingAmount = cStartAmount
         ' add the amount by the interest percentage for each period
         For ctr = 1 To lPeriods
-            ' Each pass goes through Single, so the balance keeps only about seven significant
-            ' digits.
-            cEndingAmount = CType((Convert.ToSingle(cEndingAmount) + (Convert.ToSingle(cEndingAmount) * fInterestPerPeriod)), Decimal)
+            ' The balance stays a Decimal, so every cent of it is kept.
+            cEndingAmount = cEndingAmount + cEndingAmount * CDec(fInterestPerPeriod)
         Next
         ' calculate the amount earned (ending balance minus start) 
         CompoundInterest = cEndingAmount - cStartAmount

@@ -16,6 +16,9 @@ Public Class CalculatorTests
         form.txtSavingsRate.Text = "500"
         Assert.Empty(Press(form.btnCalculate))
         Assert.Equal(FormatCurrency(2646, 2), form.lblSavedAmount.Text)
+        form.txtSavingsGoal.Text = "3000000000"
+        Assert.Empty(Press(form.btnCalculate))
+        Assert.Equal(FormatCurrency(2646, 2), form.lblSavedAmount.Text)
         form.txtDepositAmount.Text = ""
         Assert.Equal({"Please Enter a number for Deposit Amount"}, Press(form.btnCalculate))
         form.Dispose()
