@@ -591,8 +591,9 @@ Public Class frmCheckRegister
         sql = "SELECT SUM(TransactionAmount) AS Credit FROM " & "tblTransactions "
         ' The low bound becomes the start of the next day and the high bound the end of its own
         ' day, so a caller passes the day before the first day it wants and the last day it wants.
-        ' Both go in as values, whatever the regional date format. strCat goes in without doubled quotes; its values come from the fixed cboCategories
-        ' list, and no entry there contains an apostrophe.
+        ' Both go in as values, whatever the regional date format. strCat goes in without doubled
+        ' quotes; its values come from the fixed cboCategories list, and no entry there contains an
+        ' apostrophe.
         sql = sql & "WHERE AccountNumber=" & CStr(intAccountNumber) & " AND TransactionType='Credit(+)' AND IsCleared = TRUE AND Category= '" & strCat & "' AND TransactionDate >= ? AND TransactionDate <= ?;"
 
         db = New clsDB

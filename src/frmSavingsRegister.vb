@@ -31,7 +31,8 @@ Partial Public Class frmSavingsRegister
     ''' <summary>
     ''' Records both sides of a transfer. "From" credits the selected account and debits the other
     ''' one. "To" debits the selected account and credits the other. Both rows carry the same
-    ''' amount and reason and the current time, are marked cleared, and use the category 'Transfer'.
+    ''' amount and reason and the current time, are marked cleared, and use the category
+    ''' 'Transfer'.
     ''' </summary>
     Private Sub btnTransfer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTransfer.Click
 
