@@ -235,7 +235,7 @@ Public Class frmAddAccount
 
     End Sub
 
-    Private Sub frmAddUser_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
+    Private Sub frmAddAccount_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
         'Z Objects
         txtAccountNumber.Clear()
         txtAccountName.Clear()

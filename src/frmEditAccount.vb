@@ -148,7 +148,7 @@ Public Class frmEditAccount
         txtAccountNumber.Focus()
     End Sub
 
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
+    Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
         Owner.Show()
         Me.Dispose()
     End Sub

@@ -14,7 +14,7 @@ Public Class frmEditSavingsTransaction
         End Set
     End Property
 
-    Private Sub frmEditTransaction_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmEditSavingsTransaction_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim strCommand As String
         Dim rsTransaction As DataSet

@@ -125,7 +125,7 @@ Public Class frmEditUser
         txtUserName.Focus()
     End Sub
 
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
+    Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
         Me.Owner.Show()
         Me.Hide()
     End Sub

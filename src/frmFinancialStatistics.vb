@@ -61,7 +61,7 @@ Public Class frmFinancialStatistics
     ''' <summary>
     ''' The opener must set Owner, or Owner.Show throws and this form stays open.
     ''' </summary>
-    Private Sub btnexit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
+    Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
 
         'back to parent form
         Me.Owner.Show()

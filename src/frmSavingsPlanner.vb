@@ -123,7 +123,7 @@ Public Class frmSavingsPlanner
         Me.Owner.Show()
         Me.Dispose()
     End Sub
-    Private Sub Savings_Planner_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Closed
+    Private Sub frmSavingsPlanner_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Closed
         'closes form
         Me.Owner.Show()
         Me.Dispose()
