@@ -10,18 +10,18 @@ Public Class frmAddSavingsTransaction
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Dim objDB As New clsDB
-        Dim sinAmt As Decimal
+        Dim decAmount As Decimal
         Dim strSQL As String
         Dim strCategory As String
         Dim strDate As String
         Dim strTime As String
         Dim strDesc As String
-        Dim strTry As String
+        Dim strDateTime As String
         Dim strTran As String
-        Dim blnTest As Boolean
+        Dim blnResult As Boolean
         If IsNumeric(Me.txtTransactionAmount.Text) Then
             If Me.txtTransactionAmount.Text > 0 Then
-                sinAmt = txtTransactionAmount.Text
+                decAmount = txtTransactionAmount.Text
             Else
                 MsgBox("Please enter a positive number for the amount", MsgBoxStyle.Critical, "Error")
                 Exit Sub
@@ -40,14 +40,14 @@ Public Class frmAddSavingsTransaction
         strDate = pkrDate.Value.ToShortDateString
         strTime = pkrTime.Value.ToLongTimeString
         strDesc = txtDescription.Text.Replace("'", "''")
-        strTry = strDate & " " & strTime
+        strDateTime = strDate & " " & strTime
         strSQL = "INSERT INTO tblTransactions (AccountNumber, TransactionType, TransactionAmount, TransactionDate, Description, Category)"
         strSQL &= " VALUES"
         ' The amount and date go in as values, whatever the regional number and date formats.
         strSQL &= "(" & intAct & ", '" & strTran & "', ?, ?, '" & strDesc & "', '" & strCategory & "')"
-        blnTest = objDB.Execute(strSQL, sinAmt, CDate(strTry))
+        blnResult = objDB.Execute(strSQL, decAmount, CDate(strDateTime))
 
-        If blnTest = True Then
+        If blnResult = True Then
             'if so, message telling them good job
             MsgBox("Transaction Added!", MsgBoxStyle.Information, "Check Register")
             Me.Owner.Show() ' show the window that brough the window

@@ -64,7 +64,7 @@ Public Class frmEditTransaction
     Private Sub btnEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         Dim db As New clsDB
         Dim decAmount As Decimal
-        Dim intCheckNumber As String
+        Dim strCheckNumber As String
         Dim strSQL As String
 
         If MsgBox("Are you sure you want to edit this Transaction?", MsgBoxStyle.YesNo, "Check Regster") = MsgBoxResult.Yes Then
@@ -85,7 +85,7 @@ Public Class frmEditTransaction
             If txtCheckNumber.Text <> "" Then
                 If IsNumeric(txtCheckNumber.Text) Then
                     If CDbl(txtCheckNumber.Text) > 0 Then
-                        intCheckNumber = txtCheckNumber.Text
+                        strCheckNumber = txtCheckNumber.Text
                     Else
                         MsgBox("Please enter a positive number for the check number", MsgBoxStyle.Critical, "Error")
                         Exit Sub
@@ -95,13 +95,13 @@ Public Class frmEditTransaction
                     Exit Sub
                 End If
             Else
-                intCheckNumber = ""
+                strCheckNumber = ""
             End If
 
             strSQL = "UPDATE tblTransactions"
             strSQL = strSQL & " SET TransactionType='" & cboTransactionType.SelectedItem & "',"
             strSQL = strSQL & " TransactionAmount=?,"
-            strSQL = strSQL & " CheckNumber='" & intCheckNumber & "',"
+            strSQL = strSQL & " CheckNumber='" & strCheckNumber & "',"
             ' The date comes from pkrDate and the time from pkrTime, joined into one value. It and
             ' the amount go in as values, whatever the regional date and number formats.
             strSQL = strSQL & " TransactionDate=?,"

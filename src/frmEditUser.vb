@@ -10,7 +10,7 @@ Public Class frmEditUser
 
     End Sub
 
-    Dim oldu As String
+    Dim oldUser As String
     Dim sql As String
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
@@ -41,7 +41,7 @@ Public Class frmEditUser
             Dim ds As DataSet
             DB = New clsDB
 
-            If oldu <> user Then
+            If oldUser <> user Then
                 sql = "SELECT UserName FROM tblUsers WHERE UserName='" & Replace(user, "'", "''") & "'"
                 ds = DB.getDataSet(sql)
                 If ds.Tables(0).Rows.Count <> 0 Then
@@ -62,7 +62,7 @@ Public Class frmEditUser
                 DB = Nothing
             Else
 
-                sql = "SELECT Password FROM tblUsers WHERE UserName='" & Replace(oldu, "'", "''") & "'"
+                sql = "SELECT Password FROM tblUsers WHERE UserName='" & Replace(oldUser, "'", "''") & "'"
                 ds = DB.getDataSet(sql)
                 ds.Tables(0).CaseSensitive = True
                 Dim i As Integer
@@ -79,18 +79,18 @@ Public Class frmEditUser
                 Next
                 sql = "UPDATE tblUsers "
                 sql = sql & "SET [Password]='" & Replace(pwd, "'", "''") & "', [FName]='" & Replace(fn, "'", "''") & "', [LName]='" & Replace(ln, "'", "''") & "', [UserName]='" & Replace(user, "'", "''") & "'"
-                sql = sql & " WHERE [UserName]='" & Replace(oldu, "'", "''") & "'"
+                sql = sql & " WHERE [UserName]='" & Replace(oldUser, "'", "''") & "'"
                 If DB.Execute(sql) Then
                     MsgBox("User " & fn & " " & ln & " was Succesfully Edited!", MsgBoxStyle.Information, "User Edited!")
                     ' Only a saved edit renames the user in the list and in the next edit
                     Dim j As Integer
                     Dim m As frmMembers = CType(Me.Owner, frmMembers)
                     For j = 0 To m.lstMembers.Items.Count - 1
-                        If m.lstMembers.Items(j) = oldu Then
+                        If m.lstMembers.Items(j) = oldUser Then
                             m.lstMembers.Items(j) = user
                         End If
                     Next
-                    oldu = user
+                    oldUser = user
                 End If
                 If Not ds Is Nothing Then
                     ds.Dispose()
@@ -106,7 +106,7 @@ Public Class frmEditUser
         End If
     End Sub
     Public Function setUser(ByVal user As String, ByVal fname As String, ByVal lname As String)
-        oldu = user
+        oldUser = user
         txtUserName.Text = user
         txtFname.Text = fname
         txtLName.Text = lname

@@ -97,30 +97,30 @@ Public Class frmMain
     ''' Each click makes a new planner instance, owned by this form. No user id is passed to it.
     ''' </summary>
     Private Sub btnSavingPlanner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSavingPlanner.Click
-        Dim datasource As New frmSavingsPlanner
-        Me.AddOwnedForm(datasource)
-        datasource.Show()
+        Dim planner As New frmSavingsPlanner
+        Me.AddOwnedForm(planner)
+        planner.Show()
         Me.Hide()
 
     End Sub
     Private Sub mnuPlanSav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPlanSav.Click
-        Dim datasource As New frmSavingsPlanner
-        Me.AddOwnedForm(datasource)
-        datasource.Show()
+        Dim planner As New frmSavingsPlanner
+        Me.AddOwnedForm(planner)
+        planner.Show()
         Me.Hide()
 
     End Sub
 
     Private Sub btnBorrowingPlanner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrowingPlanner.Click
-        Dim datasource As New frmBorrowingPlanner
-        Me.AddOwnedForm(datasource)
-        datasource.Show()
+        Dim planner As New frmBorrowingPlanner
+        Me.AddOwnedForm(planner)
+        planner.Show()
         Me.Hide()
     End Sub
     Private Sub mnuPlanBorrow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPlanBorrow.Click
-        Dim datasource As New frmBorrowingPlanner
-        Me.AddOwnedForm(datasource)
-        datasource.Show()
+        Dim planner As New frmBorrowingPlanner
+        Me.AddOwnedForm(planner)
+        planner.Show()
         Me.Hide()
     End Sub
 
@@ -128,31 +128,31 @@ Public Class frmMain
     ''' Unlike the planners, the net worth calculator receives the current uid.
     ''' </summary>
     Private Sub btnNetWorth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNetWorth.Click
-        Dim datasource As New frmNetWorthCalc()
-        Me.AddOwnedForm(datasource)
-        datasource.UserID = uid
-        datasource.Show()
+        Dim calculator As New frmNetWorthCalc()
+        Me.AddOwnedForm(calculator)
+        calculator.UserID = uid
+        calculator.Show()
         Me.Hide()
     End Sub
     Private Sub mnuToolsNetWorth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuToolsNetWorth.Click
-        Dim datasource As New frmNetWorthCalc()
-        Me.AddOwnedForm(datasource)
-        datasource.UserId = uid
-        datasource.Show()
+        Dim calculator As New frmNetWorthCalc()
+        Me.AddOwnedForm(calculator)
+        calculator.UserId = uid
+        calculator.Show()
         Me.Hide()
 
     End Sub
 
     Private Sub btnFinancialStatistics_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFinancialStatistics.Click
-        Dim datasource As New frmFinancialStatistics
-        Me.AddOwnedForm(datasource)
-        datasource.Show()
+        Dim calculator As New frmFinancialStatistics
+        Me.AddOwnedForm(calculator)
+        calculator.Show()
         Me.Hide()
     End Sub
     Private Sub mnuToolsFinancal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuToolsFinancal.Click
-        Dim datasource As New frmFinancialStatistics
-        Me.AddOwnedForm(datasource)
-        datasource.Show()
+        Dim calculator As New frmFinancialStatistics
+        Me.AddOwnedForm(calculator)
+        calculator.Show()
         Me.Hide()
 
     End Sub
@@ -180,27 +180,27 @@ Public Class frmMain
     End Sub
 
     Private Sub btnLongTerm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLongTerm.Click
-        Dim datasource As New frmLongTermObligation
-        Me.AddOwnedForm(datasource)
-        datasource.Show()
+        Dim planner As New frmLongTermObligation
+        Me.AddOwnedForm(planner)
+        planner.Show()
         Me.Hide()
     End Sub
     Private Sub mnuPlanLongTerm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPlanLongTerm.Click
-        Dim datasource As New frmLongTermObligation
-        Me.AddOwnedForm(datasource)
-        datasource.Show()
+        Dim planner As New frmLongTermObligation
+        Me.AddOwnedForm(planner)
+        planner.Show()
         Me.Hide()
     End Sub
     Private Sub btnBudgetPlanner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBudgetPlanner.Click
-        Dim datasource As New frmPersonalBudgetPlanner
-        Me.AddOwnedForm(datasource)
-        datasource.Show()
+        Dim planner As New frmPersonalBudgetPlanner
+        Me.AddOwnedForm(planner)
+        planner.Show()
         Me.Hide()
     End Sub
     Private Sub mnuPlanPersonal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPlanPersonal.Click
-        Dim datasource As New frmPersonalBudgetPlanner
-        Me.AddOwnedForm(datasource)
-        datasource.Show()
+        Dim planner As New frmPersonalBudgetPlanner
+        Me.AddOwnedForm(planner)
+        planner.Show()
         Me.Hide()
     End Sub
 

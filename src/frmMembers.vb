@@ -2,8 +2,8 @@ Public Class frmMembers
     Inherits System.Windows.Forms.Form
     Dim ds As DataSet
 
-    Dim au As New frmAddUser
-    Dim eu As New frmEditUser
+    Dim addUser As New frmAddUser
+    Dim editUser As New frmEditUser
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         Me.Hide()
@@ -11,8 +11,8 @@ Public Class frmMembers
     End Sub
 
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
-        AddOwnedForm(au)
-        AddOwnedForm(eu)
+        AddOwnedForm(addUser)
+        AddOwnedForm(editUser)
     End Sub
 
     ''' <summary>
@@ -79,7 +79,7 @@ Public Class frmMembers
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        au.Show()
+        addUser.Show()
         Me.Hide()
     End Sub
 
@@ -88,9 +88,9 @@ Public Class frmMembers
         Dim fName As String = lblFirstName.Text
         Dim lName As String = lblLastName.Text
 
-        eu.setUser(uName, fName, lName)
+        editUser.setUser(uName, fName, lName)
 
-        eu.Show()
+        editUser.Show()
         Me.Hide()
     End Sub
 
