@@ -52,7 +52,7 @@ Public Class frmAddAccount
         Dim Intrest As Double
         Dim WithdrawalFee As Double, Balance As Double
         Dim Records As DataSet, SQL As String
-        Dim frm As frmAccounts, frm2 As frmAccounts
+        Dim frm As frmAccounts
 
         'Account Number Validation
         If txtAccountNumber.Text = "" Then
@@ -221,8 +221,8 @@ Public Class frmAddAccount
                     MsgBox("New Account was Created but no Initial Balance was set, Sorry", MsgBoxStyle.Information, "Account Created!")
 
                     If Owner.Name Is "frmAccounts" Then
-                        frm2 = Owner
-                        frm2.lstAccounts.Items.Add(AccountName)
+                        frm = Owner
+                        frm.lstAccounts.Items.Add(AccountName)
                     End If
                 End If
             End If

@@ -9,7 +9,7 @@ Public Class frmAddTransaction
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
 
-        Dim conn As New clsDB()
+        Dim db As New clsDB()
 
         Dim strQuery As String
         Dim checkNumber As String
@@ -59,7 +59,7 @@ Public Class frmAddTransaction
         End If
 
         transactionType = cboTransactionType.Text
-        category = CType(cboCategory.SelectedItem, String)
+        category = cboCategory.SelectedItem
 
         ' Handle conversion of date and time
         time = pkrDate.Value
@@ -78,14 +78,14 @@ Public Class frmAddTransaction
         strQuery += " VALUES"
         strQuery += "(" & intAct & ", ?, '" & checkNumber & "', ?, ?, '" & description & "', " & isCleared.ToString() & " , '" & category & "')"
 
-        If conn.Execute(strQuery, transactionType, amount, CDate(transactionDate)) Then
+        If db.Execute(strQuery, transactionType, amount, CDate(transactionDate)) Then
             MsgBox("Transaction Added!", MsgBoxStyle.Information, "Check Register")
             Owner.Show()
             Dispose()
         End If
 
-        conn.close()
-        conn = Nothing
+        db.close()
+        db = Nothing
 
     End Sub
 

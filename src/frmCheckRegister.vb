@@ -24,8 +24,6 @@ Public Class frmCheckRegister
     Dim dsAccountName As DataSet
     Dim sql As String
     Dim strAccountName As String
-    Dim intLastRow As Integer
-    Dim intTransactionNumber As Integer
     ''' <summary>
     ''' Account number of the register shown, taken from its first row, or from the account when
     ''' the register is empty. getReportTotal, the balance queries, Add and Transfer use it.
@@ -47,7 +45,7 @@ Public Class frmCheckRegister
 
         Dim intAccountNum1 As Integer
         Dim intAccountNum2 As Integer
-        Dim intAmount As Decimal
+        Dim decAmount As Decimal
 
         ' Error checking
         If lstOtherAccounts.SelectedIndex = -1 OrElse lstAccounts.SelectedIndex = -1 Then
@@ -64,12 +62,9 @@ Public Class frmCheckRegister
 
         Else
             ' The amount is moved as typed, cents included.
-            intAmount = CDec(txtAmountToTransfer.Text)
+            decAmount = CDec(txtAmountToTransfer.Text)
 
             'GetAccount number of selected item
-            intLastRow = dsCheckRegister.Tables(0).Rows.Count 'The number corresponding to the amount of rows in the table is 1 more than the last row number
-
-            If intLastRow > 0 Then intTransactionNumber = dsCheckRegister.Tables(0).Rows(intLastRow - 1).Item("TransactionNumber")
             ' The account shown, also when its register is still empty.
             intAccountNum1 = intAccountNumber
             ' With "From", this account gets the Credit(+) row and the other account gets the
@@ -90,7 +85,7 @@ Public Class frmCheckRegister
                 sql = sql & "(" & CStr(intAccountNum1) & ",'Credit(+)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
 
                 db = New clsDB
-                db.Execute(sql, intAmount, Now())
+                db.Execute(sql, decAmount, Now())
 
                 ' display check register
                 DisplayCheckRegister()
@@ -113,7 +108,7 @@ Public Class frmCheckRegister
                 ' No refresh follows this insert. The row belongs to the other account, and the
                 ' earlier check keeps that account different from the one shown.
                 sql = sql & "(" & CStr(intAccountNum2) & " ,'Debit(-)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
-                db.Execute(sql, intAmount, Now())
+                db.Execute(sql, decAmount, Now())
 
             Else
                 ' Credit this account and debit the other account
@@ -127,7 +122,7 @@ Public Class frmCheckRegister
 
 
                 db = New clsDB
-                db.Execute(sql, intAmount, Now())
+                db.Execute(sql, decAmount, Now())
 
                 ' display check register
                 DisplayCheckRegister()
@@ -147,7 +142,7 @@ Public Class frmCheckRegister
                 sql = sql & "(AccountNumber, TransactionType, TransactionAmount, TransactionDate, Description, IsCleared, Category)"
                 sql = sql & "VALUES"
                 sql = sql & "(" & CStr(intAccountNum2) & " ,'Credit(+)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
-                db.Execute(sql, intAmount, Now())
+                db.Execute(sql, decAmount, Now())
             End If
         End If
 
@@ -696,11 +691,6 @@ Public Class frmCheckRegister
         dgCheckRegister.CaptionVisible = False
         dgCheckRegister.Refresh()
 
-        ' Get the number of transactions in the table (use this field when canceling out checks; the 'actual' check number in the checking account)
-
-        intLastRow = dsCheckRegister.Tables(0).Rows.Count 'The number corresponding to the amount of rows in the table is 1 more than the last row number
-
-
         ' Get the current account number so that it can be used in matching cleared checks
         If dsCheckRegister.Tables(0).Rows.Count > 0 Then
             intAccountNumber = dsCheckRegister.Tables(0).Rows(0).Item("AccountNumber")
@@ -748,7 +738,7 @@ Public Class frmCheckRegister
         dgMonthlyTransactions.Refresh()
 
         ' Get the sum of credits
-        Dim strTotalCredits As Decimal
+        Dim decTotalCredits As Decimal
         sql = "SELECT SUM(TransactionAmount) AS Credit FROM("
         sql = sql & "tblTransactions)"
         ' 'Credit(+)' and 'Debit(-)' must match the stored TransactionType text exactly, or rows
@@ -757,13 +747,13 @@ Public Class frmCheckRegister
 
         Dim dsCheckedCredits As DataSet = db.getDataSet(sql)
         If dsCheckedCredits.Tables(0).Rows(0).Item(0) IsNot DBNull.Value Then
-            strTotalCredits = CDec(dsCheckedCredits.Tables(0).Rows(0).Item(0))
+            decTotalCredits = CDec(dsCheckedCredits.Tables(0).Rows(0).Item(0))
         Else
-            strTotalCredits = 0
+            decTotalCredits = 0
         End If
 
         ' Get the sum of debits
-        Dim strTotalDebits As Decimal
+        Dim decTotalDebits As Decimal
         sql = "SELECT SUM(TransactionAmount) AS Debit FROM("
         sql = sql & "tblTransactions)"
         sql = sql & "WHERE AccountNumber=" & CStr(intAccountNumber) & " AND TransactionType='Debit(-)' AND IsCleared = TRUE;"
@@ -771,14 +761,14 @@ Public Class frmCheckRegister
         dsCheckedCredits = db.getDataSet(sql)
 
         If dsCheckedCredits.Tables(0).Rows(0).Item("Debit") IsNot DBNull.Value Then
-            strTotalDebits = CDec(dsCheckedCredits.Tables(0).Rows(0).Item("Debit"))
+            decTotalDebits = CDec(dsCheckedCredits.Tables(0).Rows(0).Item("Debit"))
         Else
-            strTotalDebits = 0
+            decTotalDebits = 0
         End If
 
         ' For example, cleared credits of 500 and cleared debits of 620.50 give -120.50, which is
         ' shown in red.
-        Dim balance As Decimal = strTotalCredits - strTotalDebits
+        Dim balance As Decimal = decTotalCredits - decTotalDebits
         If balance < 0 Then
             lblTotalBalance.ForeColor = Color.Red
             lblTotalBalance.Text = "-" & FormatCurrency(-balance, 2)

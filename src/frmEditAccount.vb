@@ -19,7 +19,6 @@ Public Class frmEditAccount
         Dim dba As clsDB = New clsDB
         Dim wf As String
         Dim rate As String
-        Dim table As DataSet
         Dim acnum As Long
         Dim acname As String
         If txtAccountNumber.Text = "" Then
@@ -102,10 +101,6 @@ Public Class frmEditAccount
                             MsgBox("Account " & acname & " was Succesfully Edited!", MsgBoxStyle.Information + MsgBoxStyle.OKOnly, "Account Edited!")
                             oldacnt = acnum
                         End If
-                        If Not table Is Nothing Then
-                            table.Dispose()
-                            table = Nothing
-                        End If
                         If Not dba Is Nothing Then
                             dba.close()
                             dba = Nothing
@@ -120,10 +115,6 @@ Public Class frmEditAccount
                     If dba.Execute(sql) = True Then
                         MsgBox("Account " & acname & " was Succesfully Edited!", MsgBoxStyle.Information + MsgBoxStyle.OKOnly, "Account Edited!")
                         oldacnt = acnum
-                    End If
-                    If Not table Is Nothing Then
-                        table.Dispose()
-                        table = Nothing
                     End If
                     If Not dba Is Nothing Then
                         dba.close()

@@ -49,14 +49,12 @@ Public Class frmEditSavingsTransaction
         If MsgBox("Are you sure you want to edit this Transaction?", MsgBoxStyle.YesNo, "Check Regster") = MsgBoxResult.Yes Then
 
             Dim strCommand As String
-            Dim Time As DateTime
-            Dim intTransactionAmount As Decimal
-            Dim Date1 As DateTime
+            Dim decTransactionAmount As Decimal
 
             If IsNumeric(txtTransactionAmount.Text) Then
                 ' Zero is rejected along with negative amounts.
                 If txtTransactionAmount.Text > 0 Then
-                    intTransactionAmount = txtTransactionAmount.Text
+                    decTransactionAmount = txtTransactionAmount.Text
                 Else : MsgBox("Please enter a positive number for the amount", MsgBoxStyle.Critical, "Error")
                     Exit Sub
                 End If
@@ -76,7 +74,7 @@ Public Class frmEditSavingsTransaction
             strCommand += " Category='" & cboCategory.SelectedItem & "'"
             strCommand += " WHERE TransactionNumber=" & intTransactionNumber
 
-            If db.Execute(strCommand, intTransactionAmount, CDate(pkrDate.Value.ToShortDateString & " " & pkrTime.Value.ToLongTimeString)) Then
+            If db.Execute(strCommand, decTransactionAmount, CDate(pkrDate.Value.ToShortDateString & " " & pkrTime.Value.ToLongTimeString)) Then
                 MsgBox("Transaction Edited!", MsgBoxStyle.Information, "Check Register")
                 ' Owner must be set by the caller. On a failed update the form stays open.
                 Me.Owner.Show()

@@ -11,15 +11,15 @@ Public Class frmFinancialStatistics
 
 #Region "Event Procedures"
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncalculate.Click
-        Dim lp As Double
-        Dim ni As Double
+        Dim loanPayment As Double
+        Dim netIncome As Double
         Dim ratio As Double
         If Not IsNumeric(txtmonthlyloanpayment.Text) Then 'validate user input
             MsgBox("Please Enter a number for The Loan Payment")
             Exit Sub
         Else
-            lp = CType(txtmonthlyloanpayment.Text, Double)
-            If lp < 0 Then
+            loanPayment = CType(txtmonthlyloanpayment.Text, Double)
+            If loanPayment < 0 Then
                 MsgBox("Please enter a positive number for The Loan Payment")
                 Exit Sub
             End If
@@ -28,8 +28,8 @@ Public Class frmFinancialStatistics
             MsgBox("Please Enter a number for The Net Income")
             Exit Sub
         Else
-            ni = CType(txtnetincome.Text, Double)
-            If ni <= 0 Then
+            netIncome = CType(txtnetincome.Text, Double)
+            If netIncome <= 0 Then
                 MsgBox("Please enter a positive number for The Net Income")
                 Exit Sub
             End If
@@ -37,7 +37,7 @@ Public Class frmFinancialStatistics
 
         ' Net income is above zero, so the division always gives a number. Example: 500 / 2000 =
         ' 0.25, shown as 25.00%.
-        ratio = lp / ni
+        ratio = loanPayment / netIncome
 
         ' A zero payment gives a ratio of zero, shown as 0.00%.
         If ratio >= 0 Then
@@ -69,16 +69,16 @@ Public Class frmFinancialStatistics
     End Sub
 
     Private Sub btncfacalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncfacalculate.Click
-        Dim gi As Double
+        Dim grossIncome As Double
         Dim expenditures As Double
-        Dim cf As Double
+        Dim cashFlow As Double
 
         If Not IsNumeric(txtgrossincome.Text) Then 'validate user input
             MsgBox("Please Enter a number for The Gross Income")
             Exit Sub
         Else
-            gi = CType(txtgrossincome.Text, Double)
-            If gi < 0 Then
+            grossIncome = CType(txtgrossincome.Text, Double)
+            If grossIncome < 0 Then
                 MsgBox("Please enter a positive number for The Gross Income")
                 Exit Sub
             End If
@@ -95,17 +95,17 @@ Public Class frmFinancialStatistics
             End If
         End If
 
-        cf = gi - expenditures
+        cashFlow = grossIncome - expenditures
         ' Zero cash flow counts as a shortfall and shows in red. White is set again here because
         ' an earlier shortfall leaves the label red.
-        If cf > 0 Then
+        If cashFlow > 0 Then
             lbltotalcashflow.ForeColor = Color.White
-            lbltotalcashflow.Text = FormatCurrency(cf, 2)
+            lbltotalcashflow.Text = FormatCurrency(cashFlow, 2)
         Else
             lbltotalcashflow.ForeColor = Color.Red
-            ' The fourth argument, 0 (False), shows a negative with a minus sign instead of
-            ' parentheses. Example: 3000 - 3500 gives -$500.00 in US culture.
-            lbltotalcashflow.Text = FormatCurrency(cf, 2, , 0)
+            ' TriState.False shows a negative with a minus sign instead of parentheses. Example:
+            ' 3000 - 3500 gives -$500.00 in US culture.
+            lbltotalcashflow.Text = FormatCurrency(cashFlow, 2, , TriState.False)
         End If
     End Sub
 

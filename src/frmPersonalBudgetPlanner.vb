@@ -26,7 +26,6 @@ Public Class frmPersonalBudgetPlanner
         Dim ClothingNum As Decimal
         Dim EntertainmentNum As Decimal
         Dim FoodNum As Decimal
-        Dim IncomeNum As Decimal
         Dim InsuranceNum As Decimal
         Dim MedicalNum As Decimal
         Dim MiscellaneousNum As Decimal

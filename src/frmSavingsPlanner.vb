@@ -6,11 +6,8 @@ Public Class frmSavingsPlanner
         Dim mPayment As Decimal 'variable for Deposit amount
         Dim mRate As Decimal   'variable for interest rate
         Dim intYears As Integer   'variable for number of years
-        Dim intSavingsGoal As Double   'variable for Savings Goal
+        Dim dblSavingsGoal As Double   'variable for Savings Goal
         Dim mTotal As Decimal 'variable for total
-        Dim dcPrinciple As Decimal  ' variable for Interest calculation (read as money)
-        Dim sngRate As Decimal    'variable for interest rate
-        Dim lngPeriods As Integer  ' variable for Years calculated by Interest function
         Dim fltReturn As Double ' variable for the Interest calculation (read as double)
         'validate savings amount
         If Not (IsNumeric(txtSavingsGoal.Text)) Then
@@ -20,8 +17,8 @@ Public Class frmSavingsPlanner
         Else
             ' The goal is only checked for its sign, and a Double holds any number that passes
             ' IsNumeric.
-            intSavingsGoal = CDbl(txtSavingsGoal.Text)
-            If intSavingsGoal < 0 Then
+            dblSavingsGoal = CDbl(txtSavingsGoal.Text)
+            If dblSavingsGoal < 0 Then
                 MsgBox("Please enter a positive number for Savings Goal", _
                 MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "Savings Planner")
                 Exit Sub
@@ -71,17 +68,13 @@ Public Class frmSavingsPlanner
             End If
         End If
         'converting mRate to decimal using .0001
-        mRate = CType((Convert.ToDouble(mRate) * 0.0001), Decimal)
-        ' Compound interest calculation phase 
-        lngPeriods = intYears
-        dcPrinciple = mPayment
-        sngRate = mRate
+        mRate = mRate * 0.0001
         'the formula calculation
-        mTotal = dcPrinciple * lngPeriods * 12
+        mTotal = mPayment * intYears * 12
         ' Deposits are summed first and then compounded once per year. For example, 100 a month
         ' for 2 years at 500 gives 2400, then 2520, then 2646.
-        fltReturn = Convert.ToDouble(CompoundInterest(mTotal, Convert.ToSingle(sngRate), lngPeriods))
-        fltReturn = Convert.ToDouble(mTotal) + fltReturn
+        fltReturn = CompoundInterest(mTotal, mRate, intYears)
+        fltReturn = mTotal + fltReturn
         ' Validation keeps every input non-negative, so zero is the smallest result.
         If fltReturn >= 0 Then
             lblSavedAmount.ForeColor = Color.White

@@ -21,9 +21,7 @@ Partial Public Class frmSavingsRegister
     Private dr As OleDb.OleDbDataReader
     Private sql As String
     Private strAccountName As String
-    Private intLastRow As Integer
     Private intAccountNumber As Integer
-    Private intTransactionNumber As Integer
     Private dsSavingsRegister As DataSet
     Private dsAccountName As DataSet
 #End Region
@@ -61,14 +59,11 @@ Partial Public Class frmSavingsRegister
         ' The amount is moved as typed, cents included.
         AmountTransferred = CDec(txtAmountToTransfer.Text)
 
-        intLastRow = dsSavingsRegister.Tables(0).Rows.Count
-        If intLastRow > 0 Then intTransactionNumber = dsSavingsRegister.Tables(0).Rows(intLastRow - 1)("TransactionNumber")
-
         Dim AccountNumber1 As Integer
         ' The account shown, also when its register is still empty.
         AccountNumber1 = intAccountNumber
 
-        If cboType.SelectedItem = "From" Then ' If transfer is coming IN into current stock
+        If cboType.SelectedItem = "From" Then ' If transfer is coming IN into the current account
             sql = "INSERT INTO tblTransactions"
             sql &= "( AccountNumber, TransactionType, TransactionAmount, TransactionDate,  Description, IsCleared, Category)"
             sql &= "VALUES"
@@ -87,15 +82,15 @@ Partial Public Class frmSavingsRegister
             db = New clsDB
             dsAccountName = db.getDataSet(sql)
 
-            Dim InvestAccountNumber As Integer
+            Dim OtherAccountNumber As Integer
             ' The name lookup is limited to this user's accounts, and the first matching row is
             ' used.
-            InvestAccountNumber = dsAccountName.Tables(0).Rows(0)("AccountNumber")
+            OtherAccountNumber = dsAccountName.Tables(0).Rows(0)("AccountNumber")
 
             sql = "INSERT INTO tblTransactions"
             sql &= "(AccountNumber, TransactionType, TransactionAmount, TransactionDate, Description, IsCleared, Category)"
             sql &= "VALUES"
-            sql &= "(" & InvestAccountNumber & " ,'Debit(-)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+            sql &= "(" & OtherAccountNumber & " ,'Debit(-)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
             db.Execute(sql, AmountTransferred, Now)
 
         Else
@@ -113,13 +108,13 @@ Partial Public Class frmSavingsRegister
             db = New clsDB
             dsAccountName = db.getDataSet(sql)
 
-            Dim InvestAccountNumber As Integer
-            InvestAccountNumber = dsAccountName.Tables(0).Rows(0)("AccountNumber")
+            Dim OtherAccountNumber As Integer
+            OtherAccountNumber = dsAccountName.Tables(0).Rows(0)("AccountNumber")
 
             sql = "INSERT INTO tblTransactions"
             sql &= "(AccountNumber, TransactionType, TransactionAmount, TransactionDate, Description, IsCleared, Category)"
             sql &= "VALUES"
-            sql &= "(" & InvestAccountNumber & " ,'Credit(+)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+            sql &= "(" & OtherAccountNumber & " ,'Credit(+)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
             db.Execute(sql, AmountTransferred, Now)
         End If
 
@@ -178,7 +173,6 @@ Partial Public Class frmSavingsRegister
         dgSavingsRegister.CaptionVisible = False
 
         dgSavingsRegister.Refresh()
-        intLastRow = dsSavingsRegister.Tables(0).Rows.Count
 
         ' With no rows, the balance is zero and the sums are skipped. The account number comes from
         ' the account itself, so that a first transaction or transfer can be booked to it; with no
