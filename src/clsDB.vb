@@ -137,12 +137,12 @@ Public Class clsDB
     End Function
 
 
-    Function close()
+    Sub close()
         If conn IsNot Nothing Then
             conn.Close()
             conn = Nothing
         End If
-    End Function
+    End Sub
 
 #End Region
 End Class

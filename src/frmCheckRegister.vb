@@ -634,7 +634,7 @@ Public Class frmCheckRegister
     ''' selection, CStr(Nothing) yields "", the subquery finds no account, and both grids come back
     ''' empty.
     ''' </summary>
-    Private Function DisplayCheckRegister()
+    Private Sub DisplayCheckRegister()
 
         '----------------------------------------------------------
         ' Display the check register in a datagrid
@@ -783,7 +783,7 @@ Public Class frmCheckRegister
         db.close()
         db = Nothing
 
-    End Function
+    End Sub
 
     ''' <summary>
     ''' The setter fills lstAccounts with Checking accounts only and lstOtherAccounts with every

@@ -105,7 +105,7 @@ Public Class frmEditUser
 
         End If
     End Sub
-    Public Function setUser(ByVal user As String, ByVal fname As String, ByVal lname As String)
+    Public Sub setUser(ByVal user As String, ByVal fname As String, ByVal lname As String)
         oldUser = user
         txtUserName.Text = user
         txtFname.Text = fname
@@ -113,7 +113,7 @@ Public Class frmEditUser
         txtOldPWD.Clear()
         txtPWD.Clear()
         txtPWDConf.Clear()
-    End Function
+    End Sub
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         txtUserName.Clear()

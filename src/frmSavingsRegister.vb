@@ -121,7 +121,7 @@ Partial Public Class frmSavingsRegister
     End Sub
 
 
-    Public Function displaySavingsRegister()
+    Public Sub displaySavingsRegister()
         Dim TotalCredit As Decimal
         Dim TotalDebit As Decimal
         Dim TotalBalance As Decimal
@@ -184,7 +184,7 @@ Partial Public Class frmSavingsRegister
             Dim dsAccount As DataSet = db.getDataSet("SELECT AccountNumber FROM tblAccounts WHERE AccountName=? AND UID=?", CStr(lstAccounts.SelectedItem), uid)
             If dsAccount.Tables(0).Rows.Count > 0 Then intAccountNumber = dsAccount.Tables(0).Rows(0)("AccountNumber")
             db.close()
-            Exit Function
+            Exit Sub
         End If
 
         ' Every row belongs to the same account, so the first row gives its number.
@@ -231,7 +231,7 @@ Partial Public Class frmSavingsRegister
 
         db.close()
         db = Nothing
-    End Function
+    End Sub
 
     Private Sub frmSavingsRegister_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         displaySavingsRegister()
