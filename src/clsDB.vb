@@ -1,4 +1,4 @@
-Imports System.data.OleDb
+Imports System.Data.OleDb
 
 Public Class clsDB
     ''' <summary>

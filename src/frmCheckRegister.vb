@@ -75,14 +75,14 @@ Public Class frmCheckRegister
                 'Debit this account and credit the other account
 
                 'Debit from this account
-                sql = "INSERT INTO " & "tblTransactions"
+                sql = "INSERT INTO tblTransactions"
                 sql = sql & "( AccountNumber, TransactionType, TransactionAmount, TransactionDate,  Description, IsCleared, Category)"
                 sql = sql & "VALUES"
 
                 ' Replace doubles apostrophes so the reason stays inside the SQL string literal:
                 ' rent's becomes rent''s. The amount and Now() go in as values, whatever the
                 ' regional number and date formats.
-                sql = sql & "(" & CStr(intAccountNum1) & ",'Credit(+)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+                sql = sql & "(" & intAccountNum1 & ",'Credit(+)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
 
                 db = New clsDB
                 db.Execute(sql, decAmount, Now())
@@ -92,7 +92,7 @@ Public Class frmCheckRegister
 
                 'Credit this account
                 ' get account number of account to transfer to
-                sql = "SELECT AccountNumber FROM " & "tblAccounts" & " WHERE AccountName='" & Replace(strAccountName, "'", "''") & "' AND UID=" & CStr(uid)
+                sql = "SELECT AccountNumber FROM tblAccounts WHERE AccountName='" & Replace(strAccountName, "'", "''") & "' AND UID=" & uid
                 ' DisplayCheckRegister closes db and sets it to Nothing, so a new clsDB is needed
                 ' before the account lookup.
                 db = New clsDB
@@ -102,23 +102,23 @@ Public Class frmCheckRegister
                 ' supplies the account number.
                 intAccountNum2 = dsAccountName.Tables(0).Rows(0).Item("AccountNumber")
 
-                sql = "INSERT INTO " & "tblTransactions"
+                sql = "INSERT INTO tblTransactions"
                 sql = sql & "(AccountNumber, TransactionType, TransactionAmount, TransactionDate, Description, IsCleared, Category)"
                 sql = sql & "VALUES"
                 ' No refresh follows this insert. The row belongs to the other account, and the
                 ' earlier check keeps that account different from the one shown.
-                sql = sql & "(" & CStr(intAccountNum2) & " ,'Debit(-)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+                sql = sql & "(" & intAccountNum2 & " ,'Debit(-)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
                 db.Execute(sql, decAmount, Now())
 
             Else
                 ' Credit this account and debit the other account
 
                 'Credit this account
-                sql = "INSERT INTO " & "tblTransactions"
+                sql = "INSERT INTO tblTransactions"
                 sql = sql & "( AccountNumber, TransactionType, TransactionAmount, TransactionDate,  Description, IsCleared, Category)"
                 sql = sql & "VALUES"
 
-                sql = sql & "(" & CStr(intAccountNum1) & ",'Debit(-)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+                sql = sql & "(" & intAccountNum1 & ",'Debit(-)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
 
 
                 db = New clsDB
@@ -129,7 +129,7 @@ Public Class frmCheckRegister
 
                 'Debit other account
                 ' get account number of account to transfer to
-                sql = "SELECT * FROM " & "tblAccounts" & " WHERE AccountName='" & Replace(strAccountName, "'", "''") & "' AND UID=" & CStr(uid)
+                sql = "SELECT * FROM tblAccounts WHERE AccountName='" & Replace(strAccountName, "'", "''") & "' AND UID=" & uid
                 ' A new clsDB is needed here because DisplayCheckRegister has just closed db and
                 ' set it to Nothing.
                 db = New clsDB
@@ -138,10 +138,10 @@ Public Class frmCheckRegister
                 intAccountNum2 = dsAccountName.Tables(0).Rows(0).Item("AccountNumber")
 
                 'Debit other account
-                sql = "INSERT INTO " & "tblTransactions"
+                sql = "INSERT INTO tblTransactions"
                 sql = sql & "(AccountNumber, TransactionType, TransactionAmount, TransactionDate, Description, IsCleared, Category)"
                 sql = sql & "VALUES"
-                sql = sql & "(" & CStr(intAccountNum2) & " ,'Credit(+)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+                sql = sql & "(" & intAccountNum2 & " ,'Credit(+)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
                 db.Execute(sql, decAmount, Now())
             End If
         End If
@@ -412,7 +412,7 @@ Public Class frmCheckRegister
         If intResponse = MsgBoxResult.Yes Then
 
             ' Delete record in database
-            sql = "DELETE * FROM " & "tblTransactions WHERE TransactionNumber=" & CStr(intTransactionNum)
+            sql = "DELETE * FROM tblTransactions WHERE TransactionNumber=" & intTransactionNum
             db.Execute(sql)
 
             ' Display Check Register
@@ -464,7 +464,7 @@ Public Class frmCheckRegister
         If intResponse = MsgBoxResult.Yes Then
 
             ' Delete record from database
-            sql = "DELETE * FROM " & "tblMonthlyTransactions WHERE TID=" & CStr(intTID)
+            sql = "DELETE * FROM tblMonthlyTransactions WHERE TID=" & intTID
             db.Execute(sql)
 
             ' Redisplay check register
@@ -583,13 +583,13 @@ Public Class frmCheckRegister
 
 
         ' Get the sum of credits of this category
-        sql = "SELECT SUM(TransactionAmount) AS Credit FROM " & "tblTransactions "
+        sql = "SELECT SUM(TransactionAmount) AS Credit FROM tblTransactions "
         ' The low bound becomes the start of the next day and the high bound the end of its own
         ' day, so a caller passes the day before the first day it wants and the last day it wants.
         ' Both go in as values, whatever the regional date format. strCat goes in without doubled
         ' quotes; its values come from the fixed cboCategories list, and no entry there contains an
         ' apostrophe.
-        sql = sql & "WHERE AccountNumber=" & CStr(intAccountNumber) & " AND TransactionType='Credit(+)' AND IsCleared = TRUE AND Category= '" & strCat & "' AND TransactionDate >= ? AND TransactionDate <= ?;"
+        sql = sql & "WHERE AccountNumber=" & intAccountNumber & " AND TransactionType='Credit(+)' AND IsCleared = TRUE AND Category= '" & strCat & "' AND TransactionDate >= ? AND TransactionDate <= ?;"
 
         db = New clsDB
         dsReport = db.getDataSet(sql, dtLow.Date.AddDays(1), dtHigh.Date.AddDays(1).AddSeconds(-1))
@@ -606,8 +606,8 @@ Public Class frmCheckRegister
         db = Nothing
 
         ' Get the sum of debits of this category
-        sql = "SELECT SUM(TransactionAmount) AS Debit FROM " & "tblTransactions "
-        sql = sql & "WHERE AccountNumber=" & CStr(intAccountNumber) & " AND TransactionType='Debit(-)' AND IsCleared = TRUE AND Category= '" & strCat & "' AND TransactionDate >= ? AND TransactionDate <= ?;"
+        sql = "SELECT SUM(TransactionAmount) AS Debit FROM tblTransactions "
+        sql = sql & "WHERE AccountNumber=" & intAccountNumber & " AND TransactionType='Debit(-)' AND IsCleared = TRUE AND Category= '" & strCat & "' AND TransactionDate >= ? AND TransactionDate <= ?;"
         db = New clsDB
 
         dsReport = db.getDataSet(sql, dtLow.Date.AddDays(1), dtHigh.Date.AddDays(1).AddSeconds(-1))
@@ -643,7 +643,7 @@ Public Class frmCheckRegister
         db = New clsDB
 
         ' Display the check register for the selected account
-        sql = "SELECT * FROM " & "tblTransactions WHERE AccountNumber=" & "(SELECT AccountNumber FROM " & "tblAccounts WHERE AccountName='" & Replace(CStr(lstAccounts.SelectedItem), "'", "''") & "' AND UID=" & CStr(uid) & ")" & "ORDER BY TransactionDate ASC"
+        sql = "SELECT * FROM tblTransactions WHERE AccountNumber=(SELECT AccountNumber FROM tblAccounts WHERE AccountName='" & Replace(CStr(lstAccounts.SelectedItem), "'", "''") & "' AND UID=" & uid & ")ORDER BY TransactionDate ASC"
         ' ORDER BY puts the earliest transaction in row 0. Every row carries the same
         ' AccountNumber, so row 0 serves for the lookup below.
         dsCheckRegister = db.getDataSet(sql)
@@ -704,7 +704,7 @@ Public Class frmCheckRegister
         End If
 
         'Display the monthly transactions for the selected account
-        sql = "SELECT * FROM " & "tblMonthlyTransactions WHERE AccountNumber=" & "(SELECT AccountNumber FROM " & "tblAccounts WHERE AccountName='" & Replace(CStr(lstAccounts.SelectedItem), "'", "''") & "' AND UID=" & CStr(uid) & ")"
+        sql = "SELECT * FROM tblMonthlyTransactions WHERE AccountNumber=(SELECT AccountNumber FROM tblAccounts WHERE AccountName='" & Replace(CStr(lstAccounts.SelectedItem), "'", "''") & "' AND UID=" & uid & ")"
         Dim dsMonthlyTransactions As DataSet = db.getDataSet(sql)
         dgMonthlyTransactions.DataSource = dsMonthlyTransactions.Tables(0)
 
@@ -743,7 +743,7 @@ Public Class frmCheckRegister
         sql = sql & "tblTransactions)"
         ' 'Credit(+)' and 'Debit(-)' must match the stored TransactionType text exactly, or rows
         ' drop out of the balance. Only cleared rows count.
-        sql = sql & "WHERE AccountNumber=" & CStr(intAccountNumber) & " AND TransactionType='Credit(+)' AND IsCleared = TRUE;"
+        sql = sql & "WHERE AccountNumber=" & intAccountNumber & " AND TransactionType='Credit(+)' AND IsCleared = TRUE;"
 
         Dim dsCheckedCredits As DataSet = db.getDataSet(sql)
         If dsCheckedCredits.Tables(0).Rows(0).Item(0) IsNot DBNull.Value Then
@@ -756,7 +756,7 @@ Public Class frmCheckRegister
         Dim decTotalDebits As Decimal
         sql = "SELECT SUM(TransactionAmount) AS Debit FROM("
         sql = sql & "tblTransactions)"
-        sql = sql & "WHERE AccountNumber=" & CStr(intAccountNumber) & " AND TransactionType='Debit(-)' AND IsCleared = TRUE;"
+        sql = sql & "WHERE AccountNumber=" & intAccountNumber & " AND TransactionType='Debit(-)' AND IsCleared = TRUE;"
 
         dsCheckedCredits = db.getDataSet(sql)
 
@@ -804,7 +804,7 @@ Public Class frmCheckRegister
             db = New clsDB
 
             ' Display the users checking accounts in the lstAccounts listbox
-            sql = "SELECT AccountName FROM " & "tblAccounts WHERE UID=" & CStr(uid) & " AND AccountType = 'Checking'"
+            sql = "SELECT AccountName FROM tblAccounts WHERE UID=" & uid & " AND AccountType = 'Checking'"
 
             Dim dr As OleDbDataReader = db.getDataReader(sql)
             lstAccounts.Items.Clear()
@@ -815,7 +815,7 @@ Public Class frmCheckRegister
             dr = Nothing
 
             ' Display all users accounts in the lstOtherAccounts listbox
-            sql = "SELECT AccountName FROM " & "tblAccounts WHERE UID=" & CStr(uid)
+            sql = "SELECT AccountName FROM tblAccounts WHERE UID=" & uid
 
             dr = db.getDataReader(sql)
             lstOtherAccounts.Items.Clear()

@@ -1,5 +1,3 @@
-Imports System.Data
-Imports System.Data.OleDb
 Public Class frmEditSavingsTransaction
 
     Private intTransactionNumber As Integer

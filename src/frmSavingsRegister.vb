@@ -1,6 +1,4 @@
-Imports System.data.odbc
 Imports System.Data.OleDb
-Imports GlassButton
 
 Partial Public Class frmSavingsRegister
 
@@ -18,7 +16,7 @@ Partial Public Class frmSavingsRegister
 
     Private uid As Integer 'User ID of logged in user
     Private db As clsDB
-    Private dr As OleDb.OleDbDataReader
+    Private dr As OleDbDataReader
     Private sql As String
     Private strAccountName As String
     Private intAccountNumber As Integer
