@@ -19,14 +19,14 @@ Partial Class frmAbout
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     Friend WithEvents lblVersion As System.Windows.Forms.Label
-    Friend WithEvents lblV As System.Windows.Forms.Label
+    Friend WithEvents lblVersionLabel As System.Windows.Forms.Label
     Friend WithEvents btnReturn As GlassButton.GlassButton
     Friend WithEvents imgCompany As System.Windows.Forms.PictureBox
     Friend WithEvents lblAbout As System.Windows.Forms.Label
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(frmAbout))
         Me.lblVersion = New System.Windows.Forms.Label()
-        Me.lblV = New System.Windows.Forms.Label()
+        Me.lblVersionLabel = New System.Windows.Forms.Label()
         Me.imgCompany = New System.Windows.Forms.PictureBox()
         Me.btnReturn = New GlassButton.GlassButton()
         Me.lblAbout = New System.Windows.Forms.Label()
@@ -40,14 +40,14 @@ Partial Class frmAbout
         Me.lblVersion.TabIndex = 1
         Me.lblVersion.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'lblV
+        'lblVersionLabel
         '
-        Me.lblV.Location = New System.Drawing.Point(0, 64)
-        Me.lblV.Name = "lblV"
-        Me.lblV.Size = New System.Drawing.Size(56, 23)
-        Me.lblV.TabIndex = 2
-        Me.lblV.Text = "Version:"
-        Me.lblV.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblVersionLabel.Location = New System.Drawing.Point(0, 64)
+        Me.lblVersionLabel.Name = "lblVersionLabel"
+        Me.lblVersionLabel.Size = New System.Drawing.Size(56, 23)
+        Me.lblVersionLabel.TabIndex = 2
+        Me.lblVersionLabel.Text = "Version:"
+        Me.lblVersionLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'imgCompany
         '
@@ -97,7 +97,7 @@ Partial Class frmAbout
         Me.BackColor = System.Drawing.Color.Gray
         Me.ClientSize = New System.Drawing.Size(292, 266)
         Me.Controls.Add(Me.btnReturn)
-        Me.Controls.Add(Me.lblV)
+        Me.Controls.Add(Me.lblVersionLabel)
         Me.Controls.Add(Me.lblVersion)
         Me.Controls.Add(Me.imgCompany)
         Me.Controls.Add(Me.lblAbout)

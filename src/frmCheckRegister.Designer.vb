@@ -33,7 +33,7 @@ Partial Class frmCheckRegister
     Friend WithEvents lblLastTotal As System.Windows.Forms.Label
     Friend WithEvents lblCurrentTotal As System.Windows.Forms.Label
     Friend WithEvents lbl6LastTotal As System.Windows.Forms.Label
-    Friend WithEvents lbl5Lasttotal As System.Windows.Forms.Label
+    Friend WithEvents lbl5LastTotal As System.Windows.Forms.Label
     Friend WithEvents lbl4LastTotal As System.Windows.Forms.Label
     Friend WithEvents lbl3LastTotal As System.Windows.Forms.Label
     Friend WithEvents lbl2LastTotal As System.Windows.Forms.Label
@@ -81,7 +81,7 @@ Partial Class frmCheckRegister
         Me.btnDeleteMonthly = New GlassButton.GlassButton()
         Me.grpReports = New System.Windows.Forms.GroupBox()
         Me.lbl6LastTotal = New System.Windows.Forms.Label()
-        Me.lbl5Lasttotal = New System.Windows.Forms.Label()
+        Me.lbl5LastTotal = New System.Windows.Forms.Label()
         Me.lbl4LastTotal = New System.Windows.Forms.Label()
         Me.lbl3LastTotal = New System.Windows.Forms.Label()
         Me.lbl2LastTotal = New System.Windows.Forms.Label()
@@ -328,7 +328,7 @@ Partial Class frmCheckRegister
         'grpReports
         '
         Me.grpReports.Controls.Add(Me.lbl6LastTotal)
-        Me.grpReports.Controls.Add(Me.lbl5Lasttotal)
+        Me.grpReports.Controls.Add(Me.lbl5LastTotal)
         Me.grpReports.Controls.Add(Me.lbl4LastTotal)
         Me.grpReports.Controls.Add(Me.lbl3LastTotal)
         Me.grpReports.Controls.Add(Me.lbl2LastTotal)
@@ -364,14 +364,14 @@ Partial Class frmCheckRegister
         Me.lbl6LastTotal.TabIndex = 19
         Me.lbl6LastTotal.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'lbl5Lasttotal
+        'lbl5LastTotal
         '
-        Me.lbl5Lasttotal.ForeColor = System.Drawing.Color.White
-        Me.lbl5Lasttotal.Location = New System.Drawing.Point(336, 176)
-        Me.lbl5Lasttotal.Name = "lbl5Lasttotal"
-        Me.lbl5Lasttotal.Size = New System.Drawing.Size(64, 24)
-        Me.lbl5Lasttotal.TabIndex = 18
-        Me.lbl5Lasttotal.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lbl5LastTotal.ForeColor = System.Drawing.Color.White
+        Me.lbl5LastTotal.Location = New System.Drawing.Point(336, 176)
+        Me.lbl5LastTotal.Name = "lbl5LastTotal"
+        Me.lbl5LastTotal.Size = New System.Drawing.Size(64, 24)
+        Me.lbl5LastTotal.TabIndex = 18
+        Me.lbl5LastTotal.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'lbl4LastTotal
         '

@@ -184,7 +184,7 @@ Public Class frmCheckRegister
             lbl4LastTotalLabel.Text = ""
             lbl4LastTotal.Text = ""
             lbl5LastTotalLabel.Text = ""
-            lbl5Lasttotal.Text = ""
+            lbl5LastTotal.Text = ""
             lbl6LastTotalLabel.Text = ""
             lbl6LastTotal.Text = ""
             ' This forces the blanked labels and "Generating Report..." to paint before the
@@ -260,11 +260,11 @@ Public Class frmCheckRegister
                 report = getReportTotal(strCat, dt4.AddDays(-dt4.Day), dt4.AddDays(DateTime.DaysInMonth(dt4.Year, dt4.Month) - dt4.Day))
                 lbl5LastTotalLabel.Text = MonthName(dt4.Month, False) & "'s total for " & strCat & ":"
                 If report < 0 Then
-                    lbl5Lasttotal.ForeColor = Color.Red
-                    lbl5Lasttotal.Text = "-" & FormatCurrency(-report, 2)
+                    lbl5LastTotal.ForeColor = Color.Red
+                    lbl5LastTotal.Text = "-" & FormatCurrency(-report, 2)
                 Else
-                    lbl5Lasttotal.ForeColor = Color.White
-                    lbl5Lasttotal.Text = FormatCurrency(report, 2)
+                    lbl5LastTotal.ForeColor = Color.White
+                    lbl5LastTotal.Text = FormatCurrency(report, 2)
                 End If
 
                 report = getReportTotal(strCat, dt5.AddDays(-dt5.Day), dt5.AddDays(DateTime.DaysInMonth(dt5.Year, dt5.Month) - dt5.Day))
@@ -364,11 +364,11 @@ Public Class frmCheckRegister
                 report = getReportTotal(strCat, dt4.AddDays(-1), dt4.AddYears(1).AddDays(-1))
                 lbl5LastTotalLabel.Text = dt4.Year & "'s total for " & strCat & ":"
                 If report < 0 Then
-                    lbl5Lasttotal.ForeColor = Color.Red
-                    lbl5Lasttotal.Text = "-" & FormatCurrency(-report, 2)
+                    lbl5LastTotal.ForeColor = Color.Red
+                    lbl5LastTotal.Text = "-" & FormatCurrency(-report, 2)
                 Else
-                    lbl5Lasttotal.ForeColor = Color.White
-                    lbl5Lasttotal.Text = FormatCurrency(report, 2)
+                    lbl5LastTotal.ForeColor = Color.White
+                    lbl5LastTotal.Text = FormatCurrency(report, 2)
                 End If
 
                 report = getReportTotal(strCat, dt5.AddDays(-1), dt5.AddYears(1).AddDays(-1))
@@ -542,7 +542,7 @@ Public Class frmCheckRegister
             lbl4LastTotalLabel.Text = ""
             lbl4LastTotal.Text = ""
             lbl5LastTotalLabel.Text = ""
-            lbl5Lasttotal.Text = ""
+            lbl5LastTotal.Text = ""
             lbl6LastTotalLabel.Text = ""
             lbl6LastTotal.Text = ""
         End If

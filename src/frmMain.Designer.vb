@@ -31,7 +31,7 @@ Partial Class frmMain
     Friend WithEvents mnuPlanLongTerm As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTools As System.Windows.Forms.MenuItem
     Friend WithEvents mnuToolsNetWorth As System.Windows.Forms.MenuItem
-    Friend WithEvents mnuToolsFinancal As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuToolsFinancial As System.Windows.Forms.MenuItem
     Friend WithEvents mnuToolsUsers As System.Windows.Forms.MenuItem
     Friend WithEvents mnuHelp As System.Windows.Forms.MenuItem
     Friend WithEvents mnuHelpAbout As System.Windows.Forms.MenuItem
@@ -48,7 +48,7 @@ Partial Class frmMain
     Friend WithEvents btnExit As GlassButton.GlassButton
     Friend WithEvents mnuToolsAccount As System.Windows.Forms.MenuItem
     Friend WithEvents btnAccounts As GlassButton.GlassButton
-    Friend WithEvents mnuMAD As System.Windows.Forms.MainMenu
+    Friend WithEvents mnuMain As System.Windows.Forms.MainMenu
     Friend WithEvents lblSR As System.Windows.Forms.Label
     Friend WithEvents lblCR As System.Windows.Forms.Label
     Friend WithEvents lblLO As System.Windows.Forms.Label
@@ -66,7 +66,7 @@ Partial Class frmMain
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(frmMain))
-        Me.mnuMAD = New System.Windows.Forms.MainMenu()
+        Me.mnuMain = New System.Windows.Forms.MainMenu()
         Me.mnuFile = New System.Windows.Forms.MenuItem()
         Me.mnuFileLogOff = New System.Windows.Forms.MenuItem()
         Me.mnuFileExit = New System.Windows.Forms.MenuItem()
@@ -80,7 +80,7 @@ Partial Class frmMain
         Me.mnuPlanLongTerm = New System.Windows.Forms.MenuItem()
         Me.mnuTools = New System.Windows.Forms.MenuItem()
         Me.mnuToolsNetWorth = New System.Windows.Forms.MenuItem()
-        Me.mnuToolsFinancal = New System.Windows.Forms.MenuItem()
+        Me.mnuToolsFinancial = New System.Windows.Forms.MenuItem()
         Me.mnuToolsUsers = New System.Windows.Forms.MenuItem()
         Me.mnuToolsAccount = New System.Windows.Forms.MenuItem()
         Me.mnuHelp = New System.Windows.Forms.MenuItem()
@@ -116,9 +116,9 @@ Partial Class frmMain
         Me.grpTools.SuspendLayout()
         Me.SuspendLayout()
         '
-        'mnuMAD
+        'mnuMain
         '
-        Me.mnuMAD.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuFile, Me.mnuRegister, Me.mnuPlan, Me.mnuTools, Me.mnuHelp})
+        Me.mnuMain.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuFile, Me.mnuRegister, Me.mnuPlan, Me.mnuTools, Me.mnuHelp})
         '
         'mnuFile
         '
@@ -181,7 +181,7 @@ Partial Class frmMain
         'mnuTools
         '
         Me.mnuTools.Index = 3
-        Me.mnuTools.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuToolsNetWorth, Me.mnuToolsFinancal, Me.mnuToolsUsers, Me.mnuToolsAccount})
+        Me.mnuTools.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuToolsNetWorth, Me.mnuToolsFinancial, Me.mnuToolsUsers, Me.mnuToolsAccount})
         Me.mnuTools.Text = "Tools"
         '
         'mnuToolsNetWorth
@@ -189,10 +189,10 @@ Partial Class frmMain
         Me.mnuToolsNetWorth.Index = 0
         Me.mnuToolsNetWorth.Text = "Net Worth Calculator"
         '
-        'mnuToolsFinancal
+        'mnuToolsFinancial
         '
-        Me.mnuToolsFinancal.Index = 1
-        Me.mnuToolsFinancal.Text = "Financial Statistics"
+        Me.mnuToolsFinancial.Index = 1
+        Me.mnuToolsFinancial.Text = "Financial Statistics"
         '
         'mnuToolsUsers
         '
@@ -619,7 +619,7 @@ Partial Class frmMain
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
-        Me.Menu = Me.mnuMAD
+        Me.Menu = Me.mnuMain
         Me.Name = "frmMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "WelleTor"

@@ -149,7 +149,7 @@ Public Class frmMain
         calculator.Show()
         Me.Hide()
     End Sub
-    Private Sub mnuToolsFinancal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuToolsFinancal.Click
+    Private Sub mnuToolsFinancial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuToolsFinancial.Click
         Dim calculator As New frmFinancialStatistics
         Me.AddOwnedForm(calculator)
         calculator.Show()

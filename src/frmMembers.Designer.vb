@@ -18,8 +18,8 @@ Partial Class frmMembers
     Friend WithEvents lblFirstName As System.Windows.Forms.Label
     Friend WithEvents lblLastName As System.Windows.Forms.Label
     Friend WithEvents lstMembers As System.Windows.Forms.ListBox
-    Friend WithEvents lblf As System.Windows.Forms.Label
-    Friend WithEvents lbll As System.Windows.Forms.Label
+    Friend WithEvents lblFirstNameLabel As System.Windows.Forms.Label
+    Friend WithEvents lblLastNameLabel As System.Windows.Forms.Label
     Friend WithEvents lblAccounts As System.Windows.Forms.Label
     Friend WithEvents dgAccountInfo As System.Windows.Forms.DataGrid
     Friend WithEvents btnAdd As GlassButton.GlassButton
@@ -37,8 +37,8 @@ Partial Class frmMembers
         Me.lstMembers = New System.Windows.Forms.ListBox
         Me.lblFirstName = New System.Windows.Forms.Label
         Me.lblLastName = New System.Windows.Forms.Label
-        Me.lblf = New System.Windows.Forms.Label
-        Me.lbll = New System.Windows.Forms.Label
+        Me.lblFirstNameLabel = New System.Windows.Forms.Label
+        Me.lblLastNameLabel = New System.Windows.Forms.Label
         Me.dgAccountInfo = New System.Windows.Forms.DataGrid
         Me.lblAccounts = New System.Windows.Forms.Label
         Me.btnAdd = New GlassButton.GlassButton
@@ -77,27 +77,27 @@ Partial Class frmMembers
         Me.lblLastName.Size = New System.Drawing.Size(104, 16)
         Me.lblLastName.TabIndex = 3
         '
-        'lblf
+        'lblFirstNameLabel
         '
-        Me.lblf.BackColor = System.Drawing.Color.Transparent
-        Me.lblf.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblf.ForeColor = System.Drawing.Color.White
-        Me.lblf.Location = New System.Drawing.Point(152, 32)
-        Me.lblf.Name = "lblf"
-        Me.lblf.Size = New System.Drawing.Size(72, 16)
-        Me.lblf.TabIndex = 4
-        Me.lblf.Text = "First Name:"
+        Me.lblFirstNameLabel.BackColor = System.Drawing.Color.Transparent
+        Me.lblFirstNameLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblFirstNameLabel.ForeColor = System.Drawing.Color.White
+        Me.lblFirstNameLabel.Location = New System.Drawing.Point(152, 32)
+        Me.lblFirstNameLabel.Name = "lblFirstNameLabel"
+        Me.lblFirstNameLabel.Size = New System.Drawing.Size(72, 16)
+        Me.lblFirstNameLabel.TabIndex = 4
+        Me.lblFirstNameLabel.Text = "First Name:"
         '
-        'lbll
+        'lblLastNameLabel
         '
-        Me.lbll.BackColor = System.Drawing.Color.Transparent
-        Me.lbll.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lbll.ForeColor = System.Drawing.Color.White
-        Me.lbll.Location = New System.Drawing.Point(152, 56)
-        Me.lbll.Name = "lbll"
-        Me.lbll.Size = New System.Drawing.Size(64, 16)
-        Me.lbll.TabIndex = 5
-        Me.lbll.Text = "Last Name:"
+        Me.lblLastNameLabel.BackColor = System.Drawing.Color.Transparent
+        Me.lblLastNameLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblLastNameLabel.ForeColor = System.Drawing.Color.White
+        Me.lblLastNameLabel.Location = New System.Drawing.Point(152, 56)
+        Me.lblLastNameLabel.Name = "lblLastNameLabel"
+        Me.lblLastNameLabel.Size = New System.Drawing.Size(64, 16)
+        Me.lblLastNameLabel.TabIndex = 5
+        Me.lblLastNameLabel.Text = "Last Name:"
         '
         'dgAccountInfo
         '
@@ -228,8 +228,8 @@ Partial Class frmMembers
         Me.Controls.Add(Me.btnDelete)
         Me.Controls.Add(Me.lblAccounts)
         Me.Controls.Add(Me.dgAccountInfo)
-        Me.Controls.Add(Me.lbll)
-        Me.Controls.Add(Me.lblf)
+        Me.Controls.Add(Me.lblLastNameLabel)
+        Me.Controls.Add(Me.lblFirstNameLabel)
         Me.Controls.Add(Me.lblLastName)
         Me.Controls.Add(Me.lblFirstName)
         Me.Controls.Add(Me.lstMembers)

@@ -24,7 +24,7 @@ Partial Class frmPersonalBudgetPlanner
     Friend WithEvents txtHousing As System.Windows.Forms.TextBox
     Friend WithEvents txtUtilities As System.Windows.Forms.TextBox
     Friend WithEvents txtFood As System.Windows.Forms.TextBox
-    Friend WithEvents txTtransportation As System.Windows.Forms.TextBox
+    Friend WithEvents txtTransportation As System.Windows.Forms.TextBox
     Friend WithEvents txtEntertainment As System.Windows.Forms.TextBox
     Friend WithEvents txtMedical As System.Windows.Forms.TextBox
     Friend WithEvents txtInsurance As System.Windows.Forms.TextBox
@@ -37,7 +37,7 @@ Partial Class frmPersonalBudgetPlanner
     Friend WithEvents btnCalculate As GlassButton.GlassButton
     Friend WithEvents lblSalary As System.Windows.Forms.Label
     Friend WithEvents lblUtilities As System.Windows.Forms.Label
-    Friend WithEvents lblEnetertainment As System.Windows.Forms.Label
+    Friend WithEvents lblEntertainment As System.Windows.Forms.Label
     Friend WithEvents lblMedical As System.Windows.Forms.Label
     Friend WithEvents lblClothing As System.Windows.Forms.Label
     Friend WithEvents lblMiscellaneous As System.Windows.Forms.Label
@@ -52,7 +52,7 @@ Partial Class frmPersonalBudgetPlanner
         Me.lblUtilities = New System.Windows.Forms.Label
         Me.lblFood = New System.Windows.Forms.Label
         Me.lblTransportation = New System.Windows.Forms.Label
-        Me.lblEnetertainment = New System.Windows.Forms.Label
+        Me.lblEntertainment = New System.Windows.Forms.Label
         Me.lblMedical = New System.Windows.Forms.Label
         Me.lblInsurance = New System.Windows.Forms.Label
         Me.lblClothing = New System.Windows.Forms.Label
@@ -61,7 +61,7 @@ Partial Class frmPersonalBudgetPlanner
         Me.txtHousing = New System.Windows.Forms.TextBox
         Me.txtUtilities = New System.Windows.Forms.TextBox
         Me.txtFood = New System.Windows.Forms.TextBox
-        Me.txTtransportation = New System.Windows.Forms.TextBox
+        Me.txtTransportation = New System.Windows.Forms.TextBox
         Me.txtEntertainment = New System.Windows.Forms.TextBox
         Me.txtMedical = New System.Windows.Forms.TextBox
         Me.txtInsurance = New System.Windows.Forms.TextBox
@@ -127,15 +127,15 @@ Partial Class frmPersonalBudgetPlanner
         Me.lblTransportation.Text = "Transportation"
         Me.lblTransportation.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'lblEnetertainment
+        'lblEntertainment
         '
-        Me.lblEnetertainment.ForeColor = System.Drawing.Color.White
-        Me.lblEnetertainment.Location = New System.Drawing.Point(16, 168)
-        Me.lblEnetertainment.Name = "lblEnetertainment"
-        Me.lblEnetertainment.Size = New System.Drawing.Size(80, 20)
-        Me.lblEnetertainment.TabIndex = 5
-        Me.lblEnetertainment.Text = "Entertainment"
-        Me.lblEnetertainment.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblEntertainment.ForeColor = System.Drawing.Color.White
+        Me.lblEntertainment.Location = New System.Drawing.Point(16, 168)
+        Me.lblEntertainment.Name = "lblEntertainment"
+        Me.lblEntertainment.Size = New System.Drawing.Size(80, 20)
+        Me.lblEntertainment.TabIndex = 5
+        Me.lblEntertainment.Text = "Entertainment"
+        Me.lblEntertainment.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'lblMedical
         '
@@ -214,14 +214,14 @@ Partial Class frmPersonalBudgetPlanner
         Me.txtFood.TabIndex = 3
         Me.txtFood.Text = ""
         '
-        'txTtransportation
+        'txtTransportation
         '
-        Me.txTtransportation.AutoSize = False
-        Me.txTtransportation.Location = New System.Drawing.Point(120, 136)
-        Me.txTtransportation.Name = "txTtransportation"
-        Me.txTtransportation.Size = New System.Drawing.Size(93, 20)
-        Me.txTtransportation.TabIndex = 4
-        Me.txTtransportation.Text = ""
+        Me.txtTransportation.AutoSize = False
+        Me.txtTransportation.Location = New System.Drawing.Point(120, 136)
+        Me.txtTransportation.Name = "txtTransportation"
+        Me.txtTransportation.Size = New System.Drawing.Size(93, 20)
+        Me.txtTransportation.TabIndex = 4
+        Me.txtTransportation.Text = ""
         '
         'txtEntertainment
         '
@@ -393,7 +393,7 @@ Partial Class frmPersonalBudgetPlanner
         Me.Controls.Add(Me.txtInsurance)
         Me.Controls.Add(Me.txtMedical)
         Me.Controls.Add(Me.txtEntertainment)
-        Me.Controls.Add(Me.txTtransportation)
+        Me.Controls.Add(Me.txtTransportation)
         Me.Controls.Add(Me.txtFood)
         Me.Controls.Add(Me.txtUtilities)
         Me.Controls.Add(Me.txtHousing)
@@ -402,7 +402,7 @@ Partial Class frmPersonalBudgetPlanner
         Me.Controls.Add(Me.lblClothing)
         Me.Controls.Add(Me.lblInsurance)
         Me.Controls.Add(Me.lblMedical)
-        Me.Controls.Add(Me.lblEnetertainment)
+        Me.Controls.Add(Me.lblEntertainment)
         Me.Controls.Add(Me.lblTransportation)
         Me.Controls.Add(Me.lblFood)
         Me.Controls.Add(Me.lblUtilities)

@@ -68,10 +68,10 @@ Public Class frmPersonalBudgetPlanner
                                     If FoodNum < System.Decimal.Zero Then
                                         MsgBox("Please enter a positive number for The Food Cost")
                                     Else
-                                        If IsNumeric(txTtransportation.Text) = False Then
+                                        If IsNumeric(txtTransportation.Text) = False Then
                                             MsgBox("Please Enter a number for The Transportation Cost")
                                         Else
-                                            TransportationNum = CDec(txTtransportation.Text)
+                                            TransportationNum = CDec(txtTransportation.Text)
                                             'This code will enable us to let the program counting a positive number
                                             If TransportationNum < System.Decimal.Zero Then
                                                 MsgBox("Please enter a positive number for The Transportation Cost")
@@ -181,7 +181,7 @@ Public Class frmPersonalBudgetPlanner
         txtHousing.Text = 0
         txtUtilities.Text = 0
         txtFood.Text = 0
-        txTtransportation.Text = 0
+        txtTransportation.Text = 0
         txtEntertainment.Text = 0
         txtMedical.Text = 0
         txtInsurance.Text = 0
@@ -219,7 +219,7 @@ Public Class frmPersonalBudgetPlanner
         txtHousing.Text = 0
         txtUtilities.Text = 0
         txtFood.Text = 0
-        txTtransportation.Text = 0
+        txtTransportation.Text = 0
         txtEntertainment.Text = 0
         txtMedical.Text = 0
         txtInsurance.Text = 0

@@ -104,7 +104,7 @@ Public Class UserTests
         Dim main As frmMain = SignIn("ann")
         Dim openers As Object() = {main.btnCheckRegister, main.mnuRegisterCheckReg, main.btnSavingRegister, main.mnuRegisterSaveReg,
             main.btnSavingPlanner, main.mnuPlanSav, main.btnBorrowingPlanner, main.mnuPlanBorrow, main.btnBudgetPlanner, main.mnuPlanPersonal,
-            main.btnLongTerm, main.mnuPlanLongTerm, main.btnNetWorth, main.mnuToolsNetWorth, main.btnFinancialStatistics, main.mnuToolsFinancal,
+            main.btnLongTerm, main.mnuPlanLongTerm, main.btnNetWorth, main.mnuToolsNetWorth, main.btnFinancialStatistics, main.mnuToolsFinancial,
             main.btnUsers, main.mnuToolsUsers, main.btnAccounts, main.mnuToolsAccount}
         Dim screens As String() = {"frmCheckRegister", "frmSavingsRegister", "frmSavingsPlanner", "frmBorrowingPlanner", "frmPersonalBudgetPlanner",
             "frmLongTermObligation", "frmNetWorthCalc", "frmFinancialStatistics", "frmMembers", "frmAccounts"}
