@@ -11,7 +11,6 @@ Public Class frmAddAccount
 
     Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
 
-        'Z Objects
         txtAccountNumber.Clear()
         txtAccountName.Clear()
         cmbAccountType.SelectedIndex = 0
@@ -21,7 +20,6 @@ Public Class frmAddAccount
         txtBalance.Clear()
         chkHidden.Checked = False
 
-        'Z From
         If Owner.Name Is "frmAddUser" Then
             Owner.Owner.Show() 'Show frmUsers
             Me.Dispose() 'Dispose frmAddAccount
@@ -33,7 +31,6 @@ Public Class frmAddAccount
     End Sub
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
-        'Z Objects
         txtAccountNumber.Clear()
         txtAccountName.Clear()
         cmbAccountType.SelectedIndex = 0
@@ -58,7 +55,6 @@ Public Class frmAddAccount
         If txtAccountNumber.Text = "" Then
             MsgBox("Please Enter an Account Number", MsgBoxStyle.Exclamation, "Add Account")
 
-            'Z Objects
             txtAccountNumber.Clear()
             txtAccountNumber.Focus()
             Exit Sub
@@ -70,7 +66,6 @@ Public Class frmAddAccount
             If AccountNumber < 0 Then
                 MsgBox("Please Enter a Non-Negative Value for Account Number", MsgBoxStyle.Exclamation, "Add Account")
 
-                'Z Objects
                 txtAccountNumber.Clear()
                 txtAccountNumber.Focus()
                 Exit Sub
@@ -79,7 +74,6 @@ Public Class frmAddAccount
         Else
             MsgBox("Please Enter a Numeric Value for Account Number", MsgBoxStyle.Exclamation, "Add Account") 'Display Error Message
 
-            'Z Objects
             txtAccountNumber.Clear()
             txtAccountNumber.Focus()
             Exit Sub
@@ -89,7 +83,6 @@ Public Class frmAddAccount
         If txtAccountName.Text = "" Then
             MsgBox("Please Enter an Account Name", MsgBoxStyle.Exclamation, "Add Account")
 
-            'Z Objects
             txtAccountName.Focus()
             Exit Sub
         Else
@@ -101,7 +94,6 @@ Public Class frmAddAccount
             If txtInterest.Text = "" Then
                 MsgBox("Please Enter an Interst Amount for your Savings Account", MsgBoxStyle.Exclamation, "Add Account")
 
-                'Z Objects
                 txtInterest.Clear()
                 txtInterest.Focus()
                 Exit Sub
@@ -110,7 +102,6 @@ Public Class frmAddAccount
                 If Intrest < 0 Then
                     MsgBox("Please Enter a Non-Negative Value for Interest", MsgBoxStyle.Exclamation, "Add Account")
 
-                    'Z Objects
                     txtInterest.Clear()
                     txtInterest.Focus()
                     Exit Sub
@@ -118,7 +109,6 @@ Public Class frmAddAccount
             Else
                 MsgBox("Please Enter Numeric Value for an Interest Amount", MsgBoxStyle.Exclamation, "Add Account")
 
-                'Z Objects
                 txtInterest.Clear()
                 txtInterest.Focus()
                 Exit Sub
@@ -133,7 +123,6 @@ Public Class frmAddAccount
                 If txtWithFee.Text < 0 Then
                     MsgBox("Please Enter a Non-Negative Value for The Withdrawal Fee", MsgBoxStyle.Exclamation, "Add Account")
 
-                    'Z Objects
                     txtWithFee.Clear()
                     txtWithFee.Focus()
                     Exit Sub
@@ -141,7 +130,6 @@ Public Class frmAddAccount
             Else
                 MsgBox("Please Enter a Numeric Value for The Withdrawal Fee", MsgBoxStyle.Exclamation, "Add Account")
 
-                'Z Objects
                 txtWithFee.Clear()
                 txtWithFee.Focus()
                 Exit Sub
@@ -157,7 +145,6 @@ Public Class frmAddAccount
         Else
             MsgBox("Please Enter a Numeric Value for Initial Balance", MsgBoxStyle.Exclamation, "Add Account")
 
-            'Z Objects
             txtBalance.Clear()
             txtBalance.Focus()
             Exit Sub
@@ -167,19 +154,16 @@ Public Class frmAddAccount
         DBase = New clsDB()
 
         'Check if Account Number is Unique
-        SQL = "SELECT AccountNumber FROM tblAccounts WHERE AccountNumber=" & AccountNumber & ""
+        SQL = "SELECT AccountNumber FROM tblAccounts WHERE AccountNumber=" & AccountNumber
         Records = DBase.getDataSet(SQL)
 
-        'Declaration
         If Records.Tables(0).Rows.Count <> 0 Then 'Check if AccountNumber Exists
             ' On a duplicate, only the number field is cleared, so the other entries can be kept.
             MsgBox("The Account Number """ & AccountNumber & """ Already Exists. Please enter a New Account Number", MsgBoxStyle.Information, "Add Account")
 
-            'Z Objects
             txtAccountNumber.Clear() 'Clear Textbox
             txtAccountNumber.Focus()
 
-            'Controls
             Records.Dispose() 'Release DataSet
             Records = Nothing 'Establish for garbage collection
             DBase.close() 'Close Connection
@@ -194,9 +178,7 @@ Public Class frmAddAccount
             ' number formats. The Hidden value is written as the text True or False.
             SQL = SQL & "(" & AccountNumber & ", " & uid & ",'" & Replace(AccountName, "'", "''") & "','" & cmbAccountType.SelectedItem & "', '" & Replace(txtLocation.Text, "'", "''") & "', ?, ?, ?, " & chkHidden.Checked & ")"
 
-            'Modules
             If DBase.Execute(SQL, Now.Date, Intrest, WithdrawalFee) = True Then 'Insert into tblAccounts
-                'Declaration
                 SQL = "INSERT INTO tblTransactions"
                 SQL = SQL & "(AccountNumber, TransactionType, TransactionAmount, TransactionDate, Description, IsCleared)"
                 SQL = SQL & "VALUES"
@@ -204,7 +186,6 @@ Public Class frmAddAccount
                 ' CreationDate keeps only the date.
                 SQL = SQL & "(" & AccountNumber & ", 'Credit(+)', ?, ?, 'Start Balance', TRUE)"
 
-                'Modules
                 If DBase.Execute(SQL, Balance, Now) = True Then 'If Insert into tblTransaction is Succesful;
                     MsgBox("New Account was Succesfully Created!", MsgBoxStyle.Information, "Account Created!")
 
@@ -231,12 +212,11 @@ Public Class frmAddAccount
             Records = Nothing 'Establish for garbage collection
             DBase.close() 'Close DBase Connection
             DBase = Nothing 'Establish for garbage collection
-        End If 'End Declaration
+        End If
 
     End Sub
 
     Private Sub frmAddAccount_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
-        'Z Objects
         txtAccountNumber.Clear()
         txtAccountName.Clear()
         cmbAccountType.SelectedIndex = 0
