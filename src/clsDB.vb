@@ -4,7 +4,7 @@ Public Class clsDB
     ''' <summary>
     ''' Relative path, resolved from the process's current directory.
     ''' </summary>
-    Dim connectionString As String = "Provider=Microsoft.Jet.OlEDB.4.0; " & _
+    Dim connectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0; " & _
                                      "Data Source=DB\Capstone.mdb"
 
 #Region "Methods" '----- Methods -----
@@ -18,7 +18,7 @@ Public Class clsDB
     ''' Shared between getDataSet and UpdateDataSet, so a save reuses the adapter and SELECT from
     ''' the most recent getDataSet call.
     ''' </summary>
-    Dim cmd As OleDbDataAdapter
+    Dim adapter As OleDbDataAdapter
 
 
     ''' <summary>
@@ -30,14 +30,14 @@ Public Class clsDB
         Try
             conn = New OleDbConnection(connectionString)
             conn.Open()
-            cmd = New OleDbDataAdapter(sql, conn)
+            adapter = New OleDbDataAdapter(sql, conn)
             ' Each value fills the next "?" in sql.
             For Each value As Object In values
-                cmd.SelectCommand.Parameters.AddWithValue("?", value)
+                adapter.SelectCommand.Parameters.AddWithValue("?", value)
             Next
 
             Dim ds As DataSet = New DataSet
-            cmd.Fill(ds)
+            adapter.Fill(ds)
 
             Return ds
 
@@ -91,8 +91,8 @@ Public Class clsDB
 
         Try
 
-            Dim cb As OleDbCommandBuilder = New OleDbCommandBuilder(cmd)
-            cmd.Update(ds.Tables(0))
+            Dim cb As OleDbCommandBuilder = New OleDbCommandBuilder(adapter)
+            adapter.Update(ds.Tables(0))
             Return True
 
         Catch ex As Exception
