@@ -43,8 +43,7 @@ Public Class frmCheckRegister
 
     Private Sub btnTransfer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTransfer.Click
 
-        Dim intAccountNum1 As Integer
-        Dim intAccountNum2 As Integer
+        Dim intOtherAccountNumber As Integer
         Dim decAmount As Decimal
 
         ' Error checking
@@ -64,9 +63,6 @@ Public Class frmCheckRegister
             ' The amount is moved as typed, cents included.
             decAmount = CDec(txtAmountToTransfer.Text)
 
-            'GetAccount number of selected item
-            ' The account shown, also when its register is still empty.
-            intAccountNum1 = intAccountNumber
             ' With "From", this account gets the Credit(+) row and the other account gets the
             ' Debit(-) row. With "To", or any other text, it is the reverse. Both rows are marked
             ' cleared and filed under 'Transfer', so they count in the balance and in the Transfer
@@ -82,7 +78,7 @@ Public Class frmCheckRegister
                 ' Replace doubles apostrophes so the reason stays inside the SQL string literal:
                 ' rent's becomes rent''s. The amount and Now() go in as values, whatever the
                 ' regional number and date formats.
-                sql = sql & "(" & intAccountNum1 & ",'Credit(+)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+                sql = sql & "(" & intAccountNumber & ",'Credit(+)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
 
                 db = New clsDB
                 db.Execute(sql, decAmount, Now())
@@ -100,14 +96,14 @@ Public Class frmCheckRegister
 
                 ' The lookup matches on this user's account name, so the first row with that name
                 ' supplies the account number.
-                intAccountNum2 = dsAccountName.Tables(0).Rows(0).Item("AccountNumber")
+                intOtherAccountNumber = dsAccountName.Tables(0).Rows(0).Item("AccountNumber")
 
                 sql = "INSERT INTO tblTransactions"
                 sql = sql & "(AccountNumber, TransactionType, TransactionAmount, TransactionDate, Description, IsCleared, Category)"
                 sql = sql & "VALUES"
                 ' No refresh follows this insert. The row belongs to the other account, and the
                 ' earlier check keeps that account different from the one shown.
-                sql = sql & "(" & intAccountNum2 & " ,'Debit(-)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+                sql = sql & "(" & intOtherAccountNumber & " ,'Debit(-)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
                 db.Execute(sql, decAmount, Now())
 
             Else
@@ -118,7 +114,7 @@ Public Class frmCheckRegister
                 sql = sql & "( AccountNumber, TransactionType, TransactionAmount, TransactionDate,  Description, IsCleared, Category)"
                 sql = sql & "VALUES"
 
-                sql = sql & "(" & intAccountNum1 & ",'Debit(-)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+                sql = sql & "(" & intAccountNumber & ",'Debit(-)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
 
 
                 db = New clsDB
@@ -135,13 +131,13 @@ Public Class frmCheckRegister
                 db = New clsDB
                 dsAccountName = db.getDataSet(sql)
 
-                intAccountNum2 = dsAccountName.Tables(0).Rows(0).Item("AccountNumber")
+                intOtherAccountNumber = dsAccountName.Tables(0).Rows(0).Item("AccountNumber")
 
                 'Debit other account
                 sql = "INSERT INTO tblTransactions"
                 sql = sql & "(AccountNumber, TransactionType, TransactionAmount, TransactionDate, Description, IsCleared, Category)"
                 sql = sql & "VALUES"
-                sql = sql & "(" & intAccountNum2 & " ,'Credit(+)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+                sql = sql & "(" & intOtherAccountNumber & " ,'Credit(+)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
                 db.Execute(sql, decAmount, Now())
             End If
         End If

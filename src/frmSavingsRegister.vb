@@ -57,17 +57,13 @@ Partial Public Class frmSavingsRegister
         ' The amount is moved as typed, cents included.
         AmountTransferred = CDec(txtAmountToTransfer.Text)
 
-        Dim AccountNumber1 As Integer
-        ' The account shown, also when its register is still empty.
-        AccountNumber1 = intAccountNumber
-
         If cboType.SelectedItem = "From" Then ' If transfer is coming IN into the current account
             sql = "INSERT INTO tblTransactions"
             sql &= "( AccountNumber, TransactionType, TransactionAmount, TransactionDate,  Description, IsCleared, Category)"
             sql &= "VALUES"
             ' Doubling single quotes keeps the reason inside the SQL string literal. The amount and
             ' Now go in as values, whatever the regional number and date formats.
-            sql &= "(" & AccountNumber1 & ",'Credit(+)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+            sql &= "(" & intAccountNumber & ",'Credit(+)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
             db = New clsDB
             db.Execute(sql, AmountTransferred, Now)
 
@@ -95,7 +91,7 @@ Partial Public Class frmSavingsRegister
             sql = "INSERT INTO tblTransactions"
             sql &= "( AccountNumber, TransactionType, TransactionAmount, TransactionDate,  Description, IsCleared, Category)"
             sql &= "VALUES"
-            sql &= "(" & AccountNumber1 & ",'Debit(-)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
+            sql &= "(" & intAccountNumber & ",'Debit(-)',?,?, '" & Replace(txtTransferReason.Text, "'", "''") & "',true,'Transfer')"
             db = New clsDB
             db.Execute(sql, AmountTransferred, Now)
 
