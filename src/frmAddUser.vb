@@ -42,7 +42,7 @@ Partial Public Class frmAddUser
         Dim bResult As Boolean 'True/False result of the Execute Statement
 
         Dim frm As frmAddAccount 'Add Account Form
-        Dim frm1 As frmMembers 'Members Form
+        Dim members As frmMembers 'Members Form
 
         ' Is the UserName field blank
         If txtUserName.Text = "" Then
@@ -152,8 +152,8 @@ Partial Public Class frmAddUser
 
         ' If the Members form opened this one, add the new user to its list
         If Me.Owner.Name Is "frmMembers" Then
-            frm1 = CType(Me.Owner, frmMembers)
-            frm1.lstMembers.Items.Add(strUserName)
+            members = CType(Me.Owner, frmMembers)
+            members.lstMembers.Items.Add(strUserName)
         End If
     End Sub
 

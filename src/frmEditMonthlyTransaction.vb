@@ -1,7 +1,7 @@
 Public Class frmEditMonthlyTransaction
 
     Dim tid As Integer
-    Dim db As WelleTor.clsDB
+    Dim db As clsDB
 
     ''' <summary>
     ''' Set this before the form loads; Load reads the row by it.
@@ -25,7 +25,7 @@ Public Class frmEditMonthlyTransaction
 
         ' Rows(0) below needs a row with this tid; with none, Load throws.
         sql = "SELECT * FROM tblMonthlyTransactions WHERE tid=" & tid
-        db = New WelleTor.clsDB
+        db = New clsDB
 
         ds = db.getDataSet(sql)
 
@@ -44,7 +44,7 @@ Public Class frmEditMonthlyTransaction
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
 
-        db = New WelleTor.clsDB
+        db = New clsDB
         If MsgBox("Are you sure you want to edit this Monthly Transaction?", MsgBoxStyle.YesNo, "Check Regster") = MsgBoxResult.Yes Then
 
             Dim transactionamount As Decimal

@@ -137,7 +137,7 @@ Public Class frmMain
     Private Sub mnuToolsNetWorth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuToolsNetWorth.Click
         Dim calculator As New frmNetWorthCalc()
         Me.AddOwnedForm(calculator)
-        calculator.UserId = uid
+        calculator.UserID = uid
         calculator.Show()
         Me.Hide()
 
@@ -169,12 +169,12 @@ Public Class frmMain
 
     End Sub
     Private Sub btnAccounts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAccounts.Click
-        accounts.UserId = uid
+        accounts.UserID = uid
         accounts.Show()
         Me.Hide()
     End Sub
     Private Sub mnuToolsAccount_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuToolsAccount.Click
-        accounts.UserId = uid
+        accounts.UserID = uid
         accounts.Show()
         Me.Hide()
     End Sub

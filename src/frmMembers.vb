@@ -64,12 +64,10 @@ Public Class frmMembers
         query = "SELECT FName, LName FROM tblUsers WHERE UserName ='" & safeName & "'"
 
         ds = db.getDataSet(query)
-        With lstMembers
-            If ds.Tables(0).Rows.Count Then
-                lblFirstName.Text = ds.Tables(0).Rows(0).Item("FName")
-                lblLastName.Text = ds.Tables(0).Rows(0).Item("LName")
-            End If
-        End With
+        If ds.Tables(0).Rows.Count Then
+            lblFirstName.Text = ds.Tables(0).Rows(0).Item("FName")
+            lblLastName.Text = ds.Tables(0).Rows(0).Item("LName")
+        End If
 
         ds.Dispose()
         ds = Nothing
