@@ -46,7 +46,7 @@ Public Class frmAddAccount
     Private Sub btnCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreate.Click
         'Variables
         Dim DBase As clsDB, AccountNumber As Long, AccountName As String
-        Dim Intrest As Double
+        Dim Interest As Double
         Dim WithdrawalFee As Double, Balance As Double
         Dim Records As DataSet, SQL As String
         Dim frm As frmAccounts
@@ -89,7 +89,7 @@ Public Class frmAddAccount
             AccountName = txtAccountName.Text
         End If
 
-        'Account Type, Intrest Amount, and Withdraw Fee Validation
+        'Account Type, Interest Amount, and Withdraw Fee Validation
         If cmbAccountType.SelectedItem = "Savings" Then
             If txtInterest.Text = "" Then
                 MsgBox("Please Enter an Interst Amount for your Savings Account", MsgBoxStyle.Exclamation, "Add Account")
@@ -98,8 +98,8 @@ Public Class frmAddAccount
                 txtInterest.Focus()
                 Exit Sub
             ElseIf IsNumeric(txtInterest.Text) Then
-                Intrest = txtInterest.Text
-                If Intrest < 0 Then
+                Interest = txtInterest.Text
+                If Interest < 0 Then
                     MsgBox("Please Enter a Non-Negative Value for Interest", MsgBoxStyle.Exclamation, "Add Account")
 
                     txtInterest.Clear()
@@ -178,7 +178,7 @@ Public Class frmAddAccount
             ' number formats. The Hidden value is written as the text True or False.
             SQL = SQL & "(" & AccountNumber & ", " & uid & ",'" & Replace(AccountName, "'", "''") & "','" & cmbAccountType.SelectedItem & "', '" & Replace(txtLocation.Text, "'", "''") & "', ?, ?, ?, " & chkHidden.Checked & ")"
 
-            If DBase.Execute(SQL, Now.Date, Intrest, WithdrawalFee) = True Then 'Insert into tblAccounts
+            If DBase.Execute(SQL, Now.Date, Interest, WithdrawalFee) = True Then 'Insert into tblAccounts
                 SQL = "INSERT INTO tblTransactions"
                 SQL = SQL & "(AccountNumber, TransactionType, TransactionAmount, TransactionDate, Description, IsCleared)"
                 SQL = SQL & "VALUES"

@@ -2,7 +2,7 @@ Public Class frmAddSavingsTransaction
     Private intAct As Integer
     Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
 
-        Me.Owner.Show() ' show the window that brough the window
+        Me.Owner.Show() ' show the window that opened this one
         Me.Dispose() ' close the window
 
 
@@ -50,7 +50,7 @@ Public Class frmAddSavingsTransaction
         If blnResult = True Then
             'if so, message telling them good job
             MsgBox("Transaction Added!", MsgBoxStyle.Information, "Check Register")
-            Me.Owner.Show() ' show the window that brough the window
+            Me.Owner.Show() ' show the window that opened this one
             Me.Dispose() ' close the window
         End If
         objDB.close()

@@ -81,7 +81,7 @@ Public Class frmSavingsPlanner
             lblSavedAmount.Text = FormatCurrency(fltReturn, 2)
         Else
             lblSavedAmount.ForeColor = Color.White
-            lblSavedAmount.Text = "-" + FormatCurrency(fltReturn, 2, , TriState.False, )
+            lblSavedAmount.Text = "-" + FormatCurrency(fltReturn, 2, , TriState.False)
         End If
     End Sub
     'calculates the InterestEarned
